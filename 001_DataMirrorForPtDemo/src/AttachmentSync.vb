@@ -1,0 +1,139 @@
+Module AttachmentSync
+
+    ''' <summary>
+    ''' Failures are logged and not raised, so the caller carries on and inserts whatever it reads.
+    ''' </summary>
+    Public Sub ClearAttachments()
+        StatusReporter.PrintToMainStatusLine("Clearing Attachments table")
+        Try
+            AppFunctions.ClearTable("Attachment")
+        Catch ex As Exception
+            AppFunctions.AddLineToLog("Error Clearing Attachment Table: " & ex.Message)
+        End Try
+        StatusReporter.PrintToMainStatusLine(String.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Sync Point attachments to SQL
+    ''' </summary>
+    ''' <remarks></remarks>
+    Public Sub ImportAttachments()
+        Dim tsv As New AttachmentsDataSetTableAdapters.AttachmentTableAdapter
+        tsv.Connection.ConnectionString = Globals.sqlServerConnectionString
+        Dim btr As New Btrieve
+        Dim rv As Short
+        Dim cdt As AttachmentsDataSet.AttachmentDataTable
+        Dim dddx As AttachmentsDataSet.AttachmentRow
+        Dim mc As New Attachment
+        Dim bts As New PublicDefinitions.BtrieveStatus
+        Dim Status As Short = 0
+        Dim FullFilename As String = String.Empty
+        Dim LineCount As Integer = 0
+        Dim TableFilename As String = "ATTACH"
+        ' When this returns False the sync stops before opening the file, and the last update time
+        ' is not set.
+        If AppFunctions.UpdateMirroredFile(TableFilename) = False Then
+            Exit Sub
+        End If
+        If Globals.isSQLTest = True Then
+            FullFilename = Globals.pervasiveTestLocation & "\" & TableFilename
+        Else
+            FullFilename = Globals.pervasiveLocation & "\" & TableFilename
+        End If
+        rv = btr.btOpen(FullFilename, -2)
+        If rv <> bts.OK Then
+            btr = Nothing
+            ' Any failed open ends the sync, because the Else branch below is skipped; status 51
+            ' only skips the log line.
+            If rv <> 51 Then
+                AppFunctions.AddLineToLog("Error opening file " & FullFilename & " - " & rv)
+                Exit Sub
+            End If
+        Else
+            mc.Initialize(btr.ThreadIndex)
+            cdt = New AttachmentsDataSet.AttachmentDataTable
+            dddx = cdt.NewAttachmentRow()
+            rv = btr.btStepFirst(0)
+            ' An empty file returns here, before ClearAttachments, so the existing SQL rows are
+            ' kept.
+            If rv = bts.EndOfFile Then
+                rv = btr.btClose()
+                btr = Nothing
+                mc = Nothing
+                tsv.Connection.Close()
+                Exit Sub
+            End If
+            ClearAttachments()
+            StatusReporter.PrintToMainStatusLine("Adding " & btr.NumberOfRecords & " records.")
+            AppFunctions.AddLineToLog("Adding " & btr.NumberOfRecords & " records.")
+            tsv.FillAttachments(cdt)
+            Dim bb As Boolean = True
+
+            ' Positions run from 0 to N-1 because LineCount - 1 is reported after each record. For
+            ' example, 10 records give 9 steps, shown as positions 0 through 9.
+            StatusReporter.SetTotalProgressBarSteps(btr.NumberOfRecords - 1)
+            If rv = bts.OK Then
+                While (rv = bts.OK)
+                    Try
+                        ' bb is always True here, so every record becomes a new row.
+                        If bb = True Then
+                            dddx = cdt.NewAttachmentRow()
+                        End If
+                        With mc
+                            dddx.BundleGUID = .BundleGUID
+                            dddx.Filename = .Filename
+                            dddx.GUID = .GUID
+                            dddx.LastModified = .LastModified
+                            dddx.LastUpdateCounter = .LastUpdateCounter
+                            dddx.OriginalSize = .OriginalSize
+                        End With
+                        If bb = True Then
+                            cdt.Rows.Add(dddx)
+                        End If
+                    Catch ex As Exception
+                        AppFunctions.AddLineToLog("Error adding record: " & ex.Message)
+                    End Try
+                    LineCount = LineCount + 1
+                    StatusReporter.AdvanceTotalProgressBar(LineCount - 1)
+                    rv = btr.btStepNext(0)
+                End While
+                ' The loop stops on any status other than OK. Only statuses other than EndOfFile
+                ' are logged, and the rows read so far are still written.
+                If rv <> bts.EndOfFile Then
+                    AppFunctions.AddLineToLog("Error getting record: " & rv.ToString)
+                End If
+            Else
+                AppFunctions.AddLineToLog("Error getting first record: " & rv.ToString)
+            End If
+            StatusReporter.ClearTotalProgressBar()
+            StatusReporter.PrintToMainStatusLine("Updating SQL...")
+            Dim sourceConnection As New Data.SqlClient.SqlConnection(Globals.sqlServerConnectionString)
+            sourceConnection.Open()
+            Dim bulkCopy As New Data.SqlClient.SqlBulkCopy(sourceConnection.ConnectionString)
+            bulkCopy.DestinationTableName = "Attachment"
+            ' Columns are mapped by name, so the SQL Attachment table must have columns with the
+            ' same names as the DataTable.
+            For Each cCol As Data.DataColumn In cdt.Columns
+                Dim col As String = cCol.ColumnName
+                bulkCopy.ColumnMappings.Add(col, col)
+            Next
+            ' Exceptions from WriteToServer are not caught here, so the close steps and
+            ' SetLastUpdateTime would not run.
+            bulkCopy.WriteToServer(cdt)
+            If rv <> bts.EndOfFile Then
+                cdt.Clear()
+            End If
+            bulkCopy.Close()
+            sourceConnection.Close()
+
+            rv = btr.btClose()
+            btr = Nothing
+            mc = Nothing
+            StatusReporter.PrintToMainStatusLine(String.Empty)
+            tsv.Connection.Close()
+
+            AppFunctions.SetLastUpdateTime(TableFilename)
+        End If
+    End Sub
+
+End Module

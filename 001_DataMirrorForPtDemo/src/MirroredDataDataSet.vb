@@ -1,0 +1,6 @@
+Partial Class MirroredDataDataSet
+    Partial Class LineItemHistoryDataTable
+
+    End Class
+
+End Class

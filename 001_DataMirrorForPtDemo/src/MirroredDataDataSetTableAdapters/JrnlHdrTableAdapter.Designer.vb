@@ -1,0 +1,10 @@
+Namespace MirroredDataDataSetTableAdapters
+
+    Public Class JrnlHdrTableAdapter
+
+        Public Sub New()
+        End Sub
+
+    End Class
+
+End Namespace

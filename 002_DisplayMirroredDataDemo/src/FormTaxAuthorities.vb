@@ -1,0 +1,45 @@
+Imports System.Data.SqlClient
+
+Public Class FormTaxAuthorities
+
+    Private Sub FormTaxAuthorities_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        GetData()
+    End Sub
+
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem.Click
+        GetData()
+    End Sub
+
+    ''' <summary>
+    ''' Runs on load and on Refresh. On any failure the assignment below is skipped, so the grid
+    ''' keeps the rows it last showed.
+    ''' </summary>
+    Private Sub GetData()
+        Dim ConnectionString As SqlConnection = New SqlConnection(gblConnectionString)
+
+        Dim StrSqlSelectStringStat As String = "SELECT * FROM [TaxAuthorities]"
+
+        Try
+            ConnectionString.Open()
+
+
+            Dim DataAdapter As New SqlDataAdapter(StrSqlSelectStringStat, ConnectionString)
+            Dim DataSet As New DataSet
+
+            DataAdapter.Fill(DataSet)
+
+            ConnectionString.Close()
+
+            ' The designer columns bind to this table by column name, so a renamed table column
+            ' leaves its grid column empty.
+            DataGridView1.DataSource = DataSet.Tables(0)
+
+        Catch ex As Exception
+            MsgBox("Could not connect to Sql database" + vbCrLf + ex.Message)
+        End Try
+    End Sub
+End Class

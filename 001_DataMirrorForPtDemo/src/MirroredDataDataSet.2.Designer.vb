@@ -284,7 +284,7 @@ Partial Public Class MirroredDataDataSet
         End If
         Me._vendorHistoryTable = CType(Me.Tables(StringLookup.GetString(676529696)),VendorHistoryDataTable)
         If (initTable AndAlso (Not (Me._vendorHistoryTable) Is Nothing)) Then
-            Me._vendorHistoryTable.InitVars
+            Me._vendorHistoryTable.BindColumns
         End If
         Me._dataToMirrorTable = CType(Me.Tables(StringLookup.GetString(676563269)),DataToMirrorDataTable)
         If (initTable AndAlso (Not (Me._dataToMirrorTable) Is Nothing)) Then

@@ -1,0 +1,42 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class MirroredDataDataSet
+    Inherits Global.System.Data.DataSet
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class Default_Statement_DataRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private _eventRow As Default_Statement_DataRow
+        
+        Private _eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As Default_Statement_DataRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me._eventRow = row
+            Me._eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As Default_Statement_DataRow
+            Get
+                Return Me._eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me._eventAction
+            End Get
+        End Property
+    End Class
+End Class

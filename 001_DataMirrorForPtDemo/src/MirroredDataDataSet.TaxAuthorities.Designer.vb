@@ -1,0 +1,157 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class MirroredDataDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class TaxAuthoritiesRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property AccountIndex() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me._taxAuthoritiesTable.AccountIndexColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column AccountIndex in table TaxAuthorities is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me._taxAuthoritiesTable.AccountIndexColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property VendorIndex() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me._taxAuthoritiesTable.VendorIndexColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column VendorIndex in table TaxAuthorities is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me._taxAuthoritiesTable.VendorIndexColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property GUID() As String
+            Get
+                Try 
+                    Return CType(Me(Me._taxAuthoritiesTable.GUIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column GUID in table TaxAuthorities is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me._taxAuthoritiesTable.GUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LastUpdateCounter() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me._taxAuthoritiesTable.LastUpdateCounterColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column LastUpdateCounter in table TaxAuthorities is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me._taxAuthoritiesTable.LastUpdateCounterColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LastModified() As String
+            Get
+                Try 
+                    Return CType(Me(Me._taxAuthoritiesTable.LastModifiedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column LastModified in table TaxAuthorities is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me._taxAuthoritiesTable.LastModifiedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsAccountIndexNull() As Boolean
+            Return Me.IsNull(Me._taxAuthoritiesTable.AccountIndexColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetAccountIndexNull()
+            Me(Me._taxAuthoritiesTable.AccountIndexColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGUIDNull() As Boolean
+            Return Me.IsNull(Me._taxAuthoritiesTable.GUIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGUIDNull()
+            Me(Me._taxAuthoritiesTable.GUIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLastUpdateCounterNull() As Boolean
+            Return Me.IsNull(Me._taxAuthoritiesTable.LastUpdateCounterColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLastUpdateCounterNull()
+            Me(Me._taxAuthoritiesTable.LastUpdateCounterColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class TaxAuthoritiesRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private _eventRow As TaxAuthoritiesRow
+        
+        Private _eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As TaxAuthoritiesRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me._eventRow = row
+            Me._eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As TaxAuthoritiesRow
+            Get
+                Return Me._eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me._eventAction
+            End Get
+        End Property
+    End Class
+End Class

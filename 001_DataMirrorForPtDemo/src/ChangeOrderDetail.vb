@@ -8,8 +8,7 @@ Imports System.Runtime.InteropServices
 ''' offsets depend on the file's format version. Initialize must succeed before any property is
 ''' used, because every offset stays zero until then.
 ''' </summary>
-<Guid("1905243E-3164-4387-9BD8-2B74B9767652"), _
-ComClass("1905243E-3164-4387-9BD8-2B74B9767652", "904850A0-7184-481c-90E5-43F90A5A03A6", _
+<ComClass("1905243E-3164-4387-9BD8-2B74B9767652", "904850A0-7184-481c-90E5-43F90A5A03A6", _
 "318E8BD4-578F-4c40-8382-349AB7FF823B")> _
 Public Class ChangeOrderDetail
     Private ChangeOrderDetailPBNumber As Short

@@ -8,8 +8,7 @@ Imports System.Runtime.InteropServices
 ''' file's format version, and -1 marks a field that a layout lacks. Initialize must succeed before
 ''' any property is used.
 ''' </summary>
-<Guid("91DBDE95-E55F-4706-9353-C6DA51E9F3BD"), _
-ComClass("91DBDE95-E55F-4706-9353-C6DA51E9F3BD", "EA723389-4E38-44dd-B2F6-9C7D94AD3697", _
+<ComClass("91DBDE95-E55F-4706-9353-C6DA51E9F3BD", "EA723389-4E38-44dd-B2F6-9C7D94AD3697", _
 "7788FF9C-4B4D-4733-94C1-D62B9AA061F0")> _
 Public Class Chart
 

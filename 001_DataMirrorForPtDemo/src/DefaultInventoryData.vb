@@ -1,9 +1,7 @@
 ''' <summary>
 ''' The Guid value must stay identical to the class id given first in ComClass.
 ''' </summary>
-<System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)> _
 <ComClass("F6CE580E-1BCF-4330-9CCC-6B71D4BAFEC8", "5E8611EF-9BCF-4ce1-ACAE-B6A336BE5035", "5920DC25-5A22-4e3a-B6F2-ECCD7B7FBE36")> _
-<System.Runtime.InteropServices.Guid("F6CE580E-1BCF-4330-9CCC-6B71D4BAFEC8")> _
 Public Class DefaultInventoryData
 
 #Region "Member Variables"

@@ -1,0 +1,213 @@
+''' <summary>
+''' The record slots that Btrieve.btOpen hands out (Btrieve.ThreadIndex). A slot keeps the data
+''' buffer that the last Btrieve operation on that file filled, so the record classes and the field
+''' readers read and write fields by slot number and byte offset.
+''' </summary>
+Partial Module Globals
+
+    ''' <summary>
+    ''' Bytes in every slot's data buffer: the longest record a Btrieve call returns without chunk
+    ''' operations.
+    ''' </summary>
+    Friend Const BtrieveRecordBufferSize As Integer = 65535
+
+    ''' <summary>
+    ''' One open file: its position block, key buffer and data buffer, and the format version that
+    ''' btOpen stored for it. The record classes read that version under the names they use.
+    ''' </summary>
+    Public Class BtrieveSlot
+        Friend ReadOnly PositionBlock(127) As Byte
+        Friend ReadOnly KeyBuffer(254) As Byte
+        Friend ReadOnly DataBuffer(BtrieveRecordBufferSize - 1) As Byte
+        Friend InUse As Boolean
+
+        ''' <summary>
+        ''' Format version of the open file (the company's data version when btOpen ran).
+        ''' </summary>
+        Public Property Version As Double
+
+        Public ReadOnly Property dVersion As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property PBCurrentVersion As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property FileVersion As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property nVersion As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property dPCType As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property blActiveVersion As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property Specifier As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property cer As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property Version_Release As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property General As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property VerNum As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property RelNum As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property dbVersion As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property mfVersion As Double
+            Get
+                Return Version
+            End Get
+        End Property
+        Public ReadOnly Property DataVersion As Double
+            Get
+                Return Version
+            End Get
+        End Property
+    End Class
+
+    Private ReadOnly BtrieveSlotTable As New List(Of BtrieveSlot)
+
+    ''' <summary>
+    ''' Takes a free slot (or adds one) for a file that is being opened.
+    ''' </summary>
+    Friend Function TakeBtrieveSlot() As Short
+        SyncLock BtrieveSlotTable
+            Dim n As Integer = BtrieveSlotTable.FindIndex(Function(s) Not s.InUse)
+            If n < 0 Then
+                BtrieveSlotTable.Add(New BtrieveSlot)
+                n = BtrieveSlotTable.Count - 1
+            End If
+            With BtrieveSlotTable(n)
+                Array.Clear(.PositionBlock, 0, .PositionBlock.Length)
+                Array.Clear(.KeyBuffer, 0, .KeyBuffer.Length)
+                Array.Clear(.DataBuffer, 0, .DataBuffer.Length)
+                .Version = 0
+                .InUse = True
+            End With
+            Return CShort(n)
+        End SyncLock
+    End Function
+
+    Friend Sub ReleaseBtrieveSlot(ByVal slot As Integer)
+        SyncLock BtrieveSlotTable
+            BtrieveSlotTable(slot).InUse = False
+        End SyncLock
+    End Sub
+
+    Friend Function BtrieveSlots(ByVal slot As Integer) As BtrieveSlot
+        SyncLock BtrieveSlotTable
+            Return BtrieveSlotTable(slot)
+        End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' The live data buffer of a slot (the one Btrieve reads records into and writes them from).
+    ''' </summary>
+    Public Function RecordBuffer(ByVal slot As Integer) As Byte()
+        Return BtrieveSlots(slot).DataBuffer
+    End Function
+
+    ' The slot table under the names the record classes read it by.
+    Public Function mrs(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function gSession(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function PBOpenFiles(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function GV(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function glPayrollInterfaces(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function gblPB(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function goData(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function arCo(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function tbArray(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function glHandleTbl(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function cck(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function Pt(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function rbCFPackets(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function CDVersions(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function gFileInfo(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function gEmpList(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function Pervasive_Tables(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function MasterMiscRecs(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function goPvt(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function gMVBase(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+    Public Function gtmsettings(ByVal slot As Integer) As BtrieveSlot
+        Return BtrieveSlots(slot)
+    End Function
+
+End Module

@@ -280,8 +280,8 @@ Partial Public Class JrnlDataSet
             MyBase.Columns.Add(Me._tcPhoneColumn)
             Me._termsColumn = New Global.System.Data.DataColumn(StringLookup.GetString(676542136), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._termsColumn)
-            Me._timeColumn = New Global.System.Data.DataColumn(StringLookup.GetString(676542132), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._timeColumn)
+            Me._timestampColumn = New Global.System.Data.DataColumn(StringLookup.GetString(676542132), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._timestampColumn)
             Me._timestampAtColumn = New Global.System.Data.DataColumn(StringLookup.GetString(676542116), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._timestampAtColumn)
             Me._trxDateColumn = New Global.System.Data.DataColumn(StringLookup.GetString(676542295), GetType(Global.System.DateTime), Nothing, Global.System.Data.MappingType.Element)
@@ -294,8 +294,8 @@ Partial Public Class JrnlDataSet
             MyBase.Columns.Add(Me._trxVoidedByColumn)
             Me._upsShipmentRecNumColumn = New Global.System.Data.DataColumn(StringLookup.GetString(676542219), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._upsShipmentRecNumColumn)
-            Me._voidedColumn = New Global.System.Data.DataColumn(StringLookup.GetString(676542259), GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._voidedColumn)
+            Me._waitingOnBillColumn = New Global.System.Data.DataColumn(StringLookup.GetString(676542259), GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._waitingOnBillColumn)
             Me._weeksInPayPeriodColumn = New Global.System.Data.DataColumn(StringLookup.GetString(676542247), GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._weeksInPayPeriodColumn)
             Me._zipcodeColumn = New Global.System.Data.DataColumn(StringLookup.GetString(676542414), GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -367,7 +367,7 @@ Partial Public Class JrnlDataSet
             Me._tcEmailColumn.MaxLength = 64
             Me._tcPhoneColumn.MaxLength = 20
             Me._termsColumn.MaxLength = 39
-            Me._timeColumn.MaxLength = 30
+            Me._timestampColumn.MaxLength = 30
             Me._timestampAtColumn.MaxLength = 50
             Me._zipcodeColumn.MaxLength = 12
             Me._ccVanReferenceColumn.MaxLength = 17

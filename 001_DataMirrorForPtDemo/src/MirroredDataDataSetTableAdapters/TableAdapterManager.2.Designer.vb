@@ -24,8 +24,8 @@ Namespace MirroredDataDataSetTableAdapters
                         "n s"& _ 
                         "tring.")
             End If
-            If ((Not (Me._companyAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._companyAdapter.Connection) = false)) Then
+            If ((Not (Me._companyInformationAdapter) Is Nothing)  _
+                        AndAlso (Me.MatchTableAdapterConnection(Me._companyInformationAdapter.Connection) = false)) Then
                 Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connectio"& _ 
                         "n s"& _ 
                         "tring.")
@@ -469,13 +469,13 @@ Namespace MirroredDataDataSetTableAdapters
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._auditTrailAdapter.Adapter)
                     End If
                 End If
-                If (Not (Me._companyAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._companyAdapter, Me._companyAdapter.Connection)
-                    Me._companyAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._companyAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._companyAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._companyAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._companyAdapter.Adapter)
+                If (Not (Me._companyInformationAdapter) Is Nothing) Then
+                    revertConnections.Add(Me._companyInformationAdapter, Me._companyInformationAdapter.Connection)
+                    Me._companyInformationAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
+                    Me._companyInformationAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
+                    If Me._companyInformationAdapter.Adapter.AcceptChangesDuringUpdate Then
+                        Me._companyInformationAdapter.Adapter.AcceptChangesDuringUpdate = false
+                        adaptersWithAcceptChangesDuringUpdate.Add(Me._companyInformationAdapter.Adapter)
                     End If
                 End If
                 If (Not (Me._companySetupFlagsAdapter) Is Nothing) Then
@@ -1135,9 +1135,9 @@ Namespace MirroredDataDataSetTableAdapters
                     Me._auditTrailAdapter.Connection = CType(revertConnections(Me._auditTrailAdapter),Global.System.Data.SqlClient.SqlConnection)
                     Me._auditTrailAdapter.Transaction = Nothing
                 End If
-                If (Not (Me._companyAdapter) Is Nothing) Then
-                    Me._companyAdapter.Connection = CType(revertConnections(Me._companyAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._companyAdapter.Transaction = Nothing
+                If (Not (Me._companyInformationAdapter) Is Nothing) Then
+                    Me._companyInformationAdapter.Connection = CType(revertConnections(Me._companyInformationAdapter),Global.System.Data.SqlClient.SqlConnection)
+                    Me._companyInformationAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._companySetupFlagsAdapter) Is Nothing) Then
                     Me._companySetupFlagsAdapter.Connection = CType(revertConnections(Me._companySetupFlagsAdapter),Global.System.Data.SqlClient.SqlConnection)

@@ -3,7 +3,7 @@ Friend Module AppState
     'Declaramos los bytes donde iremos guardando la data
     Friend _keyBytes() As Byte
 
-    Friend _registration As New SyreRex.SyreRex.Register()
+    Friend _registration As New Global.SyreRex.SyreRex.Register()
 
     Friend _isActivated As Boolean = False
 

@@ -23,8 +23,8 @@ Partial NotInheritable Class RegistrationForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(RegistrationForm))
-        Me.KeyBox = New SyreRex.SyreRex.RegistrationBox()
-        Me.EntryBox = New SyreRex.SyreRex.RegistrationBox()
+        Me.KeyBox = New Global.SyreRex.SyreRex.RegistrationBox()
+        Me.EntryBox = New Global.SyreRex.SyreRex.RegistrationBox()
         Me.ActivateButton = New System.Windows.Forms.Button()
         Me.CloseButton = New System.Windows.Forms.Button()
         Me.ActivationGroup = New System.Windows.Forms.GroupBox()
@@ -58,7 +58,7 @@ Partial NotInheritable Class RegistrationForm
         'KeyBox
         '
         Me.KeyBox.CapitalLettersOnly = True
-        Me.KeyBox.CharacterSetToUse = SyreRex.SyreRex.RegistrationBox.CharacterSet.LetterOrDigit
+        Me.KeyBox.CharacterSetToUse = Global.SyreRex.SyreRex.RegistrationBox.CharacterSet.LetterOrDigit
         Me.KeyBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.KeyBox.ForbiddenChars = String.Empty
         Me.KeyBox.Location = New System.Drawing.Point(9, 67)
@@ -70,7 +70,7 @@ Partial NotInheritable Class RegistrationForm
         'EntryBox
         '
         Me.EntryBox.CapitalLettersOnly = True
-        Me.EntryBox.CharacterSetToUse = SyreRex.SyreRex.RegistrationBox.CharacterSet.LetterOrDigit
+        Me.EntryBox.CharacterSetToUse = Global.SyreRex.SyreRex.RegistrationBox.CharacterSet.LetterOrDigit
         Me.EntryBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EntryBox.ForbiddenChars = String.Empty
         Me.EntryBox.Location = New System.Drawing.Point(9, 110)
@@ -351,8 +351,8 @@ Partial NotInheritable Class RegistrationForm
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents KeyBox As SyreRex.SyreRex.RegistrationBox
-    Friend WithEvents EntryBox As SyreRex.SyreRex.RegistrationBox
+    Friend WithEvents KeyBox As Global.SyreRex.SyreRex.RegistrationBox
+    Friend WithEvents EntryBox As Global.SyreRex.SyreRex.RegistrationBox
     Friend WithEvents ActivateButton As System.Windows.Forms.Button
     Friend WithEvents CloseButton As System.Windows.Forms.Button
     Friend WithEvents ActivationGroup As System.Windows.Forms.GroupBox

@@ -358,6 +358,22 @@ Public Class Register
 
     End Sub
 
+    ''' <summary>
+    ''' Reads the trial days and runs left from the hidden file into memory.
+    ''' </summary>
+    ''' <remarks></remarks>
+    Friend Sub ReadRegistry()
+        sb_ReWriteHideFile()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the trial days and runs in memory to the hidden file.
+    ''' </summary>
+    ''' <remarks></remarks>
+    Friend Sub WriteRegistry()
+        SaveState()
+    End Sub
+
 
     ''' <summary>
     ''' A function to read the hidden file at HideFilePath and recalculate the trial days and runs left

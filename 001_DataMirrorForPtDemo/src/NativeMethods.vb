@@ -33,6 +33,23 @@ Friend NotInheritable Class NativeMethods
     End Function
 
     ''' <summary>
+    ''' The version call's data buffer: three 5-byte entries (version, revision, engine id), for the
+    ''' client requester, the local engine and the remote engine.
+    ''' </summary>
+    <StructLayout(LayoutKind.Sequential, Pack:=1)>
+    Public Structure BTR_VERSION
+        Public ClientVersion As Short
+        Public ClientRevision As Short
+        Public ClientId As Byte
+        Public LocalVersion As Short
+        Public LocalRevision As Short
+        Public LocalId As Byte
+        Public RemoteVersion As Short
+        Public RemoteRevision As Short
+        Public RemoteId As Byte
+    End Structure
+
+    ''' <summary>
     ''' The Unicode variant. It returns the number of characters copied, without the terminating
     ''' null, so returnedString needs a capacity of at least size.
     ''' </summary>

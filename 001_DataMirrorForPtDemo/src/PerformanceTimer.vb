@@ -11,6 +11,22 @@ Public Class PerformanceTimer
 
     Public Declare Sub GetSystemTime Lib "kernel32.dll" (ByVal st As MySystemTime)
 
+    ''' <summary>
+    ''' The SYSTEMTIME block GetSystemTime fills. It is a class with sequential layout, so the ByVal
+    ''' argument above hands kernel32 a pointer to these eight 16-bit fields.
+    ''' </summary>
+    <StructLayout(LayoutKind.Sequential)>
+    Public Class MySystemTime
+        Public wYear As Short
+        Public wMonth As Short
+        Public wDayOfWeek As Short
+        Public wDay As Short
+        Public wHour As Short
+        Public wMinute As Short
+        Public wSecond As Short
+        Public wMilliseconds As Short
+    End Class
+
 
     Private m_lBasePerformanceCount As Long
     Private m_dtBaseTime As DateTime

@@ -144,6 +144,193 @@ Module Routines_for_LineItems
 
     End Function
     ''' <summary>
+    ''' ItemID "ALL" reloads every item: the tables are cleared and the rows are bulk copied in
+    ''' batches of 1000 items. "NEW" compares the file with the mirror: items gone from the file are
+    ''' deleted, and new items or items with another LastUpdateCounter are written with their child
+    ''' rows. Any other value reloads that one item.
+    ''' </summary>
+    Public Sub ReadLineItemData(ByVal ItemID As String)
+
+        Dim oBtrv As New Btrieve
+        Dim oLineItems As New LineItems
+        Dim taLineItems As New LineItemsTableAdapter
+        Dim taLineItemAttributes As New LineItemAttributesTableAdapter
+        Dim taLineItemComponents As New LineItemComponentsTableAdapter
+        Dim taLineItemHistory As New LineItemHistoryTableAdapter
+        Dim taLineItemPriceLevels As New LineItemPriceLevelsTableAdapter
+        Dim dtLineItems As New LineItemsDataTable
+        Dim dtLineItemAttributes As New LineItemAttributesDataTable
+        Dim dtLineItemComponents As New LineItemComponentsDataTable
+        Dim dtLineItemHistory As New LineItemHistoryDataTable
+        Dim dtLineItemPriceLevels As New LineItemPriceLevelsDataTable
+        Dim drLineItems As LineItemsRow
+        Dim bLineItemExists As Boolean
+        Dim bNewRecord As Boolean
+        Dim sProcGroup As String
+        Dim iRet As Short
+        Dim iCounter As Integer = 0
+        Dim sTable As String = "LineItems"
+
+        taLineItems.Connection.ConnectionString = GC_CONN_STRING
+        taLineItemAttributes.Connection.ConnectionString = GC_CONN_STRING
+        taLineItemComponents.Connection.ConnectionString = GC_CONN_STRING
+        taLineItemHistory.Connection.ConnectionString = GC_CONN_STRING
+        taLineItemPriceLevels.Connection.ConnectionString = GC_CONN_STRING
+
+        If UpdateMirroredFile(sTable) = False Then Exit Sub
+
+        iRet = oBtrv.btOpen(BuildFullFilename(sTable), -2)
+
+        If iRet <> bts.OK Then
+            AddLineToLog("Error opening LineItems file. Error: " & iRet)
+            Exit Sub
+        End If
+
+        oLineItems.Initialize(oBtrv.ThreadIndex)
+
+        Try
+
+            Select Case ItemID
+
+                Case "ALL", "NEW"
+
+                    iRet = oBtrv.btStepFirst(0)
+
+                    If ItemID = "ALL" AndAlso iRet = bts.OK Then
+                        ClearLineItems()
+                        AddLineToLog("Reading " & oBtrv.NumberOfRecords & " LineItems records. ")
+                        StatusReporter.sbSetInfo("Reading " & oBtrv.NumberOfRecords & " LineItems records. ")
+                        StatusReporter.sbSetProgressBarMax(oBtrv.NumberOfRecords - 1)
+                    End If
+
+                    ' The UNCHANGED group fills the child tables in memory only; the rows are
+                    ' written by the bulk copy ("ALL") or per changed item ("NEW").
+                    Do While iRet = bts.OK
+
+                        drLineItems = dtLineItems.NewLineItemsRow()
+                        LoadLineItemRow(drLineItems, oLineItems)
+                        dtLineItems.Rows.Add(drLineItems)
+
+                        UpdateDatabaseLineItemAttributes(RECORD_TITLE_UNCHANGED, oLineItems, dtLineItemAttributes, taLineItemAttributes, bLineItemExists)
+                        UpdateDatabaseLineItemComponents(RECORD_TITLE_UNCHANGED, oLineItems, dtLineItemComponents, taLineItemComponents, bLineItemExists)
+                        UpdateDatabaseLineItemHistory(RECORD_TITLE_UNCHANGED, oLineItems, dtLineItemHistory, taLineItemHistory)
+                        UpdateDatabaseLineItemPriceLevels(RECORD_TITLE_UNCHANGED, oLineItems, dtLineItemPriceLevels, taLineItemPriceLevels)
+
+                        iCounter += 1
+
+                        iRet = oBtrv.btStepNext(0)
+
+                        If ItemID = "ALL" Then
+                            StatusReporter.sbIncrementProgressBar(iCounter - 1)
+                            If iRet <> bts.OK Or iCounter Mod 1000 = 0 Then
+                                BulkWriteLineItemTable(dtLineItems)
+                                BulkWriteLineItemTable(dtLineItemAttributes)
+                                BulkWriteLineItemTable(dtLineItemComponents)
+                                BulkWriteLineItemTable(dtLineItemHistory)
+                                BulkWriteLineItemTable(dtLineItemPriceLevels)
+                            End If
+                        End If
+
+                    Loop
+
+                    If iRet <> bts.EndOfFile Then AddLineToLog("Error Reading LineItems Records: " & iRet)
+
+                    If ItemID = "NEW" Then
+
+                        Dim dtMirror As LineItemsDataTable = taLineItems.GetLineItems()
+
+                        For Each drMirror As LineItemsRow In dtMirror
+                            If dtLineItems.Select("ItemIndex = " & drMirror.ItemIndex).Length = 0 Then
+                                AddLineToLog(RECORD_TITLE_DELETED & "LineItems record for ItemID: " & drMirror.ItemID)
+                                taLineItems.DeleteLineItemByID(drMirror.ItemID)
+                                taLineItemAttributes.DeleteLineItemAttributesByIndex(drMirror.ItemIndex)
+                                taLineItemComponents.DeleteLineItemComponentsByIndex(drMirror.ItemIndex)
+                                taLineItemHistory.DeleteLineItemHistoryByIndex(drMirror.ItemIndex)
+                                taLineItemPriceLevels.DeleteLineItemPriceLevelsByIndex(drMirror.ItemIndex)
+                            End If
+                        Next
+
+                        For Each drFile As LineItemsRow In dtLineItems
+                            Dim drFound() As DataRow = dtMirror.Select("ItemIndex = " & drFile.ItemIndex)
+                            bNewRecord = drFound.Length = 0
+                            If bNewRecord OrElse Not drFound(0)("LastUpdateCounter").Equals(drFile("LastUpdateCounter")) Then
+                                UpdateDatabaseLineItems(bNewRecord, drFile, taLineItems)
+                                UpdateDatabaseLineItemAttributes(bNewRecord, drFile, dtLineItemAttributes, taLineItemAttributes)
+                                UpdateDatabaseLineItemComponents(bNewRecord, drFile, dtLineItemComponents, taLineItemComponents)
+                                UpdateDatabaseLineItemHistory(bNewRecord, drFile, dtLineItemHistory, taLineItemHistory)
+                                UpdateDatabaseLineItemPriceLevels(bNewRecord, drFile, dtLineItemPriceLevels, taLineItemPriceLevels)
+                            End If
+                        Next
+
+                    End If
+
+                    If ItemID = "ALL" Then
+                        StatusReporter.sbClearProgressBar()
+                        StatusReporter.sbSetInfo("Reading " & iCounter & " LineItems records.")
+                    End If
+
+                Case Else
+
+                    oBtrv.SetKeyString(ItemID, CShort(ItemID.Length + 1), 0)
+                    iRet = oBtrv.btGetEqual(0, 0)
+
+                    If iRet <> bts.OK Then
+                        AddLineToLog("Unable to find ItemID : " & ItemID & ".")
+                    Else
+                        AddLineToLog("Reloading ItemID: " & ItemID)
+
+                        bNewRecord = taLineItems.GetLineItemByID(ItemID).Rows.Count = 0
+                        If bNewRecord Then
+                            sProcGroup = RECORD_TITLE_ADDED
+                        Else
+                            sProcGroup = RECORD_TITLE_UPDATED
+                        End If
+
+                        drLineItems = dtLineItems.NewLineItemsRow()
+                        LoadLineItemRow(drLineItems, oLineItems)
+                        dtLineItems.Rows.Add(drLineItems)
+
+                        UpdateDatabaseLineItems(bNewRecord, drLineItems, taLineItems)
+                        UpdateDatabaseLineItemAttributes(sProcGroup, oLineItems, dtLineItemAttributes, taLineItemAttributes, bLineItemExists)
+                        UpdateDatabaseLineItemComponents(sProcGroup, oLineItems, dtLineItemComponents, taLineItemComponents, bLineItemExists)
+                        UpdateDatabaseLineItemHistory(sProcGroup, oLineItems, dtLineItemHistory, taLineItemHistory)
+                        UpdateDatabaseLineItemPriceLevels(sProcGroup, oLineItems, dtLineItemPriceLevels, taLineItemPriceLevels)
+                    End If
+
+            End Select
+
+        Catch ex As Exception
+            AddLineToLog("Error Reading LineItems Records: " & ex.Message)
+        End Try
+
+        oBtrv.btClose()
+
+        taLineItems.Connection.Close()
+        taLineItemAttributes.Connection.Close()
+        taLineItemComponents.Connection.Close()
+        taLineItemHistory.Connection.Close()
+        taLineItemPriceLevels.Connection.Close()
+
+    End Sub
+    ''' <summary>
+    ''' Bulk copies the rows to the SQL table of the same name, columns mapped by name, and empties
+    ''' the DataTable for the next batch.
+    ''' </summary>
+    Private Sub BulkWriteLineItemTable(ByVal dt As DataTable)
+
+        Using bcLineItems As New SqlClient.SqlBulkCopy(GC_CONN_STRING)
+            bcLineItems.DestinationTableName = dt.TableName
+            For Each col As DataColumn In dt.Columns
+                bcLineItems.ColumnMappings.Add(col.ColumnName, col.ColumnName)
+            Next col
+            bcLineItems.BulkCopyTimeout = 120
+            bcLineItems.WriteToServer(dt)
+        End Using
+
+        dt.Clear()
+
+    End Sub
+    ''' <summary>
     ''' Copies every field of the item record into dr. The row is not added to any table here.
     ''' </summary>
     Public Sub LoadLineItemRow(ByVal dr As LineItemsRow, ByVal oLineItems As LineItems)

@@ -1,0 +1,762 @@
+''' <summary>
+''' Program-wide state of the mirror: the SQL Server connection, the company, the options read from
+''' the mirror database, the mirroring flags and the log queue. The code names several of these
+''' values more than once; each value is one field here, and its other names are properties that
+''' read and write that field.
+''' </summary>
+Partial Module Globals
+
+#Region "SQL Server connection"
+    ''' <summary>
+    ''' The mirror database connection string that InitializeConnectionString builds.
+    ''' </summary>
+    Public byx As String = String.Empty
+
+    Public Property g_sConnectionString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property ZZZconnection_string As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property sCnString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property SqlConString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property gConnectionString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property ConString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property ConnectionString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property DBConnectionString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property MirrorConnectionString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property MirrorDBConnectString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property GC_CONN_STRING As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property gsConnectionString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property g_MirroredDataDBConnStr As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property gMirroredDatabaseConnectionString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property MirroredDBConnectionString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property SQLServerConnectionString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property SqlConnectionString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property msSqlConnString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property ptConnectionString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property sConnectionString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+    Public Property sSQLConnectionString As String
+        Get
+            Return byx
+        End Get
+        Set(value As String)
+            byx = value
+        End Set
+    End Property
+
+    ' The server, catalog and SQL login that Connect chooses and InitializeConnectionString reads
+    ' (bzc, bzd, bze, bzf); the defaults come from the settings.
+    Public bzc As String = String.Empty
+    Public bzd As String = String.Empty
+    Public bze As String = String.Empty
+    Public bzf As String = String.Empty
+    Public Property g_sDefaultDataSource As String
+        Get
+            Return bzc
+        End Get
+        Set(value As String)
+            bzc = value
+        End Set
+    End Property
+    Public Property g_sDefaultInitialCatalog As String
+        Get
+            Return bzd
+        End Get
+        Set(value As String)
+            bzd = value
+        End Set
+    End Property
+    Public Property g_sUsername As String
+        Get
+            Return bze
+        End Get
+        Set(value As String)
+            bze = value
+        End Set
+    End Property
+    Public Property g_sPassword As String
+        Get
+            Return bzf
+        End Get
+        Set(value As String)
+            bzf = value
+        End Set
+    End Property
+    Public ReadOnly Property g_sDfltDataSource As String
+        Get
+            Return AppSettings.DefaultDataSource
+        End Get
+    End Property
+    Public ReadOnly Property g_sDfltInitialCatalog As String
+        Get
+            Return AppSettings.DefaultInitialCatalog
+        End Get
+    End Property
+    Public ReadOnly Property g_sDfltUsername As String
+        Get
+            Return AppSettings.DefaultUsername
+        End Get
+    End Property
+    Public ReadOnly Property g_sDfltPassword As String
+        Get
+            Return AppSettings.DefaultPassword
+        End Get
+    End Property
+
+    ''' <summary>The server that answered the connection test (set by InitializeConnectionString or ServerSelectionForm).</summary>
+    Public bzb As String = String.Empty
+    ' The separate server login of sb_InitializeConnString_4Svr: server, catalog, user, password.
+    Public bzg As String = String.Empty
+    Public bzh As String = String.Empty
+    Public bzi As String = String.Empty
+    Public bzj As String = String.Empty
+    ''' <summary>The SQL Server data folder used in the create-database scripts.</summary>
+    Public bzk As String = String.Empty
+    Public COM_Company_ID As String = String.Empty
+    Public Database As String = String.Empty
+#End Region
+
+#Region "Company"
+    ''' <summary>The folder of the selected company's data files.</summary>
+    Public byz As String = String.Empty
+    ''' <summary>The selected company's name.</summary>
+    Public byy As String = String.Empty
+
+    Public Property g_sCompanyPath As String
+        Get
+            Return byz
+        End Get
+        Set(value As String)
+            byz = value
+        End Set
+    End Property
+    Public Property g_sCompanyName As String
+        Get
+            Return byy
+        End Get
+        Set(value As String)
+            byy = value
+        End Set
+    End Property
+
+    ' The importers choose between the company folder and another folder by a flag. The flags are
+    ' off, and each name for the company folder reads byz.
+    Public UseAlternatePath As Boolean
+    Public UseBtrSQLStraightPath As Boolean
+    Public bUseWorksOnPath As Boolean
+    Public ThisMachineIsNotLive As Boolean
+    Public gTerminalServicesCapabilities As Boolean
+    Public IsFileServer As Boolean
+    Public UseLocalPTDB As Boolean
+    Public UseRemoteCopyDirectory As Boolean
+    Public UseTestData As Boolean
+    Public UseTestPath As Boolean
+    Public isSQLTest As Boolean
+    Public gbIsTest As Boolean
+    Public GlobalPervasiveOn As Boolean
+    Public OptionOpenExclusiveModeAddEditDeleteRecords As Boolean
+    Public AlternatePath As String = String.Empty
+    Public LocalPath As String = String.Empty
+    Public sWorksOnPath As String = String.Empty
+    Public GlobalPath As String = String.Empty
+    Public gTerminalServicesRootFolder As String = String.Empty
+    Public FileServerAppObjPath As String = String.Empty
+    Public LocalPTDBEnginePath As String = String.Empty
+    Public CopyDirectoryRemote As String = String.Empty
+    Public TestDataFilesPath As String = String.Empty
+    Public TestDataPath As String = String.Empty
+    Public pervasiveTestLocation As String = String.Empty
+    Public gsCompanyDataPath As String = String.Empty
+    Public p_ptPath As String = String.Empty
+    Public UsersFilePath As String = String.Empty
+    Public ReadOnly Property CompanyPath As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property sSecondPath As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property sDataFilesPath As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property GlobalDrivePath As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property gMirrorForPtPath1 As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property LocalAppObjPath As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property ServerPTDBEnginePath As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property CopyDirectoryBase As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property DataFilesPath As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property DataPath As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property pervasiveLocation As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property gsLocalCompanyDirectory As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property m_ptPath As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property ApplicationPath As String
+        Get
+            Return byz
+        End Get
+    End Property
+    Public ReadOnly Property ConnectBasemPath As String
+        Get
+            Return byz
+        End Get
+    End Property
+
+    ' Path pieces: the data files sit directly in the folder.
+    Public Const PVFolder As String = ""
+    Public Const FolderDelimiter As String = "\"
+    Public Const PATH_SEPARATOR As String = "\"
+    Public Const beginfilesepchar As String = "\"
+
+    ''' <summary>
+    ''' The accounting program's data version. Btrieve.btOpen gives it to each slot; the record
+    ''' classes and importers choose their layouts by it. Its other names read the same value.
+    ''' </summary>
+    Public Version As Double
+    Public ReadOnly Property AppVersionNumeric As Double
+        Get
+            Return Version
+        End Get
+    End Property
+    Public ReadOnly Property App_DatVersionNumber As Double
+        Get
+            Return Version
+        End Get
+    End Property
+    Public ReadOnly Property gPtversion As Double
+        Get
+            Return Version
+        End Get
+    End Property
+    Public ReadOnly Property dProductVersion As Double
+        Get
+            Return Version
+        End Get
+    End Property
+    Public ReadOnly Property SystemVersion As Double
+        Get
+            Return Version
+        End Get
+    End Property
+    Public ReadOnly Property byp As Double
+        Get
+            Return Version
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The cache index of a company table file: the file's position in the company's list of
+    ''' files, or -1 when the file is not there.
+    ''' </summary>
+    Public g_ptiCoTblCache As Integer = -1
+    Public Function GetIndex(ByVal sFullFileName As String) As Integer
+        Dim sFolder As String = IO.Path.GetDirectoryName(sFullFileName)
+        If String.IsNullOrEmpty(sFolder) OrElse Not IO.Directory.Exists(sFolder) Then Return -1
+        Return Array.IndexOf(IO.Directory.GetFiles(sFolder), sFullFileName)
+    End Function
+#End Region
+
+#Region "Options (the Options and OptionalData rows)"
+    ' Options row: ReadAllAuditTrailRecords, EnableFileMirror, FileMirrorPath, TimerInterval,
+    ' DelayCount; OptionsForm shows them under the second set of names.
+    Public cbf As Boolean
+    Public bzo As Boolean
+    Public bzp As String = String.Empty
+    Public cbj As Integer
+    Public cbk As Integer
+    Public Property Mirror_Update_Sprocs As Boolean
+        Get
+            Return cbf
+        End Get
+        Set(value As Boolean)
+            cbf = value
+        End Set
+    End Property
+    Public Property Show_DataToMirror_Tab As Boolean
+        Get
+            Return bzo
+        End Get
+        Set(value As Boolean)
+            bzo = value
+        End Set
+    End Property
+    Public Property ELVOTIA_Mirror_Folder As String
+        Get
+            Return bzp
+        End Get
+        Set(value As String)
+            bzp = value
+        End Set
+    End Property
+    Public Property Grid_Col_Len As Integer
+        Get
+            Return cbj
+        End Get
+        Set(value As Integer)
+            cbj = value
+        End Set
+    End Property
+    Public Property Grid_Alert_Minutes As Integer
+        Get
+            Return cbk
+        End Get
+        Set(value As Integer)
+            cbk = value
+        End Set
+    End Property
+    ''' <summary>True while OptionsForm fills its controls.</summary>
+    Public loadingScreen As Boolean
+    Public summaryNeedsUpdate As Boolean
+    ''' <summary>True while the options are being loaded, so PutOptions does not write them.</summary>
+    Public cbe As Boolean
+    ''' <summary>True while the optional data is being loaded, so PutOptionalData does not write it.</summary>
+    Public cbd As Boolean
+
+    ' OptionalData row: the Include flags and the starting period; the importers read them under
+    ' the second set of names.
+    Public can As Boolean
+    Public cao As Boolean
+    Public cap As Boolean
+    Public caq As Boolean
+    Public car As Boolean
+    Public cas As Boolean
+    Public cat As Boolean
+    Public cau As Boolean
+    Public cav As Boolean
+    Public caw As Boolean
+    Public cax As Boolean
+    Public cay As Boolean
+    Public caz As Boolean
+    Public cba As Boolean
+    Public cbb As Boolean
+    Public cbc As Boolean
+    Public cbg As Byte
+    Public ReadOnly Property MirrorChartHistory As Boolean
+        Get
+            Return can
+        End Get
+    End Property
+    Public ReadOnly Property MirrorChartPurgeData As Boolean
+        Get
+            Return cao
+        End Get
+    End Property
+    Public ReadOnly Property gbKeepHistory As Boolean
+        Get
+            Return cap
+        End Get
+    End Property
+    Public ReadOnly Property employeeDefaultLoadDirectDeposit As Boolean
+        Get
+            Return caq
+        End Get
+    End Property
+    Public ReadOnly Property employeeDefaultLoadEmployee As Boolean
+        Get
+            Return car
+        End Get
+    End Property
+    Public ReadOnly Property employeeDefaultLoadSupplyCompANDEmpl As Boolean
+        Get
+            Return cas
+        End Get
+    End Property
+    Public ReadOnly Property employeeDefaultLoadPayInfo As Boolean
+        Get
+            Return cat
+        End Get
+    End Property
+    Public ReadOnly Property employeeDefaultLoadProcessPayroll As Boolean
+        Get
+            Return cau
+        End Get
+    End Property
+    Public ReadOnly Property bJournalDocumentImages As Boolean
+        Get
+            Return cav
+        End Get
+    End Property
+    Public ReadOnly Property GetLineItemAttributes As Boolean
+        Get
+            Return caw
+        End Get
+    End Property
+    Public ReadOnly Property GetComponents As Boolean
+        Get
+            Return cax
+        End Get
+    End Property
+    Public ReadOnly Property GetHistory As Boolean
+        Get
+            Return cay
+        End Get
+    End Property
+    Public ReadOnly Property GetPriceLevels As Boolean
+        Get
+            Return caz
+        End Get
+    End Property
+    Public ReadOnly Property gFullMirrorHistory As Boolean
+        Get
+            Return cba
+        End Get
+    End Property
+    Public ReadOnly Property App_DataStart As Short
+        Get
+            Return cbg
+        End Get
+    End Property
+    ''' <summary>Vendors are read in full (not only the fields of the vendor table).</summary>
+    Public gFullmirror As Boolean = True
+    Public BulkCopyTaxTableDetail As Boolean = True
+    ''' <summary>The audit trail mirror flag of the DataToMirror table.</summary>
+    Public bzn As Boolean
+    ''' <summary>The audit trail copy state while files are copied (1 pending, 2 copying).</summary>
+    Public cbs As Short
+    Public gbCopyToMirror As Boolean = True
+#End Region
+
+#Region "Mirroring state"
+    Public g_lpIMAGEHLP As IntPtr
+    Public g_bDataBaseInitialized As Boolean
+    Public g_bOpen2SelectCompany As Boolean
+    Public g_bCurrentState As Short
+    Public g_bAppState As Short
+    Public g_bLog2Screen As Boolean
+    Public g_bInvokeRequired As Boolean
+    Public g_bMirroringActive As Boolean
+    Public g_bCurrentFromStart As Boolean
+    Public g_bDChecked As Boolean
+    Public g_bUnableToOpenCompany As Boolean
+    Public g_bPTDCCheckPending As Boolean
+    Public g_bPT17040518DBConversionNeeded As Boolean
+    Public g_bUpdateLog As Boolean
+    Public g_bFileChanged As Boolean
+    ''' <summary>Set when a dialog was cancelled (CompanySelectForm); cbh is the same value.</summary>
+    Public g_bUI_Canceled As Boolean
+    Public Property cbh As Boolean
+        Get
+            Return g_bUI_Canceled
+        End Get
+        Set(value As Boolean)
+            g_bUI_Canceled = value
+        End Set
+    End Property
+    ''' <summary>Set by the status timer's first tick (WaitForEventTimerTick).</summary>
+    Public cbl As Boolean
+    Public g_nTimeFileIdleCounter As Integer
+    Public g_iStartTick As Long
+    Public g_iTickFrequency As Long
+    Public g_dtLastTick As Date
+    Public g_dAccumulatedTicks As Double
+    ''' <summary>The mirror timer's interval after its first tick, in milliseconds.</summary>
+    Public g_iTickOffset As Integer = 500
+    Public LastFileTouchTime As Date = Now
+    ''' <summary>Seconds without file changes before the changed files are mirrored.</summary>
+    Public TimeBeforeMirroring As Double = 5
+
+    ' Which kinds of company file changed since the last mirror run.
+    Public g_bAuditTrailHit As Boolean
+    Public g_bGeneralHit As Boolean
+    Public g_bAddressHit As Boolean
+    Public g_bAdjustmentHit As Boolean
+    Public g_bAttachmentHit As Boolean
+    Public g_bBomHistoryHit As Boolean
+    Public g_bBomItemsHit As Boolean
+    Public g_bBudgetHit As Boolean
+    Public g_bCashBookHit As Boolean
+    Public g_bCompanyHit As Boolean
+    Public g_bCostHit As Boolean
+    Public g_bEventLogHit As Boolean
+    Public g_bInventoryCostHit As Boolean
+    Public g_bJournalSerialHit As Boolean
+    Public g_bLineItemHit As Boolean
+    Public g_bPhaseHit As Boolean
+    Public g_bTaxAuthorityHit As Boolean
+    Public g_bTaxCodeHit As Boolean
+    Public g_bTaxTableHit As Boolean
+    Public g_bTicketRegisterHit As Boolean
+    Public g_bWorkTicketHit As Boolean
+
+    ' The tables MirrorSyncModule updates in the current run.
+    Public g_blnUpdateInProgress As Boolean
+    Public g_intUpdateSpeed As Short
+    Public g_dtmLastUpdateTime As Date
+    Public g_blnUpdateAllTables As Boolean
+    Public g_blnUpdateAccounts As Boolean
+    Public g_blnUpdateAddresses As Boolean
+    Public g_blnUpdateAdjustments As Boolean
+    Public g_blnUpdateAttachments As Boolean
+    Public g_blnUpdateAuditTrail As Boolean
+    Public g_blnUpdateBomHistory As Boolean
+    Public g_blnUpdateBomItems As Boolean
+    Public g_blnUpdateCashBook As Boolean
+    Public g_blnUpdateCosts As Boolean
+    Public g_blnUpdateCustomer As Boolean
+    Public g_blnUpdateEventLog As Boolean
+    Public g_blnUpdateInventoryCosts As Boolean
+    Public g_blnUpdateJobs As Boolean
+    Public g_blnUpdateJournalSerials As Boolean
+    Public g_blnUpdatePhases As Boolean
+    Public g_blnUpdateTaxAuthorities As Boolean
+    Public g_blnUpdateTaxCodes As Boolean
+    Public g_blnUpdateTaxTables As Boolean
+    Public g_blnUpdateTicketRegister As Boolean
+    Public g_blnUpdateWorkTickets As Boolean
+
+    ' What the last clear found in the mirror database.
+    Public gbMirrorDataExists As Boolean
+    Public gbBomHistoryExists As Boolean
+    Public gbBomItemsExists As Boolean
+    Public gbCostDataExists As Boolean
+    Public gbDataExistsChgOrder As Boolean
+    Public gbDataExistsPhase As Boolean
+    Public gbDataExistsTermRegister As Boolean
+    Public gbDataExistsWT_Hdr As Boolean
+    Public gbTaxAuthorityDataExists As Boolean
+    Public gbTaxCodeDataExists As Boolean
+    Public gbTaxTableExists As Boolean
+
+    ''' <summary>Open state of the audit trail file (AuditTrailSync).</summary>
+    Public BtrieveIsOpen As Boolean
+    ''' <summary>The audit trail is read whole, not only its last six months.</summary>
+    Public Aberto As Boolean
+#End Region
+
+#Region "Activity log"
+    ''' <summary>One line of the activity log: when, and what.</summary>
+    Public Class LogEntry
+        Public Time As Date
+        Public Millisecond As Integer
+        Public Text As String
+    End Class
+
+    ''' <summary>Log lines waiting for MirrorControl's status timer (AddLineToLog fills it).</summary>
+    Public byv As New List(Of LogEntry)
+    Public ReadOnly Property g_alLogEntries As List(Of LogEntry)
+        Get
+            Return byv
+        End Get
+    End Property
+    ''' <summary>Milliseconds added to each log line's time stamp.</summary>
+    Public cbq As String = "0"
+#End Region
+
+#Region "Constants"
+    ' The group a record takes in a sync run; also the start of its log line.
+    Public Const RECORD_TITLE_ADDED As String = "Added: "
+    Public Const RECORD_TITLE_UPDATED As String = "Updated: "
+    Public Const RECORD_TITLE_DELETED As String = "Deleted: "
+    Public Const RECORD_TITLE_UNCHANGED As String = "Unchanged: "
+    Public Const ATTRIBUTE_TYPE_PRIMARY As String = "P"
+    Public Const ATTRIBUTE_TYPE_SECONDARY As String = "S"
+    ''' <summary>A tax authority ID that takes the file's first record.</summary>
+    Public Const PICK_FIRST_ALWAYS As String = "*"
+    ''' <summary>Ends a string key, so the key matches the ID literally.</summary>
+    Public Const PICK_LITERAL_NUMERIC_MATCH_ENTRY As String = vbNullChar
+    Public Const App_Null_Character As String = vbNullChar
+    ''' <summary>The action that rebuilds all vendors (VendorSync), in place of one vendor ID.</summary>
+    Public Const cUFA As String = "ALL"
+    Public Const App_MirrorFileAccessError As String = "Error: unable to open the mirror file. Status "
+    Public Const STITLE As String = "Updating the mirror database"
+#End Region
+
+End Module
+
+''' <summary>
+''' Names of journal tables in the mirror database.
+''' </summary>
+Friend NotInheritable Class AppTableName
+    Friend Const msJrnlHdr As String = "JrnlHdr"
+End Class
+
+''' <summary>
+''' The job files JobDataSync reads, and the action that reads all of them. The file names stand
+''' behind the hidden strings (PeachtreeTableNames.Job and StatusCode), which a constant cannot
+''' read, so they are empty here.
+''' </summary>
+Friend NotInheritable Class ObjectNames
+    Friend Const BP_JobFileName As String = ""
+    Friend Const BP_StatusCodeFileName As String = ""
+    Friend Const BP_GetAll As String = "ALL"
+End Class

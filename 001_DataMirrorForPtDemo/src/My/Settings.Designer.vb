@@ -69,7 +69,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("DataMirror_Trial")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("DataMirrorForPt_Demo")>  _
         Public Property sProductName() As String
             Get
                 Return CType(Me("sProductName"),String)
@@ -88,6 +88,162 @@ Namespace My
             End Get
             Set
                 Me("bDisplayMessages") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property SelectedCompanyPath() As String
+            Get
+                Return CType(Me("SelectedCompanyPath"),String)
+            End Get
+            Set
+                Me("SelectedCompanyPath") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property SelectedCompanyName() As String
+            Get
+                Return CType(Me("SelectedCompanyName"),String)
+            End Get
+            Set
+                Me("SelectedCompanyName") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property CurrentCompanyPath() As String
+            Get
+                Return CType(Me("CurrentCompanyPath"),String)
+            End Get
+            Set
+                Me("CurrentCompanyPath") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property jx() As String
+            Get
+                Return CType(Me("jx"),String)
+            End Get
+            Set
+                Me("jx") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property jy() As Decimal
+            Get
+                Return CType(Me("jy"),Decimal)
+            End Get
+            Set
+                Me("jy") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("<?xml version=""1.0"" encoding=""utf-16""?>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"<ArrayOfString xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" />")>  _
+        Public Property kc() As Global.System.Collections.Specialized.StringCollection
+            Get
+                Return CType(Me("kc"),Global.System.Collections.Specialized.StringCollection)
+            End Get
+            Set
+                Me("kc") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("<?xml version=""1.0"" encoding=""utf-16""?>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"<ArrayOfString xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" />")>  _
+        Public Property kd() As Global.System.Collections.Specialized.StringCollection
+            Get
+                Return CType(Me("kd"),Global.System.Collections.Specialized.StringCollection)
+            End Get
+            Set
+                Me("kd") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property kf() As Boolean
+            Get
+                Return CType(Me("kf"),Boolean)
+            End Get
+            Set
+                Me("kf") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property kg() As Boolean
+            Get
+                Return CType(Me("kg"),Boolean)
+            End Get
+            Set
+                Me("kg") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1900-01-01")>  _
+        Public Property kh() As Date
+            Get
+                Return CType(Me("kh"),Date)
+            End Get
+            Set
+                Me("kh") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property include_MirrorMenuItem() As Boolean
+            Get
+                Return CType(Me("include_MirrorMenuItem"),Boolean)
+            End Get
+            Set
+                Me("include_MirrorMenuItem") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property include_MirrorRunBuildScript() As Boolean
+            Get
+                Return CType(Me("include_MirrorRunBuildScript"),Boolean)
+            End Get
+            Set
+                Me("include_MirrorRunBuildScript") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property Options_Button_Close_Immediately_After_Load() As Boolean
+            Get
+                Return CType(Me("Options_Button_Close_Immediately_After_Load"),Boolean)
+            End Get
+            Set
+                Me("Options_Button_Close_Immediately_After_Load") = value
             End Set
         End Property
     End Class

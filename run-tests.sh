@@ -9,7 +9,7 @@ if [ -z "${DISPLAY:-}" ]; then
   xvfb_pid=$!
   trap 'kill $xvfb_pid' EXIT
   export DISPLAY=:97
-  sleep 1
+  sleep 3
 fi
 rm -f tests/bin/results.xml
 set +e

@@ -5,6 +5,13 @@ Imports SyreRex.SyreRex
 ''' kept in the hide file and counted down from the date written there.
 ''' </summary>
 Public Class SyreRexTests
+    Implements IDisposable
+
+    ' Register keeps its state in a shared module: leave it as a fresh start finds it, for the program's tests.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim reg As New Register With {.SoftwareName = String.Empty, .TrialPeriodDays = 0, .TrialRuns = 0}
+        Global.SyreRex.AppState._serialNumber = String.Empty
+    End Sub
 
     Private Shared Function NewTrial(hideFile As String) As Register
         Dim reg As New Register With {.SoftwareName = "Tests", .TrialPeriodDays = 30, .TrialRuns = 10}
@@ -52,4 +59,60 @@ Public Class SyreRexTests
         End Try
     End Sub
 
+End Class
+
+''' <summary>
+''' The unlock-code rules of RegistrationForm, opened as Register.ShowDialog opens it:
+''' (fingerprint, licence, days left, runs left, vendor). Only refusals are tested; no valid code is built.
+''' </summary>
+Public Class RegistrationFormTests
+    Private Const Fingerprint As String = "FPRNT12345ABCDE67890FGHIJ"
+    Private Const Licence As String = "ABCDEFGHIJKLMNOPQRSTUVWXY"
+
+    ''' <summary>Calls the form's button handler; returns how many message boxes it showed (each closed).</summary>
+    Private Shared Function Click(form As Global.SyreRex.RegistrationForm, handler As String) As Integer
+        Dim shown = 0
+        Using tmr As New Timer With {.Interval = 50}
+            AddHandler tmr.Tick, Sub()
+                                     Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x IsNot form)
+                                     If f IsNot Nothing Then shown += 1 : f.Close()
+                                 End Sub
+            tmr.Start()
+            form.GetType.GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty})
+        End Using
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub Dialog_ShowsFingerprintInTheKeyBoxAndTheTrialLeft()
+        Using form As New Global.SyreRex.RegistrationForm(Fingerprint, Licence, 30, 10, "")
+            Assert.Equal(Fingerprint, form.KeyBox.Text)
+            Assert.StartsWith("30", form.DaysValueLabel.Text)
+            Assert.StartsWith("10", form.CountValueLabel.Text)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(0, 10, DialogResult.Abort)>
+    <InlineData(30, 0, DialogResult.Abort)>
+    <InlineData(30, 10, DialogResult.Retry)>
+    Public Sub Cancel_KeepsTheTrialOnlyWithDaysAndRunsLeft(days As Integer, runs As Integer, expected As DialogResult)
+        Using form As New Global.SyreRex.RegistrationForm(Fingerprint, Licence, days, runs, "")
+            Assert.Equal(expected = DialogResult.Abort, form.CloseButton.Text = "Invalid Project")
+            Click(form, "CancelButton_Click")
+            Assert.Equal(expected, form.DialogResult)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("buttonRegisterNew_Click", "", 1)>
+    <InlineData("buttonRegisterNew_Click", "1234512345123451234512345", 1)>
+    <InlineData("OKButton_Click", "", 2)>
+    Public Sub UnlockCode_EmptyOrWrongIsRefusedWithAMessage(handler As String, code As String, messages As Integer)
+        Using form As New Global.SyreRex.RegistrationForm(Fingerprint, Licence, 30, 10, "")
+            form.EntryBox.Text = code
+            Assert.Equal(messages, Click(form, handler))
+            Assert.Equal(DialogResult.None, form.DialogResult)
+        End Using
+    End Sub
 End Class

@@ -1,3 +1,5 @@
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Tests")>
+
 Friend Module AppState
 
     'Declaramos los bytes donde iremos guardando la data

@@ -69,7 +69,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("DataMirrorForPt_Demo")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("DataMirror_Trial")>  _
         Public Property sProductName() As String
             Get
                 Return CType(Me("sProductName"),String)

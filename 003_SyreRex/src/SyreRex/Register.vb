@@ -72,7 +72,7 @@ Public Class Register
 
         sVerifyKey = objTransformer.TransformText(sCompanyName, Identifier)
 
-        If sDLL_Key = sVerifyKey Then
+        If sVerifyKey <> String.Empty AndAlso sDLL_Key = sVerifyKey Then
 
             Try
 

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Lookup of the library's hidden strings by number.
-''' The strings are not held here: every lookup returns String.Empty (see DEVELOPERS.md).
+''' The strings are not held here: every lookup returns String.Empty.
 ''' </summary>
 ''' <remarks></remarks>
 Friend Module StringTable

@@ -169,7 +169,7 @@ Module Routines_for_LineItems
         Dim sProcGroup As String
         Dim iRet As Short
         Dim iCounter As Integer = 0
-        Dim sTable As String = "LineItems"
+        Dim sTable As String = New PublicDefinitions.PeachtreeTableNames().LineItem
 
         taLineItems.Connection.ConnectionString = GC_CONN_STRING
         taLineItemAttributes.Connection.ConnectionString = GC_CONN_STRING

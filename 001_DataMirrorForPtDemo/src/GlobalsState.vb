@@ -250,7 +250,14 @@ Partial Module Globals
     ''' <summary>The SQL Server data folder used in the create-database scripts.</summary>
     Public bzk As String = String.Empty
     Public COM_Company_ID As String = String.Empty
-    Public Database As String = String.Empty
+    Public Property Database As String
+        Get
+            Return bzd
+        End Get
+        Set(value As String)
+            bzd = value
+        End Set
+    End Property
 #End Region
 
 #Region "Company"

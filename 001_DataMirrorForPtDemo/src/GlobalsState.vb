@@ -737,8 +737,8 @@ Partial Module Globals
     Public Const RECORD_TITLE_UNCHANGED As String = "Unchanged: "
     Public Const ATTRIBUTE_TYPE_PRIMARY As String = "P"
     Public Const ATTRIBUTE_TYPE_SECONDARY As String = "S"
-    ''' <summary>A tax authority ID that takes the file's first record.</summary>
-    Public Const PICK_FIRST_ALWAYS As String = "*"
+    ''' <summary>The action that reloads all tax authorities (TaxAuthoritySync), in place of one ID.</summary>
+    Public Const PICK_FIRST_ALWAYS As String = "ALL"
     ''' <summary>Ends a string key, so the key matches the ID literally.</summary>
     Public Const PICK_LITERAL_NUMERIC_MATCH_ENTRY As String = vbNullChar
     Public Const App_Null_Character As String = vbNullChar

@@ -164,18 +164,13 @@ Public Class Btrieve
     End Sub
 
     ''' <summary>
-    ''' A read into the slot's data buffer. Bytes past the returned record are cleared so that no
-    ''' field shows a longer earlier record.
+    ''' A read into the slot's data buffer.
     ''' </summary>
     Private Function Read(ByVal operation As Short, ByVal keyNumber As Short, ByVal lock As LockType) As Short
         If slot < 0 Then Return FileNotOpen
         Dim s As Globals.BtrieveSlot = Globals.BtrieveSlots(slot)
         Dim length As Integer = s.DataBuffer.Length
-        Dim status As Short = CallEngine(operation + CShort(lock), s, s.KeyBuffer, keyNumber, length)
-        If status = 0 AndAlso length < s.DataBuffer.Length Then
-            Array.Clear(s.DataBuffer, length, s.DataBuffer.Length - length)
-        End If
-        Return status
+        Return CallEngine(operation + CShort(lock), s, s.KeyBuffer, keyNumber, length)
     End Function
 
     Private Shared Function CallEngine(ByVal operation As Short, ByVal s As Globals.BtrieveSlot, ByVal key As Byte(), ByVal keyNumber As Short, ByRef length As Integer, Optional ByVal data As Byte() = Nothing) As Short

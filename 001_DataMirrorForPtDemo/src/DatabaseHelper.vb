@@ -15,7 +15,6 @@ Friend Module DatabaseHelper
         Globals.bzd = Globals.g_sDfltInitialCatalog
         Globals.bze = Globals.g_sDfltUsername
         Globals.bzf = Globals.g_sDfltPassword
-        Globals.g_alLogEntries.Clear()
 
     End Sub
 

@@ -1,12 +1,11 @@
 ''' <summary>
 ''' One Addresses record of a file opened through Btrieve, read in the data buffer of its slot through
-''' the field readers of Globals. Initialize sets the offsets for the slot's format version. The
+''' the field readers of Globals. Initialize sets the offsets. The
 ''' fields follow one another in the order of SetFieldOffsets, the fields that AddressSync
 ''' looks records up by first.
 ''' </summary>
 Public Class Addresses
     Private pbNumber As Short
-    Private version As Double
     Private _AddressRecordNumber As Short
     Private _CustomerRecordNumber As Short
     Private _VendorRecordNumber As Short
@@ -29,7 +28,6 @@ Public Class Addresses
     Public Function Initialize(ByVal pbNumber As Short) As Boolean
         Me.pbNumber = pbNumber
         If Me.pbNumber < 0 Then Return False
-        version = Globals.PBOpenFiles(Me.pbNumber).PBCurrentVersion
         SetFieldOffsets()
         Return True
     End Function

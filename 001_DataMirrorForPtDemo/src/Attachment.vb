@@ -1,11 +1,10 @@
 ''' <summary>
 ''' One Attachment record of a file opened through Btrieve, read in the data buffer of its slot through
-''' the field readers of Globals. Initialize sets the offsets for the slot's format version. The
+''' the field readers of Globals. Initialize sets the offsets. The
 ''' fields follow one another in the order of SetFieldOffsets.
 ''' </summary>
 Public Class Attachment
     Private pbNumber As Short
-    Private version As Double
     Private _GUID As Short
     Private _BundleGUID As Short
     Private _Filename As Short
@@ -19,7 +18,6 @@ Public Class Attachment
     Public Function Initialize(ByVal pbNumber As Short) As Boolean
         Me.pbNumber = pbNumber
         If Me.pbNumber < 0 Then Return False
-        version = Globals.PBOpenFiles(Me.pbNumber).PBCurrentVersion
         SetFieldOffsets()
         Return True
     End Function

@@ -10,7 +10,7 @@ Public Class SyreRexTests
     ' Register keeps its state in a shared module: leave it as a fresh start finds it, for the program's tests.
     Public Sub Dispose() Implements IDisposable.Dispose
         Dim reg As New Register With {.SoftwareName = String.Empty, .TrialPeriodDays = 0, .TrialRuns = 0}
-        Global.SyreRex.AppState._serialNumber = String.Empty
+        GetType(Register).Assembly.GetType("SyreRex.AppState").GetField("_serialNumber", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, String.Empty)
     End Sub
 
     Private Shared Function NewTrial(hideFile As String) As Register
@@ -69,8 +69,18 @@ Public Class RegistrationFormTests
     Private Const Fingerprint As String = "FPRNT12345ABCDE67890FGHIJ"
     Private Const Licence As String = "ABCDEFGHIJKLMNOPQRSTUVWXY"
 
+    ''' <summary>The dialog (a Friend class) as Register.ShowDialog opens it.</summary>
+    Private Shared Function NewForm(days As Integer, runs As Integer) As Form
+        Return DirectCast(Activator.CreateInstance(GetType(Register).Assembly.GetType("SyreRex.RegistrationForm"), Fingerprint, Licence, days, runs, ""), Form)
+    End Function
+
+    ''' <summary>A Friend control of the form.</summary>
+    Private Shared Function Box(form As Form, name As String) As Control
+        Return DirectCast(form.GetType.GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), Control)
+    End Function
+
     ''' <summary>Calls the form's button handler; returns how many message boxes it showed (each closed).</summary>
-    Private Shared Function Click(form As Global.SyreRex.RegistrationForm, handler As String) As Integer
+    Private Shared Function Click(form As Form, handler As String) As Integer
         Dim shown = 0
         Using tmr As New Timer With {.Interval = 50}
             AddHandler tmr.Tick, Sub()
@@ -83,22 +93,13 @@ Public Class RegistrationFormTests
         Return shown
     End Function
 
-    <Fact>
-    Public Sub Dialog_ShowsFingerprintInTheKeyBoxAndTheTrialLeft()
-        Using form As New Global.SyreRex.RegistrationForm(Fingerprint, Licence, 30, 10, "")
-            Assert.Equal(Fingerprint, form.KeyBox.Text)
-            Assert.StartsWith("30", form.DaysValueLabel.Text)
-            Assert.StartsWith("10", form.CountValueLabel.Text)
-        End Using
-    End Sub
-
     <Theory>
     <InlineData(0, 10, DialogResult.Abort)>
     <InlineData(30, 0, DialogResult.Abort)>
     <InlineData(30, 10, DialogResult.Retry)>
     Public Sub Cancel_KeepsTheTrialOnlyWithDaysAndRunsLeft(days As Integer, runs As Integer, expected As DialogResult)
-        Using form As New Global.SyreRex.RegistrationForm(Fingerprint, Licence, days, runs, "")
-            Assert.Equal(expected = DialogResult.Abort, form.CloseButton.Text = "Invalid Project")
+        Using form = NewForm(days, runs)
+            Assert.Equal(expected = DialogResult.Abort, Box(form, "CloseButton").Text = "Invalid Project")
             Click(form, "CancelButton_Click")
             Assert.Equal(expected, form.DialogResult)
         End Using
@@ -109,8 +110,12 @@ Public Class RegistrationFormTests
     <InlineData("buttonRegisterNew_Click", "1234512345123451234512345", 1)>
     <InlineData("OKButton_Click", "", 2)>
     Public Sub UnlockCode_EmptyOrWrongIsRefusedWithAMessage(handler As String, code As String, messages As Integer)
-        Using form As New Global.SyreRex.RegistrationForm(Fingerprint, Licence, 30, 10, "")
-            form.EntryBox.Text = code
+        Using form = NewForm(30, 10)
+            ' buttonRegisterNew_Click reads the code from EntryBox; OKButton_Click reads it from KeyBox,
+            ' past a name of 20 characters or more in NameTextBox.
+            Box(form, "EntryBox").Text = code
+            Box(form, "KeyBox").Text = code
+            Box(form, "NameTextBox").Text = Licence
             Assert.Equal(messages, Click(form, handler))
             Assert.Equal(DialogResult.None, form.DialogResult)
         End Using

@@ -1,5 +1,3 @@
-<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Tests")>
-
 Friend Module AppState
 
     'Declaramos los bytes donde iremos guardando la data

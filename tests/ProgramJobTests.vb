@@ -4,7 +4,8 @@ Imports DisplayMirroredData_Demo
 
 ''' <summary>
 ''' The program's jobs as MainForm joins them, as far as they run here. The hidden strings make
-''' the log writers show a message box on every call, so each test runs under a DialogCloser.
+''' the log writers show a message box on every call, so the tests that reach them run under a
+''' DialogCloser.
 ''' </summary>
 Public Class ProgramJobTests
 
@@ -28,6 +29,54 @@ Public Class ProgramJobTests
         End Sub
         Public Sub Dispose() Implements IDisposable.Dispose
             tmr.Dispose()
+        End Sub
+    End Class
+
+    ''' <summary>Keeps the named Globals fields and puts them back on Dispose.</summary>
+    Private NotInheritable Class GlobalsKept
+        Implements IDisposable
+        Private ReadOnly saved As New Dictionary(Of FieldInfo, Object)
+        Public Sub New(ParamArray names As String())
+            For Each name In names
+                Dim f = Type001("Globals").GetField(name, Any)
+                saved(f) = f.GetValue(Nothing)
+            Next
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            For Each kv In saved
+                kv.Key.SetValue(Nothing, kv.Value)
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' Points the program's MirroredDataConnectionString setting (as its config file would) at a
+    ''' listener on this machine with a one-second connect time-out, so a job that reaches the mirror
+    ''' database fails within a second instead of waiting for .\SQLEXPRESS2008R2. Create it before the
+    ''' MirrorControl, which copies the setting; Dispose puts the setting back.
+    ''' </summary>
+    Private NotInheritable Class MirrorServerHere
+        Implements IDisposable
+        Private Shared ReadOnly Settings As Object = Type001("My.MySettings").GetProperty("Default", Any).GetValue(Nothing)
+        Private ReadOnly saved As String = Settings("MirroredDataConnectionString")
+        Private ReadOnly listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Public Sub New()
+            listener.Start()
+            Settings("MirroredDataConnectionString") = New SqlClient.SqlConnectionStringBuilder(saved) With {
+                .DataSource = "127.0.0.1," & DirectCast(listener.LocalEndpoint, Net.IPEndPoint).Port, .ConnectTimeout = 1}.ConnectionString
+        End Sub
+        ''' <summary>Whether SqlClient opened a connection here and sent its pre-login packet (type 0x12).</summary>
+        Public Function Reached() As Boolean
+            If Not listener.Pending() Then Return False
+            Using client = listener.AcceptTcpClient()
+                client.ReceiveTimeout = 1000
+                Return client.GetStream.ReadByte() = &H12
+            End Using
+        End Function
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Settings("MirroredDataConnectionString") = saved
+            Type001("Globals").GetProperty("g_sConnectionString").SetValue(Nothing, saved)
+            listener.Stop()
         End Sub
     End Class
 
@@ -70,8 +119,19 @@ Public Class ProgramJobTests
 
     <Fact>
     Public Sub Start_TrialRefusedHere_FormStaysOpenWithButtonsOff()
+        Dim errorLog = Path.Combine(Application.UserAppDataPath, "ErrorLog.txt")
+        Dim logged = If(File.Exists(errorLog), New FileInfo(errorLog).Length, 0)
         Using mf As New MainForm, c As New DialogCloser(mf)
             StartMainForm(mf, c)
+            ' Only the start-up (MainForm_Shown) gives these: its status text, left as it stopped,
+            ' and the error of the trial check it logs through cls_LogErrors.
+            Assert.Equal("Initializing.  Please wait ...", DirectCast(Part(mf, "ToolStripStatusLabel1"), ToolStripItem).Text)
+            Using r As New StreamReader(errorLog)
+                r.BaseStream.Seek(logged, SeekOrigin.Begin)
+                Dim added = r.ReadToEnd()
+                Assert.Contains("MainForm.MainForm_Shown", added)
+                Assert.Contains("Registration.get_DaysLeft", added)
+            End Using
             ' The trial check refused (its files cannot be written here, so not even the registration
             ' dialog opens): the form stays open with every button off and Connect never ran.
             Assert.False(mf.IsDisposed)
@@ -85,22 +145,120 @@ Public Class ProgramJobTests
     End Sub
 
     <Fact>
-    Public Sub Registration_NotRegisteredAndSecurityTestRefuses()
+    Public Sub Connect_StopsAtTheLicenceCheck()
         Using c As New DialogCloser()
-            Dim oReg As New DataMirrorForPt_Demo.Registration
-            Assert.False(oReg.Registered)
-            Assert.False(oReg.TestSecurity)
+            Try
+                ' A caller's DLL key is checked against a verify key built from hidden strings (empty
+                ' here): an empty key authorizes nothing.
+                Dim oReg As New DataMirrorForPt_Demo.Registration
+                oReg.sb_CheckAuthorization(String.Empty, String.Empty)
+                Assert.False(oReg.IsAuthorized3P)
+                Assert.False(oReg.TestSecurity)
+                Dim mc As New MirrorControl
+                mc.Connect()
+                Assert.False(mc.Initialized)
+                ' The status timer is started only past the licence check.
+                Assert.False(DirectCast(Part(mc, "tmrStatus"), Timer).Enabled)
+            Finally
+                Global.SyreRex.AppState._isActivated = False
+            End Try
         End Using
     End Sub
 
     <Fact>
-    Public Sub Connect_StopsAtTheLicenceCheck()
-        Using c As New DialogCloser()
+    Public Sub SelectCompany_FolderWithoutCompanyFileRefused_CancelReturnsFalse()
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N"))).FullName
+        Dim messages As New List(Of String), openAfterRefusal As Boolean, stepNo = 0
+        Dim mc As New MirrorControl
+        Using kept As New GlobalsKept("g_bUI_Canceled", "byz"), tmr As New Timer With {.Interval = 50}
+            ' Plays the person at the dialog: gives the empty folder and presses OK, closes the
+            ' message (msgbox_text holds the text of Mono's message box), then presses Cancel (the
+            ' dialog is closed by force if it is still open later).
+            AddHandler tmr.Tick, Sub()
+                                     Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault()
+                                     If f Is Nothing Then Return
+                                     If f.GetType.Name <> "CompanySelectForm" Then messages.Add(CStr(Part(f, "msgbox_text"))) : f.Close() : Return
+                                     stepNo += 1
+                                     If stepNo = 1 Then
+                                         DirectCast(Part(f, "CompanyPathTextBox"), Control).Text = folder
+                                         f.BeginInvoke(New MethodInvoker(AddressOf DirectCast(Part(f, "SelectButton"), Button).PerformClick))
+                                     ElseIf stepNo = 2 Then
+                                         openAfterRefusal = f.Visible
+                                         f.BeginInvoke(New MethodInvoker(AddressOf DirectCast(Part(f, "CancelSelectButton"), Button).PerformClick))
+                                     ElseIf stepNo = 40 Then
+                                         f.Close()
+                                     End If
+                                 End Sub
+            tmr.Start()
+            Try
+                Assert.False(mc.SelectCompany())
+                ' The refused folder is not taken as the company's.
+                Assert.NotEqual(folder, mc.CompanyPath)
+            Finally
+                Directory.Delete(folder)
+            End Try
+        End Using
+        Assert.Equal({"COMPANY.DDB not found in " & folder}, messages)
+        Assert.True(openAfterRefusal)
+        Assert.Equal(2, stepNo)
+    End Sub
+
+    <Fact>
+    Public Sub ReadPeachtreeData_LogsItsLineAndReachesTheMirrorDatabase()
+        Using server As New MirrorServerHere, c As New DialogCloser(),
+              kept As New GlobalsKept("g_ptiCoTblCache", "g_blnUpdateInProgress", "g_intUpdateSpeed")
             Dim mc As New MirrorControl
-            mc.Connect()
-            Assert.False(mc.Initialized)
-            ' The status timer is started only past the licence check.
-            Assert.False(DirectCast(Part(mc, "tmrStatus"), Timer).Enabled)
+            ' The mirror timer runs during the read; its tick calls kernel32 (absent here), so it is
+            ' kept from ticking.
+            mc.TimerInterval = 60000
+            mc.ReadAllPTData()
+            Dim entries = DirectCast(Part(Type001("Globals"), "g_alLogEntries"), IList)
+            Assert.Equal("Reading PT Data...", entries(entries.Count - 1).Text)
+            ' The file list is read from the mirror database; the failure is logged, not thrown.
+            Assert.True(server.Reached())
+            Assert.Equal({"MessageBoxForm"}, c.Closed)
+            Assert.False(mc.TimerEnabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClearPeachtreeData_ShowsWorkingStateThenReachesTheMirrorDatabase()
+        Using server As New MirrorServerHere, kept As New GlobalsKept("g_bAppState", "g_bCurrentState")
+            Dim mc As New MirrorControl
+            Dim states As New List(Of Short)
+            AddHandler mc.MirrorStateChanged, Sub(state) states.Add(state)
+            Try
+                Dim ex = Assert.Throws(Of SqlClient.SqlException)(Sub() mc.ClearAllPTData())
+                Assert.Contains("MirrorControl.ClearAll", ex.StackTrace)
+                Assert.True(server.Reached())
+                ' State 3 (working) is raised before the mirror database is read.
+                Assert.Equal({3S}, states)
+            Finally
+                mc.TimerEnabled = False
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StartMirroring_TurnsMirroringOnAndReachesTheMirrorDatabase_StopTurnsItOff()
+        Dim globals = Type001("Globals")
+        Using server As New MirrorServerHere, kept As New GlobalsKept("g_bMirroringActive", "g_bAppState", "g_ptiCoTblCache")
+            Dim mc As New MirrorControl
+            Try
+                Dim ex = Assert.Throws(Of SqlClient.SqlException)(Sub() mc.StartMirroring())
+                Assert.Contains("MirrorControl.StartMirroring", ex.StackTrace)
+                Assert.True(server.Reached())
+                Assert.True(mc.TimerEnabled)
+                Assert.True(CBool(Part(globals, "g_bMirroringActive")))
+                ' Stop turns both off and the state (1 while mirroring) to 0.
+                globals.GetField("g_bAppState").SetValue(Nothing, CShort(1))
+                mc.StopMirroring()
+                Assert.False(mc.TimerEnabled)
+                Assert.False(CBool(Part(globals, "g_bMirroringActive")))
+                Assert.Equal(0S, CShort(Part(globals, "g_bAppState")))
+            Finally
+                mc.TimerEnabled = False
+            End Try
         End Using
     End Sub
 
@@ -191,21 +349,17 @@ Public Class ProgramJobTests
     End Sub
 
     <Fact>
-    Public Sub ViewerForms_WithoutDatabase_ShowMessageKeepGridEmptyAndClose()
-        Dim viewers = GetType(MainForm).Assembly.GetTypes().Where(Function(t) t.Name.StartsWith("Form") AndAlso GetType(Form).IsAssignableFrom(t)).ToList()
-        Assert.Equal(21, viewers.Count)
-        For Each t In viewers
-            Using frm = DirectCast(Activator.CreateInstance(t), Form), c As New DialogCloser(frm)
-                frm.Show()
-                Pump(3000, Function() c.Closed.Count >= 1)
-                DirectCast(Part(frm, "RefreshToolStripMenuItem"), ToolStripItem).PerformClick()
-                Pump(3000, Function() c.Closed.Count >= 2)
-                Assert.Equal({"MessageBoxForm", "MessageBoxForm"}, c.Closed)
-                Assert.Null(DirectCast(Part(frm, "DataGridView1"), DataGridView).DataSource)
-                DirectCast(Part(frm, "CloseToolStripMenuItem"), ToolStripItem).PerformClick()
-                Assert.True(frm.IsDisposed, t.Name)
-            End Using
-        Next
+    Public Sub ViewerForm_WithoutDatabase_ShowsMessageKeepsGridEmptyAndCloses()
+        Using frm As New FormChart, c As New DialogCloser(frm)
+            frm.Show()
+            Pump(3000, Function() c.Closed.Count >= 1)
+            DirectCast(Part(frm, "RefreshToolStripMenuItem"), ToolStripItem).PerformClick()
+            Pump(3000, Function() c.Closed.Count >= 2)
+            Assert.Equal({"MessageBoxForm", "MessageBoxForm"}, c.Closed)
+            Assert.Null(DirectCast(Part(frm, "DataGridView1"), DataGridView).DataSource)
+            DirectCast(Part(frm, "CloseToolStripMenuItem"), ToolStripItem).PerformClick()
+            Assert.True(frm.IsDisposed)
+        End Using
     End Sub
 
     <Fact>

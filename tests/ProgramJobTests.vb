@@ -160,7 +160,7 @@ Public Class ProgramJobTests
                 ' The status timer is started only past the licence check.
                 Assert.False(DirectCast(Part(mc, "tmrStatus"), Timer).Enabled)
             Finally
-                Global.SyreRex.AppState._isActivated = False
+                GetType(SyreRex.SyreRex.Register).Assembly.GetType("SyreRex.AppState").GetField("_isActivated", Any).SetValue(Nothing, False)
             End Try
         End Using
     End Sub

@@ -28,7 +28,7 @@ Module MirrorSync
         Dim taxTypesTa As New MirroredDataDataSetTableAdapters.Default_Item_Tax_TypesTableAdapter
         ' This adapter exposes ActiveConnection rather than Connection, so the connection string
         ' is set and closed through that property here and in ImportCustomerDefaults.
-        taxTypesTa.Connection.ConnectionString = Globals.SqlConString
+        taxTypesTa.ActiveConnection.ConnectionString = Globals.SqlConString
         Dim shipMethodTa As MirroredDataDataSetTableAdapters.Default_Ship_MethodTableAdapter
         Dim glAccountsTa As MirroredDataDataSetTableAdapters.Default_GL_AccountsTableAdapter
         Dim jobTa As MirroredDataDataSetTableAdapters.Default_Job_DataTableAdapter
@@ -112,7 +112,7 @@ Module MirrorSync
         End Try
         ' These closes sit after the Try, so they run whether or not every clear succeeded.
         customerTa.Connection.Close()
-        taxTypesTa.Connection.Close()
+        taxTypesTa.ActiveConnection.Close()
         payMethodTa.Connection.Close()
         statementTa.Connection.Close()
         vendorTa.Connection.Close()
@@ -296,7 +296,7 @@ Module MirrorSync
         Dim ta As New MirroredDataDataSetTableAdapters.Default_Customer_DataTableAdapter
         ta.Connection.ConnectionString = Globals.SqlConString
         Dim tta As New MirroredDataDataSetTableAdapters.Default_Item_Tax_TypesTableAdapter
-        tta.Connection.ConnectionString = Globals.SqlConString
+        tta.ActiveConnection.ConnectionString = Globals.SqlConString
         Dim pta As New MirroredDataDataSetTableAdapters.Default_Pay_MethodTableAdapter
         pta.Connection.ConnectionString = Globals.SqlConString
         Dim fr As MirroredDataDataSet.Default_Pay_MethodRow
@@ -547,7 +547,7 @@ Module MirrorSync
         bt = Nothing
         dr = Nothing
         ta.Connection.Close()
-        tta.Connection.Close()
+        tta.ActiveConnection.Close()
         pta.Connection.Close()
         sta.Connection.Close()
         ' Reached only after all four uploads finish. An early exit or an exception anywhere above

@@ -178,16 +178,6 @@ Partial Public Class MirroredDataDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property General_Journal_Header() As General_Journal_HeaderDataTable
-        Get
-            Return Me._generalJournalHeaderTable
-        End Get
-    End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-     Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property Default_Item_Tax_Types() As Default_Item_Tax_TypesDataTable
         Get
             Return Me._defaultItemTaxTypesTable
@@ -839,9 +829,6 @@ Partial Public Class MirroredDataDataSet
     Public Delegate Sub CompanyInformationRowChangeEventHandler(ByVal sender As Object, ByVal e As CompanyInformationRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Delegate Sub CompanySetupFlagsRowChangeEventHandler(ByVal sender As Object, ByVal e As CompanySetupFlagsRowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub CustomerHistoryRowChangeEventHandler(ByVal sender As Object, ByVal e As CustomerHistoryRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -861,9 +848,6 @@ Partial Public Class MirroredDataDataSet
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub DataToMirrorRowChangeEventHandler(ByVal sender As Object, ByVal e As DataToMirrorRowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Delegate Sub AddressesRowChangeEventHandler(ByVal sender As Object, ByVal e As AddressesRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub OptionalDataRowChangeEventHandler(ByVal sender As Object, ByVal e As OptionalDataRowChangeEvent)
@@ -899,9 +883,6 @@ Partial Public Class MirroredDataDataSet
     Public Delegate Sub EmployeeEEDetailRowChangeEventHandler(ByVal sender As Object, ByVal e As EmployeeEEDetailRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Delegate Sub EmployeeERDetailRowChangeEventHandler(ByVal sender As Object, ByVal e As EmployeeERDetailRowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub EmployeePayInfoRowChangeEventHandler(ByVal sender As Object, ByVal e As EmployeePayInfoRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -912,9 +893,6 @@ Partial Public Class MirroredDataDataSet
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub TaxAuthoritiesRowChangeEventHandler(ByVal sender As Object, ByVal e As TaxAuthoritiesRowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Delegate Sub TaxCodesRowChangeEventHandler(ByVal sender As Object, ByVal e As TaxCodesRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub TaxTableRowChangeEventHandler(ByVal sender As Object, ByVal e As TaxTableRowChangeEvent)
@@ -971,16 +949,7 @@ Partial Public Class MirroredDataDataSet
     Public Delegate Sub General_DataRowChangeEventHandler(ByVal sender As Object, ByVal e As General_DataRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Delegate Sub General_Data_2RowChangeEventHandler(ByVal sender As Object, ByVal e As General_Data_2RowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub Batch_Posting_DataRowChangeEventHandler(ByVal sender As Object, ByVal e As Batch_Posting_DataRowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Delegate Sub PeriodsRowChangeEventHandler(ByVal sender As Object, ByVal e As PeriodsRowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Delegate Sub Account_SegmentsRowChangeEventHandler(ByVal sender As Object, ByVal e As Account_SegmentsRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub Default_Price_LevelsRowChangeEventHandler(ByVal sender As Object, ByVal e As Default_Price_LevelsRowChangeEvent)
@@ -1019,13 +988,7 @@ Partial Public Class MirroredDataDataSet
     Public Delegate Sub TicketRegisterRowChangeEventHandler(ByVal sender As Object, ByVal e As TicketRegisterRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Delegate Sub InventoryCostRowChangeEventHandler(ByVal sender As Object, ByVal e As InventoryCostRowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub CurrentCompany1RowChangeEventHandler(ByVal sender As Object, ByVal e As CurrentCompany1RowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Delegate Sub VersionRowChangeEventHandler(ByVal sender As Object, ByVal e As VersionRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub Default_Customer_DataRowChangeEventHandler(ByVal sender As Object, ByVal e As Default_Customer_DataRowChangeEvent)

@@ -68,13 +68,5 @@ Partial Public Class MirroredDataDataSet
                 Return Me.Rows.Count
             End Get
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As Default_Pay_MethodRow
-            Get
-                Return CType(Me.Rows(index),Default_Pay_MethodRow)
-            End Get
-        End Property
     End Class
 End Class

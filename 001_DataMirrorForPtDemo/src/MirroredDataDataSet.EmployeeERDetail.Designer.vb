@@ -185,26 +185,6 @@ Partial Public Class MirroredDataDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As EmployeeERDetailRow
-            Get
-                Return CType(Me.Rows(index),EmployeeERDetailRow)
-            End Get
-        End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event EmployeeERDetailRowChanging As EmployeeERDetailRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event EmployeeERDetailRowChanged As EmployeeERDetailRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event EmployeeERDetailRowDeleting As EmployeeERDetailRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event EmployeeERDetailRowDeleted As EmployeeERDetailRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As EmployeeERDetailDataTable = CType(MyBase.Clone,EmployeeERDetailDataTable)
             cln.InitVars
@@ -283,41 +263,5 @@ Partial Public Class MirroredDataDataSet
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(EmployeeERDetailRow)
         End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            If (Not (Me.EmployeeERDetailRowChangedEvent) Is Nothing) Then
-                RaiseEvent EmployeeERDetailRowChanged(Me, New EmployeeERDetailRowChangeEvent(CType(e.Row,EmployeeERDetailRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            If (Not (Me.EmployeeERDetailRowChangingEvent) Is Nothing) Then
-                RaiseEvent EmployeeERDetailRowChanging(Me, New EmployeeERDetailRowChangeEvent(CType(e.Row,EmployeeERDetailRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            If (Not (Me.EmployeeERDetailRowDeletedEvent) Is Nothing) Then
-                RaiseEvent EmployeeERDetailRowDeleted(Me, New EmployeeERDetailRowChangeEvent(CType(e.Row,EmployeeERDetailRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            If (Not (Me.EmployeeERDetailRowDeletingEvent) Is Nothing) Then
-                RaiseEvent EmployeeERDetailRowDeleting(Me, New EmployeeERDetailRowChangeEvent(CType(e.Row,EmployeeERDetailRow), e.Action))
-            End If
-        End Sub
     End Class
 End Class

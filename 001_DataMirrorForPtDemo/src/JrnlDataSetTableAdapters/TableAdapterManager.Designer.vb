@@ -26,8 +26,6 @@ Namespace JrnlDataSetTableAdapters
         
         Private _backupDataSetBeforeUpdate As Boolean
         
-        Private _connection As Global.System.Data.IDbConnection
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property UpdateOrder() As UpdateOrderOption
@@ -103,37 +101,6 @@ Namespace JrnlDataSetTableAdapters
             End Get
             Set
                 Me._backupDataSetBeforeUpdate = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public Property Connection() As Global.System.Data.IDbConnection
-            Get
-                If (Not (Me._connection) Is Nothing) Then
-                    Return Me._connection
-                End If
-                If ((Not (Me._dataToMirrorJournalsTableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._dataToMirrorJournalsTableAdapter.Connection) Is Nothing)) Then
-                    Return Me._dataToMirrorJournalsTableAdapter.Connection
-                End If
-                If ((Not (Me._jrnlHdrDirectDepositDataTableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._jrnlHdrDirectDepositDataTableAdapter.Connection) Is Nothing)) Then
-                    Return Me._jrnlHdrDirectDepositDataTableAdapter.Connection
-                End If
-                If ((Not (Me._jrnlHdrTableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._jrnlHdrTableAdapter.Connection) Is Nothing)) Then
-                    Return Me._jrnlHdrTableAdapter.Connection
-                End If
-                If ((Not (Me._jrnlRowTableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._jrnlRowTableAdapter.Connection) Is Nothing)) Then
-                    Return Me._jrnlRowTableAdapter.Connection
-                End If
-                Return Nothing
-            End Get
-            Set
-                Me._connection = value
             End Set
         End Property
         

@@ -1,12 +1,15 @@
 Module AddressSync
+    Private clearFailed As Boolean
+
     Public Sub ClearAddressTableWithRetry()
         Dim adapter As New MirroredDataDataSetTableAdapters.AddressesTableAdapter()
         adapter.Connection.ConnectionString = Globals.gMirroredDatabaseConnectionString
 
         Dim RetryCount As Integer = 0
+        clearFailed = False
         StatusReporter.UpdateOperationStatus(StringLookup.GetString(676671301))
-        ' Up to five attempts. After the fifth failure the error is only logged and the sub
-        ' returns normally, so callers go on as if the table were cleared.
+        ' Up to five attempts. After the fifth failure the error is logged and clearFailed is set,
+        ' so SyncAddressRecord does not go on as if the table were cleared.
         While RetryCount <= 4
             Try
                 adapter.ClearAddresses()
@@ -15,6 +18,7 @@ Module AddressSync
                 RetryCount += 1
                 If RetryCount > 4 Then
                     AppFunctions.AddLineToLog(StringLookup.GetString(676671342) + ex.Message)
+                    clearFailed = True
                 Else
                     StatusReporter.UpdateOperationStatus(StringLookup.GetString(676671239) + CType(RetryCount, String))
                 End If
@@ -46,6 +50,7 @@ Module AddressSync
         Dim counter As Integer = 0
         Dim eCounter As Integer = 0
         Dim btName As String
+        Dim syncFailed As Boolean = False
 
         btName = StringLookup.GetString(676670193)
         ' If this returns False, nothing is opened and the last update time is not set.
@@ -87,6 +92,11 @@ Module AddressSync
 
             ''CLear out all Data in Address Table
             ClearAddressTableWithRetry()
+            If clearFailed Then
+                StatusCode = BT.btClose()
+                BTS = Nothing
+                Exit Sub
+            End If
 
             numRecsWritten = BT.NumberOfRecords
             StatusReporter.UpdateOperationStatus(StringLookup.GetString(676529512) + CType(numRecsWritten, String) + StringLookup.GetString(676667466))
@@ -127,14 +137,15 @@ Module AddressSync
 
                 ' The row just added is counted before this check, so each flush holds at most
                 ' 1000 rows, and at end of file the last partial batch is still written.
-                If (StatusCode = B.EndOfFile) Or (batchCounter >= 1000) Then
+                If (Not StatusCode = B.OK) Or (batchCounter >= 1000) Then
                     StatusReporter.UpdateOperationStatus(StringLookup.GetString(676667516))
                     batchCounter = 0
+                    Dim mirrorConnection As New SqlClient.SqlConnection(Globals.gMirroredDatabaseConnectionString)
+                    BulkCopy = Nothing
                     Try
-                        Dim mirrorConnection As New SqlClient.SqlConnection(Globals.gMirroredDatabaseConnectionString)
                         mirrorConnection.Open()
 
-                        BulkCopy = New SqlClient.SqlBulkCopy(mirrorConnection.ConnectionString)
+                        BulkCopy = New SqlClient.SqlBulkCopy(mirrorConnection)
                         BulkCopy.DestinationTableName = StringLookup.GetString(676567966)
 
                         ' Columns are mapped by name, so the order of columns on the server does
@@ -149,15 +160,19 @@ Module AddressSync
 
                         mirrorConnection.Close()
 
-                        ' At end of file the loop exits right after this, so the table is only
+                        ' When the read stops the loop exits right after this, so the table is only
                         ' cleared when more records follow.
-                        If Not (StatusCode = B.EndOfFile) Then
+                        If StatusCode = B.OK Then
                             MirrorTable.Clear()
                         End If
                     Catch ex As Exception
                         ' A failed batch is logged and the loop goes on; since the table is not
                         ' cleared here, those rows are sent again with the next batch.
                         AppFunctions.AddLineToLog(StringLookup.GetString(676667398) + ex.Message)
+                        If Not StatusCode = B.OK Then syncFailed = True
+                    Finally
+                        If BulkCopy IsNot Nothing Then BulkCopy.Close()
+                        mirrorConnection.Close()
                     End Try
                     StatusReporter.UpdateOperationStatus(StringLookup.GetString(676529512) + CType(BT.NumberOfRecords, String) + StringLookup.GetString(676667601))
                 End If
@@ -166,6 +181,7 @@ Module AddressSync
 
             StatusReporter.RemoveProgressBar()
             If Not StatusCode = B.EndOfFile Then
+                syncFailed = True
                 AppFunctions.AddLineToLog(StringLookup.GetString(676667591) + StatusCode.ToString)
             End If
 
@@ -208,7 +224,8 @@ Module AddressSync
                 mirrorAdapter.Update(MirrorTable)
 
             Catch ex As Exception
-                AppFunctions.AddLineToLog(StringLookup.GetString(676667766) + CType(AddressRecNum, String) + StringLookup.GetString(676667676))
+                AppFunctions.AddLineToLog(StringLookup.GetString(676667766) + CType(AddressRecNum, String) + StringLookup.GetString(676667676) + ex.Message)
+                syncFailed = True
             End Try
 
         End If
@@ -219,8 +236,8 @@ Module AddressSync
         BTS = Nothing
 
         mirrorAdapter.Connection.Close()
-        ' Also set when a batch or row write failed and was only logged.
-        AppFunctions.SetLastUpdateTime(btName)
+        ' Not set when a read, the final batch or a row write failed.
+        If Not syncFailed Then AppFunctions.SetLastUpdateTime(btName)
     End Sub
 
     Friend Sub DeleteCustomerAddresses(ByVal CustomerRecNum As Integer)
@@ -278,11 +295,12 @@ Module AddressSync
 
             End While
 
-        Catch
+        Catch ex As Exception
+            AppFunctions.AddLineToLog(ex.Message)
         Finally
 
             ' Runs on the early Exit Sub paths as well, and is also reached when the open failed;
-            ' any exception in the Try is discarded without logging.
+            ' any exception in the Try is logged first.
             bt.btClose()
             bts = Nothing
             bt = Nothing
@@ -343,7 +361,8 @@ Module AddressSync
 
             End While
 
-        Catch
+        Catch ex As Exception
+            AppFunctions.AddLineToLog(ex.Message)
         Finally
 
             bt.btClose()

@@ -13,7 +13,7 @@ Public Module AppFunctions
     ''' </summary>
     Friend FilesToMirror As MirroredDataDataSet.DataToMirrorDataTable
     ''' <summary>
-    ''' Its connection string is assigned only in InitializeConnectionString.
+    ''' Its connection string is assigned in InitializeConnectionString and sb_InitializeConnString_4Svr.
     ''' </summary>
     Dim FilesToMirrorAdapter As New DataToMirrorTableAdapter
 
@@ -240,7 +240,7 @@ Public Module AppFunctions
             If PortalAppVersion < "18.09" Then
                 PortalVersion.UpdateObject("P_v17_19_0406", "IU")
             End If
-            If PortalAppVersion < "18.12" And AppSettings.jx < "19.02" Then
+            If PortalAppVersion < "18.12" Then
                 PortalVersion.UpdateObject("P_v18_12_1011", StringLookup.GetString(676567218))
                 PortalVersion.UpdateObject("P_v18_12_1011", StringLookup.GetString(676567207))
                 PortalVersion.UpdateObject("P_v18_12_1011", StringLookup.GetString(676567408))
@@ -533,11 +533,12 @@ Public Module AppFunctions
             Dim FileName As String = Globals.bzp & "\ARMSTD.EXE"
             FileSys = New FileIO.FileSystem
             If FileIO.FileSystem.FileExists(FileName) Then
-                ' This warning does not stop the method; the directory below, including any such
-                ' files, is deleted next.
+                ' This warning stops the method before the directory below, including any such
+                ' files, is deleted.
                 MessageBox.Show("Error will Robinson. Standard Programs are located in your Data Mirror Directory (" & Globals.bzp & "). Please move them out of this directory and try again.",
                                                   "Data Mirror. Do not Advance! Do not Pass Go!",
                                                   MessageBoxButtons.OK)
+                Exit Sub
             End If
 
             'and remove the Directory if present.
@@ -586,6 +587,7 @@ Public Module AppFunctions
         ' GetOptions and GetOptionalData read through Globals.byx, so it is assigned before the
         ' loads below.
         Globals.byx = SvrCSB.ConnectionString
+        FilesToMirrorAdapter.Connection.ConnectionString = Globals.byx
 
         ' Retrieve current settings
         GetAuditTrailMirrorFlag()
@@ -740,11 +742,13 @@ Public Module AppFunctions
         Try
             msSqlConn.Open()
         Catch ex As SqlException
-            ' A SqlException that carries a server name is not rethrown, and the test passes. Only
-            ' one without a server name, or any other exception, counts as failure.
+            ' Any SqlException, with or without a server name, or any other exception, counts as
+            ' failure, except 4060: the server answered but the database does not exist yet, and
+            ' InitializeConnectionString creates it next.
             If (String.IsNullOrEmpty(ex.Server)) Then
                 Throw New ArgumentException("The specified server" & NIL & vbCrLf & "Connection: " & e.ConnectionString, ex)
             End If
+            If ex.Number <> 4060 Then Throw New ArgumentException("Specified server" & NIL & ":" & vbCrLf & "Connection: " & e.ConnectionString, ex)
         Catch ex As Exception
             Throw New ArgumentException("Specified server" & NIL & ":" & vbCrLf & "Connection: " & e.ConnectionString)
         Finally
@@ -829,9 +833,9 @@ Public Module AppFunctions
         Dim cmdString As String = String.Format(sb.ToString, MasterDbFilename, strRecovery)
         sb = Nothing
 
+        ' Open up a connection
+        Dim msSqlConn As New SqlConnection
         Try
-            ' Open up a connection
-            Dim msSqlConn As New SqlConnection
 
             msSqlConn.ConnectionString = Globals.byx
 
@@ -853,6 +857,7 @@ Public Module AppFunctions
             SetDatabaseAccessMode = True 'Success
 
         Catch ex As Exception
+            If msSqlConn IsNot Nothing Then msSqlConn.Dispose()
             Throw New Exception("Error occurred trying to set DB recovery:  " & ex.Message & vbCrLf & " Please notify the DataMirror program developer.")
         End Try
 
@@ -1473,14 +1478,14 @@ Public Module AppFunctions
     Public Sub SetLastUpdateTime(ByVal Filename As String)
         ' =========================================
 
-        Dim fname As String = Filename.ToUpper
+        Dim fname As String = Filename.ToUpper.TrimEnd
 
         Dim LastUpdatedTime As Date
 
         For Each DR As MirroredDataDataSet.DataToMirrorRow In FilesToMirror
 
             ' The stored names are trimmed and upper-cased before comparing. The caller's name is
-            ' upper-cased but not trimmed.
+            ' upper-cased and trimmed as well.
             If DR.FileName.ToUpper.TrimEnd = fname Then
 
                 DR.LastUpdatedTime = Date.Now

@@ -1,13 +1,17 @@
 Module AttachmentSync
 
+    Private clearFailed As Boolean
+
     ''' <summary>
-    ''' Failures are logged and not raised, so the caller carries on and inserts whatever it reads.
+    ''' Failures are logged and not raised; ImportAttachments checks clearFailed and stops before inserting.
     ''' </summary>
     Public Sub ClearAttachments()
         StatusReporter.PrintToMainStatusLine("Clearing Attachments table")
+        clearFailed = False
         Try
             AppFunctions.ClearTable("Attachment")
         Catch ex As Exception
+            clearFailed = True
             AppFunctions.AddLineToLog("Error Clearing Attachment Table: " & ex.Message)
         End Try
         StatusReporter.PrintToMainStatusLine(String.Empty)
@@ -56,7 +60,10 @@ Module AttachmentSync
             rv = btr.btStepFirst(0)
             ' An empty file returns here, before ClearAttachments, so the existing SQL rows are
             ' kept.
-            If rv = bts.EndOfFile Then
+            If rv <> bts.OK Then
+                If rv <> bts.EndOfFile Then
+                    AppFunctions.AddLineToLog("Error getting first record: " & rv.ToString)
+                End If
                 rv = btr.btClose()
                 btr = Nothing
                 mc = Nothing
@@ -64,6 +71,13 @@ Module AttachmentSync
                 Exit Sub
             End If
             ClearAttachments()
+            If clearFailed Then
+                rv = btr.btClose()
+                btr = Nothing
+                mc = Nothing
+                tsv.Connection.Close()
+                Exit Sub
+            End If
             StatusReporter.PrintToMainStatusLine("Adding " & btr.NumberOfRecords & " records.")
             AppFunctions.AddLineToLog("Adding " & btr.NumberOfRecords & " records.")
             tsv.FillAttachments(cdt)
@@ -101,6 +115,7 @@ Module AttachmentSync
                 ' are logged, and the rows read so far are still written.
                 If rv <> bts.EndOfFile Then
                     AppFunctions.AddLineToLog("Error getting record: " & rv.ToString)
+                    Status = rv
                 End If
             Else
                 AppFunctions.AddLineToLog("Error getting first record: " & rv.ToString)
@@ -108,31 +123,36 @@ Module AttachmentSync
             StatusReporter.ClearTotalProgressBar()
             StatusReporter.PrintToMainStatusLine("Updating SQL...")
             Dim sourceConnection As New Data.SqlClient.SqlConnection(Globals.sqlServerConnectionString)
-            sourceConnection.Open()
             Dim bulkCopy As New Data.SqlClient.SqlBulkCopy(sourceConnection.ConnectionString)
-            bulkCopy.DestinationTableName = "Attachment"
-            ' Columns are mapped by name, so the SQL Attachment table must have columns with the
-            ' same names as the DataTable.
-            For Each cCol As Data.DataColumn In cdt.Columns
-                Dim col As String = cCol.ColumnName
-                bulkCopy.ColumnMappings.Add(col, col)
-            Next
-            ' Exceptions from WriteToServer are not caught here, so the close steps and
-            ' SetLastUpdateTime would not run.
-            bulkCopy.WriteToServer(cdt)
-            If rv <> bts.EndOfFile Then
-                cdt.Clear()
+            Try
+                sourceConnection.Open()
+                bulkCopy.DestinationTableName = "Attachment"
+                ' Columns are mapped by name, so the SQL Attachment table must have columns with the
+                ' same names as the DataTable.
+                For Each cCol As Data.DataColumn In cdt.Columns
+                    Dim col As String = cCol.ColumnName
+                    bulkCopy.ColumnMappings.Add(col, col)
+                Next
+                ' Exceptions from WriteToServer are not caught here, so SetLastUpdateTime would
+                ' not run.
+                bulkCopy.WriteToServer(cdt)
+                If rv <> bts.EndOfFile Then
+                    cdt.Clear()
+                End If
+            Finally
+                bulkCopy.Close()
+                sourceConnection.Close()
+
+                rv = btr.btClose()
+                btr = Nothing
+                mc = Nothing
+                StatusReporter.PrintToMainStatusLine(String.Empty)
+                tsv.Connection.Close()
+            End Try
+
+            If Status = 0 Then
+                AppFunctions.SetLastUpdateTime(TableFilename)
             End If
-            bulkCopy.Close()
-            sourceConnection.Close()
-
-            rv = btr.btClose()
-            btr = Nothing
-            mc = Nothing
-            StatusReporter.PrintToMainStatusLine(String.Empty)
-            tsv.Connection.Close()
-
-            AppFunctions.SetLastUpdateTime(TableFilename)
         End If
     End Sub
 

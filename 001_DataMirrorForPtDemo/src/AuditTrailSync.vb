@@ -9,16 +9,18 @@ Module AuditTrailSync
     Private auditRecord As AuditTrail = New AuditTrail
     Private timeStampFormat As String = StringLookup.GetString(676668450)
     Private btrStatus As PublicDefinitions.BtrieveStatus = New PublicDefinitions.BtrieveStatus
+    Private auditTrailCleared As Boolean
 
     ''' <summary>
-    ''' Makes up to five attempts; after the fifth failure it only logs and returns, so callers
-    ''' carry on without knowing whether the table was cleared.
+    ''' Makes up to five attempts; after the fifth failure it only logs and returns, leaving
+    ''' auditTrailCleared False so callers can tell the table was not cleared.
     ''' </summary>
     Public Sub ClearAuditTrailWithRetry()
         Dim adapter As MirroredDataDataSetTableAdapters.AuditTrailTableAdapter
         adapter = New MirroredDataDataSetTableAdapters.AuditTrailTableAdapter
         adapter.Connection.ConnectionString = ConString
         Dim tries As Integer = 0
+        auditTrailCleared = False
         StatusReporter.ChangeOperation(StringLookup.GetString(676668631))
         Do While tries <= 4
             Try
@@ -34,6 +36,7 @@ Module AuditTrailSync
             End Try
             ' Reached only after a successful clear; a failure goes back to the loop condition
             ' through Continue Do instead.
+            auditTrailCleared = True
             Exit Do
         Loop
         adapter.Connection.Close()
@@ -121,7 +124,7 @@ Module AuditTrailSync
 
             If Not AppFunctions.UpdateMirroredFile(fileName) Then Return -1
         Else
-            btrieveFile = Nothing
+            btrieveFile = New Btrieve
         End If
     End Function
 
@@ -159,8 +162,8 @@ Module AuditTrailSync
         If Not BtrieveIsOpen Then
             Dim isOpen As Boolean = False
             Dim tries As Short
+            tries = 0
             Do Until isOpen
-                tries = 0
                 status = OpenBtrieveFile()
                 If status <> btrStatus.OK Then
                     tries = tries + 1
@@ -200,6 +203,10 @@ Module AuditTrailSync
             ' A full reload replaces the mirror, so the table is emptied before any rows are bulk
             ' inserted.
             Call ClearAuditTrailWithRetry()
+            If Not auditTrailCleared Then
+                StatusReporter.ChangeOperation(String.Empty)
+                Exit Sub
+            End If
 
             Dim message As String = StringLookup.GetString(676668902) & CStr(sixMonthsAgo)
             StatusReporter.ChangeOperation(message)
@@ -207,6 +214,7 @@ Module AuditTrailSync
 
             auditTable = New MirroredDataDataSet.AuditTrailDataTable
             rowCount = 0
+            Dim writeFailed As Boolean = False
             Do While status = btrStatus.OK
                 ' Keeps the form responsive during a long read of the file.
                 Application.DoEvents()
@@ -244,14 +252,16 @@ Module AuditTrailSync
                 ' than one batch is held in memory.
                 If status = btrStatus.EndOfFile Or batchCount >= 1000 Then
                     batchCount = 0
+                    Dim connection As SqlConnection = Nothing
+                    Dim bulkCopy As SqlBulkCopy = Nothing
 
                     Try
                         StatusReporter.ChangeOperation(StringLookup.GetString(676669007))
 
-                        Dim connection As SqlConnection = New SqlConnection(ConString)
+                        connection = New SqlConnection(ConString)
                         connection.Open()
 
-                        Dim bulkCopy As SqlBulkCopy = New SqlBulkCopy(connection.ConnectionString)
+                        bulkCopy = New SqlBulkCopy(connection)
 
                         bulkCopy.DestinationTableName = StringLookup.GetString(676468236)
 
@@ -267,11 +277,12 @@ Module AuditTrailSync
                         ' The table is cleared between batches so that each row is sent only once.
                         If status <> btrStatus.EndOfFile Then auditTable.Clear()
 
-                        bulkCopy.Close()
-                        connection.Close()
-
                     Catch ex As Exception
                         AppFunctions.AddLineToLog(StringLookup.GetString(676668941) & ex.Message)
+                        writeFailed = True
+                    Finally
+                        If bulkCopy IsNot Nothing Then bulkCopy.Close()
+                        If connection IsNot Nothing Then connection.Close()
                     End Try
 
                     If status = btrStatus.OK Then StatusReporter.ChangeOperation(StringLookup.GetString(676669148))
@@ -288,6 +299,10 @@ Module AuditTrailSync
                 summary = summary & StringLookup.GetString(676563442)
             End If
             AppFunctions.AddLineToLog(summary)
+            If writeFailed Then
+                StatusReporter.ChangeOperation(String.Empty)
+                Exit Sub
+            End If
 
         Else
             auditTable = adapter.GetAuditTrail()

@@ -77,12 +77,22 @@ Module BomItemsExporter
             oBOMItem = Nothing
             Exit Sub
         End If
+        If iStatusCode <> objbts.OK Then
+            AddLineToLog("Retrieval failure. Returned status of " & iStatusCode.ToString)
+            iStatusCode = BtrieveFile.btClose
+            BtrieveFile = Nothing
+            oBOMItem = Nothing
+            Exit Sub
+        End If
 
 
         StatusReporter.SetStatusBarText("Processing " & BtrieveFile.NumberOfRecords & " BOM records...")
         AddLineToLog("Processing " & BtrieveFile.NumberOfRecords & " BOM records...")
         Dim dtBOMItems As New MirroredDataDataSet.BOM_ItemsDataTable
 
+        Dim conDestination As SqlConnection = Nothing
+        Dim copy As SqlBulkCopy = Nothing
+        Try
         ' Clear the BOM items table before refilling it
         BOMItemsTableAdapter.ClearBOMItems()
 
@@ -113,16 +123,16 @@ Module BomItemsExporter
                 iStatusCode = BtrieveFile.btStepNext(0)
             End While
         Else
-            ' Reached when the first read returned neither OK nor EndOfFile.
+            ' Not reached: a first read that returned neither OK nor EndOfFile exits above.
             AddLineToLog("Retrieval failure. Returned status of " & iStatusCode.ToString)
         End If
 
         ' Now bulk copy into the BOM_Items table
-        Dim conDestination As New SqlConnection(MirrorConnectionString)
+        conDestination = New SqlConnection(MirrorConnectionString)
         conDestination.Open()
 
         'Initialize Sql Bulk Copy
-        Dim copy As New SqlBulkCopy(conDestination.ConnectionString)
+        copy = New SqlBulkCopy(conDestination)
 
         'Define Destination Table
         copy.DestinationTableName = "Mirrored.BOM_Items"
@@ -135,11 +145,13 @@ Module BomItemsExporter
 
         copy.WriteToServer(dtBOMItems)
 
+        Finally
         'Close All Things
-        copy.Close()
-        conDestination.Close()
+        If copy IsNot Nothing Then copy.Close()
+        If conDestination IsNot Nothing Then conDestination.Close()
 
         iStatusCode = BtrieveFile.btClose
+        End Try
         BtrieveFile = Nothing
         oBOMItem = Nothing
         BOMItemsTableAdapter.Connection.Close()

@@ -61,7 +61,10 @@ Module BudgetSync
         ' (EndOfFile) leaves the existing SQL rows untouched.
         status = iBt.btStepFirst(0)
 
-        If status = bts.EndOfFile Then
+        If status <> bts.OK Then
+            If status <> bts.EndOfFile Then
+                AppFunctions.AddLineToLog(StringLookup.GetString(676682683) & status.ToString)
+            End If
             status = iBt.btClose()
             iBt = Nothing
             iBudgetBTR = Nothing
@@ -71,6 +74,9 @@ Module BudgetSync
         ClearBudgetTable()
         StatusReporter.StaticLogText(StringLookup.GetString(676529512) & iBt.NumberOfRecords & StringLookup.GetString(676682703))
         AppFunctions.AddLineToLog(StringLookup.GetString(676529512) & iBt.NumberOfRecords & StringLookup.GetString(676682703))
+        Dim iSQLConnection1 As SqlClient.SqlConnection = Nothing
+        Dim bulkCopy As SqlClient.SqlBulkCopy = Nothing
+        Try
         iBudgetsTA.FillBudgets(iTableBudgets)
 
         Dim iFirstRun As Boolean = True
@@ -110,19 +116,18 @@ Module BudgetSync
 
             End If
         Else
-            ' When the first step returns neither OK nor EndOfFile, no rows are added, but the
-            ' bulk copy below still runs.
+            ' A first step that returns neither OK nor EndOfFile has already returned above, so
+            ' this branch is not reached.
             AppFunctions.AddLineToLog(StringLookup.GetString(676682683) & status.ToString)
         End If
 
         StatusReporter.StaticLogText()
         StatusReporter.StaticLogText(StringLookup.GetString(676682819))
-        Dim iSQLConnection1 As New SqlClient.SqlConnection(Globals.sSQLConnectionString)
+        iSQLConnection1 = New SqlClient.SqlConnection(Globals.sSQLConnectionString)
         iSQLConnection1.Open()
 
-        ' Built from the connection string, so SqlBulkCopy opens its own connection, separate from
-        ' iSQLConnection1.
-        Dim bulkCopy As New SqlClient.SqlBulkCopy(iSQLConnection1.ConnectionString)
+        ' Given the opened iSQLConnection1, SqlBulkCopy writes through it.
+        bulkCopy = New SqlClient.SqlBulkCopy(iSQLConnection1)
 
         bulkCopy.DestinationTableName = StringLookup.GetString(676568152)
         Dim column As DataColumn
@@ -138,9 +143,15 @@ Module BudgetSync
             iTableBudgets.Clear()
         End If
 
-        bulkCopy.Close()
-        iSQLConnection1.Close()
-        status = iBt.btClose()
+        Finally
+            If bulkCopy IsNot Nothing Then
+                bulkCopy.Close()
+            End If
+            If iSQLConnection1 IsNot Nothing Then
+                iSQLConnection1.Close()
+            End If
+            status = iBt.btClose()
+        End Try
         iBt = Nothing
         iBudgetBTR = Nothing
         StatusReporter.StaticLogText(String.Empty)

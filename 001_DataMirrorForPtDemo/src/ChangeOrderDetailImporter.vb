@@ -86,6 +86,7 @@ Friend Class ChangeOrderDetailImporter
                     stat = .btGetGreaterThanOrEqual(2, 0)
                     Select Case stat
                         Case bt.OK
+                            If coDtadr.CORecordNumber <> coIndex Then Exit Try
                             rcdNbr = btrCODtl.NumberOfRecords
                         Case bt.EndOfFile
 
@@ -144,10 +145,10 @@ GetDTLRcd1:
 
 
                 Dim sourceConnectionString As String = Globals.msSqlConnString
-                Dim connection As SqlConnection = New SqlConnection(sourceConnectionString)
+                Using connection As SqlConnection = New SqlConnection(sourceConnectionString)
                 connection.Open()
-                ' Built from the connection string, SqlBulkCopy opens a connection of its own.
-                Dim bulkCopy As SqlBulkCopy = New SqlBulkCopy(connection.ConnectionString)
+                ' Given the opened connection, SqlBulkCopy writes through it.
+                Using bulkCopy As SqlBulkCopy = New SqlBulkCopy(connection)
                 bulkCopy.DestinationTableName = "Change_Order_Detail"
 
                 ' Columns are mapped by name, so the DataTable's column order need not match the
@@ -164,6 +165,8 @@ GetDTLRcd1:
                 End If
                 bulkCopy.Close()
                 connection.Close()
+                End Using
+                End Using
             Else
                 tadC.Update(rstCODtl)
             End If

@@ -77,15 +77,17 @@ Public Class Chart
         Next Pindx
 
         For Pindx = 0 To 55
-            Call Globals.PutField_Dbl(ChartPBNumber, COABudgetOfs + Pindx * COAActivityMultOfs, 0)
-            Call Globals.PutField_Dbl(ChartPBNumber, COARevisedBudgetOfs + Pindx * COAActivityMultOfs, 0)
+            If COABudgetOfs >= 0 Then Call Globals.PutField_Dbl(ChartPBNumber, COABudgetOfs + Pindx * COAActivityMultOfs, 0)
+            If COARevisedBudgetOfs >= 0 Then Call Globals.PutField_Dbl(ChartPBNumber, COARevisedBudgetOfs + Pindx * COAActivityMultOfs, 0)
         Next Pindx
 
-        For Pindx = 0 To 14
-            Call Globals.PutField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityCreditOfs + Pindx * COAActivityMultOfs, 0)
-            Call Globals.PutField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityDebitOfs + Pindx * COAActivityMultOfs, 0)
-            Call Globals.PutField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityNetOfs + Pindx * COAActivityMultOfs, 0)
-        Next Pindx
+        If COAPurgedBalanceOfs >= 0 Then
+            For Pindx = 0 To 14
+                Call Globals.PutField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityCreditOfs + (3 * Pindx * COAActivityMultOfs), 0)
+                Call Globals.PutField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityDebitOfs + (3 * Pindx * COAActivityMultOfs), 0)
+                Call Globals.PutField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityNetOfs + (3 * Pindx * COAActivityMultOfs), 0)
+            Next Pindx
+        End If
     End Function
 
     Public Property AccountDescription() As String        ' Account Full Description
@@ -347,7 +349,7 @@ Public Class Chart
         Get
             If COAPurgedBalanceOfs >= 0 Then
                 Dim pindx As Short : pindx = Globals.ValidateSubscriptIndex(0, 14, JournalID)
-                Return (Globals.GetField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityCreditOfs + pindx * COAActivityMultOfs))
+                Return (Globals.GetField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityCreditOfs + (3 * pindx * COAActivityMultOfs)))
             Else
                 Return (0)
             End If
@@ -355,7 +357,7 @@ Public Class Chart
         Set(ByVal value As Double)
             If COAPurgedBalanceOfs >= 0 Then
                 Dim pindx As Short : pindx = Globals.ValidateSubscriptIndex(0, 14, JournalID)
-                Call Globals.PutField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityCreditOfs + pindx * COAActivityMultOfs, value)
+                Call Globals.PutField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityCreditOfs + (3 * pindx * COAActivityMultOfs), value)
             End If
         End Set
     End Property
@@ -364,7 +366,7 @@ Public Class Chart
         Get
             If COAPurgedBalanceOfs >= 0 Then
                 Dim pindx As Short : pindx = Globals.ValidateSubscriptIndex(0, 14, JournalID)
-                Return (Globals.GetField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityDebitOfs + pindx * COAActivityMultOfs))
+                Return (Globals.GetField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityDebitOfs + (3 * pindx * COAActivityMultOfs)))
             Else
                 Return (0)
             End If
@@ -372,7 +374,7 @@ Public Class Chart
         Set(ByVal value As Double)
             If COAPurgedBalanceOfs >= 0 Then
                 Dim pindx As Short : pindx = Globals.ValidateSubscriptIndex(0, 14, JournalID)
-                Call Globals.PutField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityDebitOfs + pindx * COAActivityMultOfs, value)
+                Call Globals.PutField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityDebitOfs + (3 * pindx * COAActivityMultOfs), value)
             End If
         End Set
     End Property
@@ -381,7 +383,7 @@ Public Class Chart
         Get
             If COAPurgedBalanceOfs >= 0 Then
                 Dim pindx As Short : pindx = Globals.ValidateSubscriptIndex(0, 14, JournalID)
-                Return (Globals.GetField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityNetOfs + pindx * COAActivityMultOfs))
+                Return (Globals.GetField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityNetOfs + (3 * pindx * COAActivityMultOfs)))
             Else
                 Return (0)
             End If
@@ -389,7 +391,7 @@ Public Class Chart
         Set(ByVal value As Double)
             If COAPurgedBalanceOfs >= 0 Then
                 Dim pindx As Short : pindx = Globals.ValidateSubscriptIndex(0, 14, JournalID)
-                Call Globals.PutField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityNetOfs + pindx * COAActivityMultOfs, value)
+                Call Globals.PutField_Dbl(ChartPBNumber, COAPurgedBalanceOfs + COAActivityNetOfs + (3 * pindx * COAActivityMultOfs), value)
             End If
         End Set
     End Property

@@ -4,19 +4,23 @@
 ''' </summary>
 Module ChartExporter
 
+    Private bClearFailed As Boolean
+
     ''' <summary>
     ''' The three statements use the same lookup keys as the three table names bulk copied in
-    ''' ExportCharts. A failure in one skips the rest and is only logged.
+    ''' ExportCharts. A failure in one skips the rest, is logged and sets bClearFailed.
     ''' </summary>
     Public Sub RunImportSteps()
         Dim SqlHelper As New SqlTableHelper
         StatusReporter.SetStatusBarText(StringLookup.GetString(676682773))
+        bClearFailed = False
         Try
             SqlHelper.ExecuteSqlStatement(StringLookup.GetString(676568185))
             SqlHelper.ExecuteSqlStatement(StringLookup.GetString(676463007))
             SqlHelper.ExecuteSqlStatement(StringLookup.GetString(676463375))
         Catch ex As Exception
             AddLineToLog(StringLookup.GetString(676682800) & ex.Message)
+            bClearFailed = True
         End Try
         StatusReporter.SetStatusBarText("")
     End Sub
@@ -89,6 +93,7 @@ Module ChartExporter
         Dim iRecordsPerStep As Integer
         Dim sFilename As String
         Dim iProgressValue As Integer = 0
+        Dim bComplete As Boolean = True
         iProgressStep = 0
         iRecordsPerStep = 0
         iRowCount = 0
@@ -128,6 +133,13 @@ Module ChartExporter
             ' This runs only once the first record has been read, so an empty or unreadable file
             ' leaves the existing mirror rows intact.
             RunImportSteps()
+            If bClearFailed Then
+                iStatusCode = ChartBtrieve.btClose
+                ChartBtrieve = Nothing
+                oChart = Nothing
+                StatusReporter.SetStatusBarText("")
+                Exit Sub
+            End If
             iRecordCount = ChartBtrieve.NumberOfRecords
             StatusReporter.SetStatusBarText("Processing " & iRecordCount & StringLookup.GetString(676683091))
             ' Above 100 records the bar maximum is 100, and each tick stands for iRecordCount/100
@@ -176,8 +188,8 @@ Module ChartExporter
                 ' the loop.
                 iStatusCode = ChartBtrieve.btStepNext(0)
 
-                ' Write the rows in batches of 1000 and at the end of the file
-                If iStatusCode = objbts.EndOfFile Or iBatchCount >= 1000 Then
+                ' Write the rows in batches of 1000 and at the end of the file or a failed read
+                If iStatusCode <> objbts.OK Or iBatchCount >= 1000 Then
                     StatusReporter.SetStatusBarText(StringLookup.GetString(676683124))
                     iBatchCount = 0
                     SqlHelper.BulkCopyTable(StringLookup.GetString(676568185), dtChart)
@@ -209,6 +221,7 @@ Module ChartExporter
             ' rows read before the error.
             If iStatusCode <> objbts.EndOfFile Then
                 AddLineToLog(StringLookup.GetString(676683013) & iStatusCode.ToString)
+                bComplete = False
             End If
             AddLineToLog("Processing " & iRecordCount & StringLookup.GetString(676683220))
         Else
@@ -266,7 +279,7 @@ Module ChartExporter
         End If
 
         ' Cleanup shared by both branches. The update time is recorded only when this point is
-        ' reached.
+        ' reached and every record was read.
         iStatusCode = ChartBtrieve.btClose
         ChartBtrieve = Nothing
         oChart = Nothing
@@ -274,7 +287,9 @@ Module ChartExporter
         ChartHistoryTableAdapter.Connection.Close()
         ChartPurgeDataTableAdapter.Connection.Close()
         StatusReporter.SetStatusBarText("")
-        SetLastUpdateTime(sFilename)
+        If bComplete Then
+            SetLastUpdateTime(sFilename)
+        End If
     End Sub
 
     ''' <summary>

@@ -75,15 +75,24 @@ Module CompanyExporter
         StatusReporter.SetStatusBarText("Deleting and refreshing company information in local database.")
         AddLineToLog("Deleting and refreshing company information in local database.")
 
+        Try
         dtCompanyInformation = CompanyInformationTableAdapter.GetCompanyInformation
         dtCompanySetupFlags = CompanySetupFlagsTableAdapter.GetCompanySetupFlags
 
         CompanyInformationTableAdapter.FillCompanyInformation(dtCompanyInformation)
         CompanySetupFlagsTableAdapter.FillCompanySetupFlags(dtCompanySetupFlags)
+        If dtCompanyInformation.Rows.Count > 0 OrElse dtCompanySetupFlags.Rows.Count > 0 Then
+            AddLineToLog("Company tables were not cleared. Export of " & sFilename & " skipped.")
+            Exit Sub
+        End If
 
         ' All fields below are read from CompanyInfo after this first-record step. Only one
         ' CompanyInformation row is written.
         iStatusCode = BtrieveFile.btStepFirst(0)
+        If iStatusCode <> objbts.OK Then
+            AddLineToLog("Failed to read " & sFilename & ". Returned error code " & iStatusCode)
+            Exit Sub
+        End If
 
         ' add all the company information items we need to the compinfo DataTable
         drCompanyInformation = dtCompanyInformation.NewCompanyInformationRow
@@ -164,8 +173,10 @@ Module CompanyExporter
         CompanySetupFlagsTableAdapter.Update(dtCompanySetupFlags)
         dtCompanySetupFlags.Clear()
 
+        Finally
         iStatusCode = BtrieveFile.btClose
         BtrieveFile = Nothing
+        End Try
         CompanyInfo = Nothing
         CompanyInformationTableAdapter.Connection.Close()
         CompanySetupFlagsTableAdapter.Connection.Close()

@@ -305,10 +305,10 @@ Public Class CompanyInformation
 	'DirDepAccountNumber
 	Public Property [DirDepAccountNumber]() As String
 		Get										'DirDepAccountNumber
-			Return FldStrg(iPBNumber, iFld_DirDepAccountNumber, 64)
+			Return FldStrg(iPBNumber, iFld_DirDepAccountNumber, 18)
 		End Get
 		Set(ByVal Value As String)
-			AddString(iPBNumber, iFld_DirDepAccountNumber, Value, 64)
+			AddString(iPBNumber, iFld_DirDepAccountNumber, Value, 18)
 		End Set
 	End Property
 
@@ -447,10 +447,10 @@ Public Class CompanyInformation
 	'DirDepRoutingNumber
 	Public Property [DirDepRoutingNumber]() As String
 		Get										'DirDepRoutingNumber
-			Return FldStrg(iPBNumber, iFld_DirDepRoutingNumber, 64)
+			Return FldStrg(iPBNumber, iFld_DirDepRoutingNumber, 10)
 		End Get
 		Set(ByVal Value As String)
-			AddString(iPBNumber, iFld_DirDepRoutingNumber, Value, 64)
+			AddString(iPBNumber, iFld_DirDepRoutingNumber, Value, 10)
 		End Set
 	End Property
 

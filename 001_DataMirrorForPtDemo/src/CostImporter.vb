@@ -131,9 +131,9 @@ Module CostImporter
         '==========================================================================================================================
         '==========================================================================================================================
 
-        Dim Connection As SqlClient.SqlConnection
+        Dim Connection As SqlClient.SqlConnection = Nothing
 
-        Dim theBulkCopy As SqlClient.SqlBulkCopy
+        Dim theBulkCopy As SqlClient.SqlBulkCopy = Nothing
 
         Dim colName As String
 
@@ -150,10 +150,12 @@ Module CostImporter
 
             ' An empty Btrieve file leaves the SQL Cost table as it was. ClearCosts is only called
             ' once at least one record has been read.
-            If ReturnFromPvdata = bts.EndOfFile Then
+            If Not ReturnFromPvdata = bts.OK Then
 
-                'The data file is empty. Close the Cost file, set Btrieve structure to nothing,
+                'The data file is empty or unreadable. Close the Cost file, set Btrieve structure to nothing,
                 'and exit the procedure.
+
+                If Not ReturnFromPvdata = bts.EndOfFile Then AddLineToLog("Btrieve Error " & strDataFile & " " & ReturnFromPvdata)
 
                 ReturnFromPvdata = pvData.btClose()
                 pvData = Nothing
@@ -308,6 +310,14 @@ Module CostImporter
 
                 AddLineToLog("Btrieve Loop Error after reading Cost records: " & ReturnFromPvdata.ToString)
 
+                pvData.btClose()
+                pvData = Nothing
+                ptCost = Nothing
+                dbCost.Connection.Close()
+                StatusReporter.SetStatus(String.Empty)
+
+                Exit Sub
+
             End If
 
         Else
@@ -321,12 +331,14 @@ Module CostImporter
             StatusReporter.SetStatus("Writing Data to Database...")
         End If
 
+        Try
+
         If strInd = "All" Then
 
             Connection = New SqlConnection(DBConnectionString)
             Connection.Open()
 
-            theBulkCopy = New SqlBulkCopy(Connection.ConnectionString)
+            theBulkCopy = New SqlBulkCopy(Connection)
 
             theBulkCopy.DestinationTableName = "Cost"
 
@@ -360,7 +372,14 @@ Module CostImporter
 
         End If
 
-        ReturnFromPvdata = pvData.btClose()
+        Finally
+
+            If theBulkCopy IsNot Nothing Then theBulkCopy.Close()
+            If Connection IsNot Nothing Then Connection.Close()
+
+            ReturnFromPvdata = pvData.btClose()
+
+        End Try
 
         pvData = Nothing
         ptCost = Nothing

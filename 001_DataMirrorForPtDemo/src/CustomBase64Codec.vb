@@ -1236,15 +1236,15 @@ Friend Module CustomBase64Codec
                 values(outCount) = ((idx Mod 6) + 2) * 16
 
 
-                ' The pad table is searched only when the fourth character is "=" in group 1 or 2.
+                ' The pad table is searched only when the fourth character is "=" in group 2 or 3.
                 ' Every other group looks in thirdCharCodes, even when the fourth character is
                 ' "=".
-                If (char4 = 61) And ((group = 1) Or (group = 2)) Then
+                If (char4 = 61) And ((group = 2) Or (group = 3)) Then
 
                     For idx = 0 To 15
-                        ' The row is group - 1 here, so group 1 reads row 0 and group 2 reads row
+                        ' The row is group - 2 here, so group 2 reads row 0 and group 3 reads row
                         ' 1. The matched column is added as the low four bits.
-                        If char3 = thirdCharPadCodes(group - 1, idx) Then
+                        If char3 = thirdCharPadCodes(group - 2, idx) Then
                             values(outCount) = values(outCount) + idx
                             Exit For
                         End If
@@ -1270,15 +1270,15 @@ Friend Module CustomBase64Codec
                 '-- shift the lower order bit to the high order
                 outCount = outCount + 1
                 ' This is reached only after a thirdCharCodes search, so idx And 1 is the bit
-                ' Encode took from z And 64. Here it is placed at 32.
-                values(outCount) = (idx And 1) * 32
+                ' Encode took from z And 64. Here it is placed at 64.
+                values(outCount) = (idx And 1) * 64
 
                 '-- compare to array of 64 values again find index of value
                 For idx = 0 To 63
                     If char4 = fourthCharCodes(group, idx) Then
 
                         ' Adds the matched column plus 32 on top of the bit from the third
-                        ' character. Column 1 with that bit set gives 32 + 1 + 32 = 65.
+                        ' character. Column 1 with that bit set gives 64 + 1 + 32 = 97.
                         values(outCount) = values(outCount) + idx + 32
 
                         Exit For
@@ -1558,7 +1558,7 @@ Friend Module CustomBase64Codec
         '-- Return value is string
         result = String.Empty
 
-        For idx = 0 To outIdx - 1
+        For idx = 0 To outIdx
             ' Every code written here is a table entry or 61, the "=" padding.
             result += Chr(encodedChars(idx))
         Next

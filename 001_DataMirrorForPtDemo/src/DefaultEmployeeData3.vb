@@ -326,7 +326,7 @@ Option Explicit On
 			mERRunPO = 55
 			mERExpenseAccountIndexPO = 56
 			mERCategoryPO = -1
-			mEESubcategoryPO = -1
+			mERSubcategoryPO = -1
 			mERSequencePO = -1
 			mERStatusPO = -1
 			mERRelatedFieldPO = -1
@@ -362,7 +362,7 @@ Option Explicit On
 			mERRunPO = 41
 			mERExpenseAccountIndexPO = 42
 			mERCategoryPO = -1
-			mEESubcategoryPO = -1
+			mERSubcategoryPO = -1
 			mERSequencePO = -1
 			mERStatusPO = -1
 			mERRelatedFieldPO = -1
@@ -398,7 +398,7 @@ Option Explicit On
 			mERRunPO = 53
 			mERExpenseAccountIndexPO = 54
 			mERCategoryPO = -1
-			mEESubcategoryPO = -1
+			mERSubcategoryPO = -1
 			mERSequencePO = -1
 			mERStatusPO = -1
 			mERRelatedFieldPO = -1
@@ -619,7 +619,7 @@ Option Explicit On
 		Set(ByVal Value As Integer)
 			
 			
-			If mEEDataPO < 0 Then Exit Property
+			If mEEDataPO < 0 Or mEECategoryPO < 0 Then Exit Property
 			Dim idx As Short
 			idx = Globals.vFixIndex(0, 30, Index)
 			Globals.vIntSet(mbNumber, mEEDataPO + mEECategoryPO + idx * mEESizeOffset, Value)
@@ -777,7 +777,7 @@ Option Explicit On
 		Set(ByVal Value As Integer)
 			
 			
-			If mEEDataPO < 0 Then Exit Property
+			If mEEDataPO < 0 Or mEERelatedFieldPO < 0 Then Exit Property
 			Dim idx As Short
 			idx = Globals.vFixIndex(0, 30, Index)
 			Globals.vIntSet(mbNumber, mEEDataPO + mEERelatedFieldPO + idx * mEESizeOffset, Value)
@@ -825,7 +825,7 @@ Option Explicit On
 		Set(ByVal Value As Integer)
 			
 			
-			If mEEDataPO < 0 Then Exit Property
+			If mEEDataPO < 0 Or mEESequencePO < 0 Then Exit Property
 			Dim idx As Short
 			idx = Globals.vFixIndex(0, 30, Index)
 			Globals.vIntSet(mbNumber, mEEDataPO + mEESequencePO + idx * mEESizeOffset, Value)
@@ -849,7 +849,7 @@ Option Explicit On
 		Set(ByVal Value As Integer)
 			
 			
-			If mEEDataPO < 0 Then Exit Property
+			If mEEDataPO < 0 Or mEEStatusPO < 0 Then Exit Property
 			Dim idx As Short
 			idx = Globals.vFixIndex(0, 30, Index)
 			Globals.vIntSet(mbNumber, mEEDataPO + mEEStatusPO + idx * mEESizeOffset, Value)
@@ -873,7 +873,7 @@ Option Explicit On
 		Set(ByVal Value As Integer)
 			
 			
-			If mEEDataPO < 0 Then Exit Property
+			If mEEDataPO < 0 Or mEESubcategoryPO < 0 Then Exit Property
 			Dim idx As Short
 			idx = Globals.vFixIndex(0, 30, Index)
 			Globals.vIntSet(mbNumber, mEEDataPO + mEESubcategoryPO + idx * mEESizeOffset, Value)
@@ -895,6 +895,7 @@ Option Explicit On
 		Set(ByVal Value As String)
 			
 			
+			If mEmployeeStatusPO < 0 Then Exit Property
 			Dim idx As Short
 			idx = Globals.vFixIndex(1, 10, Index)
 			Globals.vStrSet(mbNumber, mEmployeeStatusPO + (idx - 1) * 51, Value, 51)

@@ -219,9 +219,9 @@ Public Class DefaultEmployeeData5
 		Set(ByVal Value As Short)
 			If (mVersion >= 16.0#) Then
 				gSetEmpInfoShort(mRecordNumber, mW2BoxOffset + 70, Value)
+			Else
+				gSetEmpInfoShort(mRecordNumber, mFutaErOffset, Value)
 			End If
-
-			gSetEmpInfoShort(mRecordNumber, mFutaErOffset, Value)
 		End Set
 	End Property
 
@@ -598,10 +598,10 @@ Public Class DefaultEmployeeData5
 				If (Value < 0) Then
 					Code = ""
 				Else
-					Code = Chr(Value)
+					Code = Chr(Value + 48)
 				End If
 
-				gSetEmpInfoString(mRecordNumber, mBox12CodeOffset, Code, 1)
+				gSetEmpInfoString(mRecordNumber, mBox12CodeOffset, Code, 2)
 			Else
 				gSetEmpInfoShort(mRecordNumber, mW2Field12Offset, Value)
 			End If
@@ -957,7 +957,7 @@ Public Class DefaultEmployeeData5
             ' 3642 + 9 = 3651, so the Box 12 codes start right after the 9-character
             ' OriginalLocality. Eighty 2-character codes (bound 79 in Box12Code) run to 3810.
             mBox12CodeOffset = 3651
-            mBox14NameOffset = -1
+            mBox14NameOffset = 3811
         ElseIf mVersion >= 17.0# Then
             ' 2018 ver
             mIndexOffset = 0

@@ -55,12 +55,13 @@ Public Class DefaultPriceLevels
 		Dim X As Short
 
 		Call ClearFileBuffer(mlDEFAULTPriceLevelsCd)
-		' After the whole buffer is cleared, Amount and RoundBy of all ten entries are written as
-		' real zero through SetBufferReal. UnitPrice and CalculationBase keep whatever
-		' ClearFileBuffer left.
+		' After the whole buffer is cleared, Amount, RoundBy, UnitPrice and CalculationBase of all
+		' ten entries are written as real zero through SetBufferReal.
 		For X = 0 To 9
 			SetBufferReal(mlDEFAULTPriceLevelsCd, miPriceLevels + (X * miPriceLevelsSize) + miPcAmountOf, 0)
 			SetBufferReal(mlDEFAULTPriceLevelsCd, miPriceLevels + (X * miPriceLevelsSize) + miPcRoundByOf, 0)
+			SetBufferReal(mlDEFAULTPriceLevelsCd, miPriceLevels + (X * miPriceLevelsSize) + miPcUnitPriceOf, 0)
+			SetBufferReal(mlDEFAULTPriceLevelsCd, miPriceLevels + (X * miPriceLevelsSize) + miPcCalculationBaseOf, 0)
 		Next X
 		ClearRecord = 0
 		Return ClearRecord

@@ -354,7 +354,7 @@ Public Class DefaultVendorData
             Dim i As Short
             '====== -1 deliberately skips off by one error
             i = Cbound(1, iTailLen, Index) - 1
-            SetInt(VAIndex, iTail + i, value)
+            SetByte(VAIndex, iTail + i, value)
         End Set
     End Property
 
@@ -494,7 +494,7 @@ Public Class DefaultVendorData
             iCashAccountIndex = 4817
             iWriteCheckCashAccountIndex = 4821
             iDiscountGLAccountIndex = 4825
-            iAgingDays = 4929
+            iAgingDays = 4829
             iAgeByDueDate = 4901
             iNextCheck = 4902
             iNetDueDays = 4943
@@ -530,7 +530,7 @@ Public Class DefaultVendorData
             iCashAccountIndex = 4797
             iWriteCheckCashAccountIndex = 4801
             iDiscountGLAccountIndex = 4805
-            iAgingDays = 4909
+            iAgingDays = 4809
             iAgeByDueDate = 4881
             iNextCheck = 4882
             iNetDueDays = 4923

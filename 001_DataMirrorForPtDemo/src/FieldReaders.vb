@@ -411,6 +411,10 @@ Module VendorDefaultsFields
         Return FieldByte(slot, offset)
     End Function
 
+    Public Sub SetByte(ByVal slot As Integer, ByVal offset As Integer, ByVal value As Byte)
+        SetFieldByte(slot, offset, value)
+    End Sub
+
     Public Function GetGuid(ByVal slot As Integer, ByVal offset As Integer) As String
         Return FieldGuid(slot, offset)
     End Function

@@ -38,14 +38,34 @@ Module EmployeeMirror
     taEmployeeDirectDepositData.Connection.ConnectionString = ConnectionString
 
     StatusReporter.SetStatusBarText(StringLookup.GetString(676680881))
-    ' All clears share one Try, so a failure stops the remaining clears and is only logged. The
-    ' connections are closed afterwards either way.
+    ' Each clear has its own Try, so a failure is only logged and the remaining clears still run.
+    ' The connections are closed afterwards either way.
     Try
       taEmployees.ClearEmployees()
+    Catch ex As Exception
+      AddLineToLog(StringLookup.GetString(676681055) & ex.Message)
+    End Try
+    Try
       taEmployeeEEDetailTable.ClearEmployeeEEDetail()
+    Catch ex As Exception
+      AddLineToLog(StringLookup.GetString(676681055) & ex.Message)
+    End Try
+    Try
       taEmployeeERDetail.ClearEmployeeERDetail()
+    Catch ex As Exception
+      AddLineToLog(StringLookup.GetString(676681055) & ex.Message)
+    End Try
+    Try
       taEmployeePayInfo.ClearEmployeePayInfo()
+    Catch ex As Exception
+      AddLineToLog(StringLookup.GetString(676681055) & ex.Message)
+    End Try
+    Try
       taEmployeePayrollDetail.ClearEmployeePayrollDetail()
+    Catch ex As Exception
+      AddLineToLog(StringLookup.GetString(676681055) & ex.Message)
+    End Try
+    Try
       taEmployeeDirectDepositData.ClearEmployeeDirectDepositData()
     Catch ex As Exception
       AddLineToLog(StringLookup.GetString(676681055) & ex.Message)
@@ -149,6 +169,7 @@ Module EmployeeMirror
     Dim numberOnPayrollLoaded As Integer = 0
     Dim btrFullFilename As String = String.Empty
     Dim thisEmployee As New Employees
+    Dim bulkError As Exception = Nothing
 
     Dim betrieve_table_id As String = StringLookup.GetString(676593334)
     ' Returning here skips SetLastUpdateTime, as do the other early returns below.
@@ -269,7 +290,7 @@ Module EmployeeMirror
       StatusReporter.SetStatusBarText(StringLookup.GetString(676529512) & CStr(numberOnPayrollLoaded) & StringLookup.GetString(676681198))
       AddLineToLog(StringLookup.GetString(676529512) & CStr(numberOnPayrollLoaded) & StringLookup.GetString(676681198))
 
-      If progSearchCount > 100 Then
+      If numberOnPayrollLoaded > 100 Then
         ' With 2,500 employees this gives 25 records per step on a 100-step bar. CInt rounds to
         ' the nearest whole number, with halves going to even.
         progressBarIncrement = CInt(numberOnPayrollLoaded / 100)
@@ -280,13 +301,13 @@ Module EmployeeMirror
       End If
 
 
-      StatusReporter.SetProgressBarMax(btr.NumberOfRecords - 1)
+      StatusReporter.SetProgressBarMax(numberOnPayrollLoaded \ progressBarIncrement)
 
       employeeTable = New MirroredDataDataSet.EmployeesDataTable
 
-      ' btrStatus here holds the last status assigned above: the first-record step, or the result
-      ' of the last side-file open when the options above opened one. The loop runs only while
-      ' that value is OK, and each pass ends by stepping to the next record.
+      ' The first record is stepped to again here, since the side-file opens above reuse btrStatus.
+      ' The loop runs only while that value is OK, and each pass ends by stepping to the next record.
+      btrStatus = btr.btStepFirst(0)
       Do Until btrStatus <> sql.OK
         ' DoEvents keeps the window responsive during long loads, but it also lets other UI events
         ' run while the import is still in progress.
@@ -349,7 +370,8 @@ Module EmployeeMirror
           batchCount = 0
           Dim SqlDBConnection As New SqlClient.SqlConnection(ConnectionString)
           SqlDBConnection.Open()
-          bulkCopy = New SqlClient.SqlBulkCopy(SqlDBConnection.ConnectionString)
+          bulkCopy = New SqlClient.SqlBulkCopy(SqlDBConnection)
+          Try
           bulkCopy.DestinationTableName = StringLookup.GetString(676568082)
           ' Mappings pair source and destination columns by name, so every column of the DataTable
           ' must exist under the same name in the destination table.
@@ -418,8 +440,13 @@ Module EmployeeMirror
             If btrStatus <> sql.EndOfFile Then employeeDirectDepositDataTable.Clear()
           End If
 
-          bulkCopy.Close()
-          SqlDBConnection.Close()
+          Catch ex As Exception
+            bulkError = ex
+          Finally
+            bulkCopy.Close()
+            SqlDBConnection.Close()
+          End Try
+          If bulkError IsNot Nothing Then Exit Do
 
 
           StatusReporter.SetStatusBarText(StringLookup.GetString(676529512) & CStr(numberOnPayrollLoaded) & StringLookup.GetString(676681198))
@@ -520,12 +547,15 @@ Module EmployeeMirror
     'clean up Btrieve
     If bOpenEmployeeduckbackupfields Then
       btrEmployeeduckbackupfields.btClose()
+      bOpenEmployeeduckbackupfields = False
     End If
     If bOpenEmployeePayrollFields Then
       btrEmployeePayrollFields.btClose()
+      bOpenEmployeePayrollFields = False
     End If
     If bOpenEmployeePayInfo Then
       btrEmployeePayInfo.btClose()
+      bOpenEmployeePayInfo = False
     End If
 
 
@@ -543,6 +573,7 @@ Module EmployeeMirror
     taEmployeeDirectDepositData.Connection.Close()
     StatusReporter.SetStatusBarText(String.Empty)
 
+    If bulkError IsNot Nothing Then Throw bulkError
     ' Reached after both paths, including a single-employee update whose errors were caught and
     ' logged.
     SetLastUpdateTime(betrieve_table_id)
@@ -798,7 +829,7 @@ Module EmployeeMirror
         Else
           row.UseCustom = False
           row.LiabilityAccountIndex = btrEmployeeduckbackupfieldsInfo.AccountRecordNumber
-          row.ExpenseAccountIndex = btrEmployeePayrollFieldsInfo.ContraAcctRecNumber
+          row.ExpenseAccountIndex = btrEmployeeduckbackupfieldsInfo.ContraAcctRecNumber
           row.CalcOn = btrEmployeeduckbackupfieldsInfo.Calculatable
           row.CalcName = btrEmployeeduckbackupfieldsInfo.CalculationName
           row.Adjust1 = btrEmployeeduckbackupfieldsInfo.FieldsForGross(1)

@@ -545,12 +545,14 @@ Public Class EventLog
             i_JournalID = 41
             i_LineNumber = 6
             i_Note = 60
+            i_NRecord = -1
             i_Period = 39
             i_RecurringSeriesNum = 10
             i_Subindex1 = 34
             i_Subindex2 = 43
             i_TrxNumberL = 35
         ElseIf T4X_Version >= 14.0 Then
+            i_NRecord = -1
             i_BeforeAfter = -1
             i_LastUpdateCounter = -1
             i_EventRecurFreq = 308
@@ -575,6 +577,7 @@ Public Class EventLog
             i_Subindex2 = 41
             i_TrxNumberL = 33
         ElseIf T4X_Version >= 11.0 Then
+            i_NRecord = -1
             i_BeforeAfter = 301
             i_LastUpdateCounter = -1
             i_EventRecurFreq = 308
@@ -617,6 +620,7 @@ Public Class EventLog
             i_JournalID = 56
             i_LineNumber = 23
             i_Note = 59
+            i_NRecord = -1
             i_Period = 54
             i_RecurringSeriesNum = 25
             i_Subindex1 = 49
@@ -641,6 +645,7 @@ Public Class EventLog
             i_JournalID = 54
             i_LineNumber = 23
             i_Note = 57
+            i_NRecord = -1
             i_Period = 52
             i_RecurringSeriesNum = 25
             i_Subindex1 = 49

@@ -704,7 +704,7 @@ Public Class GeneralData
             pbcW_2_UNPRINTED_THS_YR = 74
             pbcW_2_UNPRINTED_NEX_YR = 75
             pbcTEN_99_UNPRINTED_THS_YR = 76
-            pbcTEN_99_UNPRINTED_NEX_YR = 77
+            pbcTEN_99_UNPRINTED_NEX_YR = 78
             pbcBATCH_FLAG = 80
             pbcJRNLS_PRESERVED = 95
             pbcPERIOD_START_DATE = 96

@@ -57,6 +57,8 @@ Module InventoryCostSync
         Dim TableFilename As String = "INVCOST"
         Dim NewIndex As Boolean = False
         Dim CostsCode As String = String.Empty
+        Dim readIssued As Boolean = False
+        Dim skipRecord As Boolean = False
         If AppFunctions.UpdateMirroredFile(TableFilename) = False Then
             Exit Sub
         End If
@@ -151,6 +153,7 @@ Module InventoryCostSync
         End If
 Attrib:
         Try
+            readIssued = False
 
             ' KeepGoing is always True here, so each record becomes a new row.
             If KeepGoing = True Then
@@ -158,7 +161,7 @@ Attrib:
             End If
             ' In incremental mode, records entered before chosenDate are skipped, and their SQL
             ' rows remain.
-            If NewIndex = False OrElse (NewIndex = True And (ic.EntryDate >= chosenDate)) Then
+            If Not skipRecord AndAlso (NewIndex = False OrElse (NewIndex = True And (ic.EntryDate >= chosenDate))) Then
                 With ic
                     dddx.BeginningBalanceFlag = .BeginningBalanceFlag
                     dddx.Code = .Code
@@ -188,7 +191,9 @@ Attrib:
             End If
             ' The date is captured before the next read, so the test below refers to the record
             ' just handled.
-            Dim dv As DateTime = ic.EntryDate
+            Dim dv As DateTime = If(skipRecord, chosenDate, ic.EntryDate)
+            skipRecord = False
+            readIssued = True
 
             it = btr.btGetNext(0, 0)
             If indexToClean = -1 Then
@@ -208,7 +213,7 @@ Attrib:
                     TotalRecordCount = 0
                     Dim sourceConnection As New Data.SqlClient.SqlConnection(Globals.sqlServerConnectionString)
                     sourceConnection.Open()
-                    Dim bulkCopy As New Data.SqlClient.SqlBulkCopy(sourceConnection.ConnectionString)
+                    Dim bulkCopy As New Data.SqlClient.SqlBulkCopy(sourceConnection)
                     bulkCopy.DestinationTableName = "InventoryCost"
                     For Each cCol As Data.DataColumn In cdt.Columns
                         Dim col As String = cCol.ColumnName
@@ -228,13 +233,22 @@ Attrib:
                         AppFunctions.AddLineToLog("Last record data: " & sqle.Message)
                         AppFunctions.AddLineToLog("There is an error in the bulk copy.")
                         LogWriter.WriteLogAndNotify("Bulk Copy Error: ", sqle.Message, False, sb.ToString, sqle.ToString)
-                        ' This jumps to the end of the sub. The remaining records, the close steps
-                        ' and SetLastUpdateTime are all skipped.
+                        ' This jumps to the end of the sub. The remaining records and
+                        ' SetLastUpdateTime are skipped.
+                        bulkCopy.Close()
+                        sourceConnection.Close()
+                        btr.btClose()
+                        invCostTsVc.Connection.Close()
                         GoTo nuthin
                     Catch ex As Exception
-                        ' Other errors are logged, and the batch is still cleared below, so its
-                        ' rows are not sent again.
+                        ' Other errors are logged and the sync stops without being marked
+                        ' complete.
                         AppFunctions.AddLineToLog("Error copying a record to SQL: " & ex.Message)
+                        bulkCopy.Close()
+                        sourceConnection.Close()
+                        btr.btClose()
+                        invCostTsVc.Connection.Close()
+                        GoTo nuthin
                     End Try
 
                     bulkCopy.Close()
@@ -255,6 +269,7 @@ Attrib:
             End If
         Catch processEx As Exception
             AppFunctions.AddLineToLog("Error in processing: " & processEx.Message)
+            If Not readIssued Then skipRecord = True
         End Try
 
 HasStatus:
@@ -265,11 +280,11 @@ HasStatus:
                 AppFunctions.AddLineToLog("Error fetching InventoryCost record: " & it.ToString)
             End If
         End If
-        ' The rows were already sent by bulk copy, so Update is skipped.
+        ' At end of file the rows were already sent by bulk copy, so Update is skipped.
         If indexToClean = -1 Then
             StatusReporter.ClearTotalProgressBar()
             AppFunctions.AddLineToLog("Added " & RecordCount & " InventoryCost records.")
-            GoTo CustDone
+            If it = ics.EndOfFile Then GoTo CustDone
         End If
         Try
             invCostTsVc.Update(cdt)

@@ -4,13 +4,16 @@ Imports System.Data.SqlClient
 ''' Mirrors the job file into the JobData table, one progress and status text at a time.
 ''' </summary>
 Module JobDataSync
+    Private clearFailed As Boolean
+
     Public Sub ClearJobData()
         Dim e As New MirroredDataDataSetTableAdapters.JobDataTableAdapter
         e.Connection.ConnectionString = Globals.sConnectionString
         Dim max As Integer = 0
+        clearFailed = False
         StatusReporter.SetStatusText("Clearing local copy of Active Jobs")
-        ' The clear is tried at most five times. After the fifth failure the error is only logged,
-        ' and the caller carries on as if the table were cleared.
+        ' The clear is tried at most five times. After the fifth failure the error is logged
+        ' and clearFailed is set, so the full sync does not go on as if the table were cleared.
         Do While max <= 4
             Try
                 e.ClearJobData()
@@ -19,6 +22,7 @@ Module JobDataSync
                 max = max + 1
                 If max > 4 Then
                     AppFunctions.AddLineToLog("Error Clearing Local Copy: " & ex.Message)
+                    clearFailed = True
                 Else
                     StatusReporter.SetStatusText("Retry Clear Local Copy: " & max.ToString)
                 End If
@@ -36,6 +40,7 @@ Module JobDataSync
         ' title as five digits, so 1430 shows as "01430".
         Dim iStart As Integer = 10
         Dim da As New MirroredDataDataSetTableAdapters.JobDataTableAdapter
+        Dim b As Btrieve = Nothing
         Try
             iStart = 20
             da.Connection.ConnectionString = Globals.sConnectionString
@@ -48,7 +53,7 @@ Module JobDataSync
 
             iStart = 40
             iStart = 50
-            Dim b As New Btrieve
+            b = New Btrieve
             iStart = 60
             Dim JOBCOST As New JobData
             iStart = 70
@@ -134,6 +139,12 @@ Module JobDataSync
                 ' The table is cleared before FillJobData, so the data table is loaded from the
                 ' just cleared table before new rows are added.
                 ClearJobData()
+                If clearFailed Then
+                    st = b.btClose()
+                    b = Nothing
+                    da.Connection.Close()
+                    Return
+                End If
                 iStart = 410
                 AppFunctions.AddLineToLog("Total records to update: " & b.NumberOfRecords & " records.")
                 iStart = 420
@@ -346,11 +357,11 @@ Module JobDataSync
             iStart = 1320
             If s = ObjectNames.BP_GetAll Then
                 iStart = 1330
-                Dim cn As New SqlClient.SqlConnection(Globals.sConnectionString)
+                Using cn As New SqlClient.SqlConnection(Globals.sConnectionString)
                 iStart = 1340
                 cn.Open()
                 iStart = 1350
-                Dim bulkCopy As New SqlClient.SqlBulkCopy(cn.ConnectionString)
+                Using bulkCopy As New SqlClient.SqlBulkCopy(cn)
                 iStart = 1360
                 bulkCopy.DestinationTableName = "JobData"
                 iStart = 1370
@@ -374,9 +385,11 @@ Module JobDataSync
 
                 iStart = 1440
                 bulkCopy.Close()
+                End Using
                 iStart = 1450
                 cn.Close()
                 iStart = 1460
+                End Using
             Else
                 iStart = 1470
                 da.Update(dt)
@@ -400,6 +413,10 @@ Module JobDataSync
 
 
         Catch ex As Exception
+            If b IsNot Nothing Then
+                b.btClose()
+                b = Nothing
+            End If
             ' This message causes a retry after one second with the same key. The retry has no
             ' count limit.
             If ex.Message = "Failed to connect to a Windows NT 4.0 server. NT 4.0 servers not supported by SQL Server 7.0 and later." Then
@@ -453,7 +470,7 @@ Module JobDataSync
             b.SetKeyGUID(val, 0)
             ' A lookup status other than OK or KeyValueNotFound is logged and raised as error
             ' 1000.
-            st = b.btGetEqual(Btrieve.LockType.SingleNoWait, 0)
+            st = b.btGetEqual(Btrieve.LockType.NoLock, 0)
             ' a key that is not found is not an error, so no message box is shown for it.
             Select Case st
                 Case btr.OK

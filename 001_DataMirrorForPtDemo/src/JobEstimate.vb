@@ -164,6 +164,7 @@ Public Class JobEstimate
                 cLastUpdateCounter = 64
             Else
                 cGUID = -1 'not implemented
+                cLastUpdateCounter = -1 'not implemented
                 cNumberOfUnits = 12
                 If cVer >= 13 Then
                     cRevenues = 24

@@ -2,14 +2,17 @@ Imports System.Data.SqlClient
 Imports DataMirrorForPt_Demo.JrnlDataSetTableAdapters
 
 Module JournalMirror
+    Private clearFailed As Boolean
+
     ''' <summary>
     ''' Deletes every row from the SQL JrnlRow table, retrying after errors. On final failure it
-    ''' logs and returns without throwing.
+    ''' logs and sets clearFailed.
     ''' </summary>
     Public Sub ClearJournalRows()
         Dim taJrnlRow As New JrnlRowTableAdapter
         Dim iRetryCount As Integer = 0
         Dim Ex As Exception
+        clearFailed = False
         taJrnlRow.Connection.ConnectionString = Globals.ConnectionString
         StatusReporter.ShowStatus("Emptying JrnlRow")
 
@@ -25,6 +28,7 @@ Module JournalMirror
                 iRetryCount += 1
                 If iRetryCount > 4 Then
                     AddLineToLog("Could not clear JrnlRow because " & Ex.Message)
+                    clearFailed = True
                 Else
                     StatusReporter.ShowStatus("Retrying - Attempt # " & CStr(iRetryCount))
                 End If
@@ -57,6 +61,7 @@ Module JournalMirror
         Dim iCounter As Integer = 0
         Dim iInsertCount As Integer = 0
         Dim sFileName As String = "JrnlRow.DAT"
+        Dim bMirrorFailed As Boolean = False
 
         ' Nothing is opened or written when this returns False.
         If UpdateMirroredFile(sFileName) = False Then Exit Sub
@@ -88,8 +93,12 @@ Module JournalMirror
 
             Try
                 ' The whole table is emptied first, so this mode rebuilds JrnlRow from scratch. If
-                ' clearing fails five times it is only logged, and mirroring still goes ahead.
+                ' clearing fails five times, no journal is mirrored.
                 ClearJournalRows()
+                If clearFailed Then
+                    bMirrorFailed = True
+                    Exit Try
+                End If
 
                 options = New JrnlDataSetTableAdapters.DataToMirrorJournalsTableAdapter
                 options.Connection.ConnectionString = Globals.ConnectionString
@@ -128,6 +137,7 @@ Module JournalMirror
                             StatusReporter.StartWaitAndShowProgress(100)
 
                             iCounter = 0
+                            iLoopCount = 0
 
                             'loop thru each entry from JrnlHdr, and update rows from JrnlRow
                             For Each rJrnlHdr As JrnlDataSet.JrnlHdrRow In dtJrnlHdr
@@ -211,6 +221,7 @@ Module JournalMirror
                     End If
                 Next
             Catch ex2 As Exception
+                bMirrorFailed = True
                 LogWriter.WriteLogAndNotify(sProcName, StringLookup.GetString(676690976) & ex2.Message, False, String.Empty, ex2.ToString)
             End Try
 
@@ -257,16 +268,22 @@ Module JournalMirror
             Loop
 
             'Delete existing rows for NRecord iFromRowNumber before writing the new ones
-            taJrnlRow.DeleteJrnlRowByNRecord(iFromRowNumber)
+            Try
+                taJrnlRow.DeleteJrnlRowByNRecord(iFromRowNumber)
 
-            ' This runs after the delete, so repeating a run for the same NRecord replaces its
-            ' rows instead of duplicating them. Update inserts the rows as Added.
-            taJrnlRow.Update(dtJrnlRow)
+                ' This runs after the delete, so repeating a run for the same NRecord replaces its
+                ' rows instead of duplicating them. Update inserts the rows as Added.
+                taJrnlRow.Update(dtJrnlRow)
+            Catch
+                iStatus = btr.btClose
+                taJrnlRow.Connection.Close()
+                Throw
+            End Try
 
         End If
 
         'Set the last update file time
-        SetLastUpdateTime(sFileName)
+        If Not bMirrorFailed Then SetLastUpdateTime(sFileName)
         'close the file
         iStatus = btr.btClose
         btr = Nothing
@@ -285,7 +302,7 @@ Module JournalMirror
         'copy the table to SQL using bulk insert
         Dim sqlCon As New SqlConnection(Globals.ConnectionString)
         sqlCon.Open()
-        Dim sqlBulk As New SqlBulkCopy(sqlCon.ConnectionString)
+        Dim sqlBulk As New SqlBulkCopy(sqlCon)
         sqlBulk.DestinationTableName = "JrnlRow"
         'build column mapping
         Dim column As DataColumn
@@ -307,6 +324,8 @@ Module JournalMirror
             sqlBulk.WriteToServer(dtSource)
         Catch ex As Exception
             AddLineToLog("error copying to SQL server " & ex.Message)
+            sqlBulk.Close()
+            sqlCon.Close()
             Throw New Exception("error copying to SQL server " & ex.Message)
         End Try
         sqlBulk.Close()

@@ -12,10 +12,13 @@ Friend NotInheritable Class JournalMirrorForm
         Dim count As Integer = JournalGrid.RowCount
         Dim index As Integer = 0
         Dim oRow As JrnlDataSet.DataToMirrorJournalsRow
-        ' Grid rows are matched to the re-read table by position, so the query must return rows in
-        ' the grid's order. It must not return more rows than the grid shows.
-        For Each oRow In oDt
-            oRow.Mirror = JournalGrid.Rows(index).Cells(2).Value
+        ' Grid rows are matched to the re-read table by primary key, so grid order and rows added
+        ' elsewhere since loading do not matter.
+        For Each oGridRow As DataGridViewRow In JournalGrid.Rows
+            Dim oView As DataRowView = TryCast(oGridRow.DataBoundItem, DataRowView)
+            If oView Is Nothing Then Continue For
+            oRow = CType(oDt.Rows.Find(Array.ConvertAll(oDt.PrimaryKey, Function(c) oView.Row(c.ColumnName))), JrnlDataSet.DataToMirrorJournalsRow)
+            If oRow IsNot Nothing Then oRow.Mirror = oGridRow.Cells(2).Value
             index += 1
         Next
         adapter.Update(oDt)

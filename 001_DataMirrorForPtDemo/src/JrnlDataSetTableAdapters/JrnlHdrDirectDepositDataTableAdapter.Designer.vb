@@ -141,19 +141,19 @@ Namespace JrnlDataSetTableAdapters
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM [JrnlHdrDirectDeposit] WHERE (([NRecord] = @Original_NRecord) AND (["& _ 
-                "Index] = @Original_Index) AND (([AccountNumber] = @Original_AccountNumber) OR (["& _ 
-                "AccountNumber] IS NULL AND @Original_AccountNumber IS NULL)) AND (([AllocationMe"& _ 
-                "thod] = @Original_AllocationMethod) OR ([AllocationMethod] IS NULL AND @Original"& _ 
-                "_AllocationMethod IS NULL)) AND (([Amount] = @Original_Amount) OR ([Amount] IS N"& _ 
-                "ULL AND @Original_Amount IS NULL)) AND (([AmtPctToDistribute] = @Original_AmtPct"& _ 
-                "ToDistribute) OR ([AmtPctToDistribute] IS NULL AND @Original_AmtPctToDistribute "& _ 
-                "IS NULL)) AND (([GUID] = @Original_GUID) OR ([GUID] IS NULL AND @Original_GUID I"& _ 
-                "S NULL)) AND (([IsLocked] = @Original_IsLocked) OR ([IsLocked] IS NULL AND @Orig"& _ 
-                "inal_IsLocked IS NULL)) AND (([RoutingNumber] = @Original_RoutingNumber) OR ([Ro"& _ 
-                "utingNumber] IS NULL AND @Original_RoutingNumber IS NULL)) AND (([TransactionCod"& _ 
-                "e] = @Original_TransactionCode) OR ([TransactionCode] IS NULL AND @Original_Tran"& _ 
-                "sactionCode IS NULL)) AND (([DepositCheck] = @Original_DepositCheck) OR ([Deposi"& _ 
-                "tCheck] IS NULL AND @Original_DepositCheck IS NULL)))"
+                "Index] = @Original_Index) AND (([AccountNumber] = @Original_AccountNumber1) OR (["& _ 
+                "AccountNumber] IS NULL AND @Original_AccountNumber = 1)) AND (([AllocationMe"& _ 
+                "thod] = @Original_AllocationMethod1) OR ([AllocationMethod] IS NULL AND @Original"& _ 
+                "_AllocationMethod = 1)) AND (([Amount] = @Original_Amount1) OR ([Amount] IS N"& _ 
+                "ULL AND @Original_Amount = 1)) AND (([AmtPctToDistribute] = @Original_AmtPct"& _ 
+                "ToDistribute1) OR ([AmtPctToDistribute] IS NULL AND @Original_AmtPctToDistribute "& _ 
+                "= 1)) AND (([GUID] = @Original_GUID1) OR ([GUID] IS NULL AND @Original_GUID "& _ 
+                "= 1)) AND (([IsLocked] = @Original_IsLocked1) OR ([IsLocked] IS NULL AND @Orig"& _ 
+                "inal_IsLocked = 1)) AND (([RoutingNumber] = @Original_RoutingNumber1) OR ([Ro"& _ 
+                "utingNumber] IS NULL AND @Original_RoutingNumber = 1)) AND (([TransactionCod"& _ 
+                "e] = @Original_TransactionCode1) OR ([TransactionCode] IS NULL AND @Original_Tran"& _ 
+                "sactionCode = 1)) AND (([DepositCheck] = @Original_DepositCheck1) OR ([Deposi"& _ 
+                "tCheck] IS NULL AND @Original_DepositCheck = 1)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_NRecord", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "NRecord", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Index", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Index", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
@@ -201,18 +201,18 @@ Namespace JrnlDataSetTableAdapters
                 "Amount, [AmtPctToDistribute] = @AmtPctToDistribute, [GUID] = @GUID, [IsLocked] ="& _ 
                 " @IsLocked, [RoutingNumber] = @RoutingNumber, [TransactionCode] = @TransactionCo"& _ 
                 "de, [DepositCheck] = @DepositCheck WHERE (([NRecord] = @Original_NRecord) AND (["& _ 
-                "Index] = @Original_Index) AND (([AccountNumber] = @Original_AccountNumber) OR (["& _ 
+                "Index] = @Original_Index) AND (([AccountNumber] = @Original_AccountNumber1) OR (["& _ 
                 "AccountNumber] IS NULL AND @Original_AccountNumber1 IS NULL)) AND (([Allocation"& _ 
-                "Method] = @Original_AllocationMethod) OR ([AllocationMethod] IS NULL AND @Origin"& _ 
-                "al_AllocationMethod1 IS NULL)) AND (([Amount] = @Original_Amount) OR ([Amount] I"& _ 
+                "Method] = @Original_AllocationMethod1) OR ([AllocationMethod] IS NULL AND @Origin"& _ 
+                "al_AllocationMethod1 IS NULL)) AND (([Amount] = @Original_Amount1) OR ([Amount] I"& _ 
                 "S NULL AND @Original_Amount1 IS NULL)) AND (([AmtPctToDistribute] = @Original_Am"& _ 
-                "tPctToDistribute) OR ([AmtPctToDistribute] IS NULL AND @Original_AmtPctToDistrib"& _ 
-                "ute1 IS NULL)) AND (([GUID] = @Original_GUID) OR ([GUID] IS NULL AND @Original_G"& _ 
-                "UID1 IS NULL)) AND (([IsLocked] = @Original_IsLocked) OR ([IsLocked] IS NULL AND"& _ 
-                " @Original_IsLocked1 IS NULL)) AND (([RoutingNumber] = @Original_RoutingNumber) "& _ 
+                "tPctToDistribute1) OR ([AmtPctToDistribute] IS NULL AND @Original_AmtPctToDistrib"& _ 
+                "ute1 IS NULL)) AND (([GUID] = @Original_GUID1) OR ([GUID] IS NULL AND @Original_G"& _ 
+                "UID1 IS NULL)) AND (([IsLocked] = @Original_IsLocked1) OR ([IsLocked] IS NULL AND"& _ 
+                " @Original_IsLocked1 IS NULL)) AND (([RoutingNumber] = @Original_RoutingNumber1) "& _ 
                 "OR ([RoutingNumber] IS NULL AND @Original_RoutingNumber1 IS NULL)) AND (([Transa"& _ 
-                "ctionCode] = @Original_TransactionCode) OR ([TransactionCode] IS NULL AND @Origi"& _ 
-                "nal_TransactionCode1 IS NULL)) AND (([DepositCheck] = @Original_DepositCheck) OR"& _ 
+                "ctionCode] = @Original_TransactionCode1) OR ([TransactionCode] IS NULL AND @Origi"& _ 
+                "nal_TransactionCode1 IS NULL)) AND (([DepositCheck] = @Original_DepositCheck1) OR"& _ 
                 " ([DepositCheck] IS NULL AND @Original_DepositCheck1 IS NULL)))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@NRecord", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "NRecord", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

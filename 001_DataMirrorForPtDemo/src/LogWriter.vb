@@ -9,7 +9,7 @@ Friend NotInheritable Class LogWriter
     ''' </summary>
     Friend Shared Sub WriteLogAndNotify(ByVal location As String, ByVal message As String, ByVal notifyUser As Boolean, ByVal details As String, ByVal context As String)
 
-        Dim writer As StreamWriter
+        Dim writer As StreamWriter = Nothing
         Dim logFolder, productName, logFileName As String
         Dim currentTime As DateTime = DateTime.Now
         productName = Application.ProductName
@@ -39,6 +39,12 @@ Friend NotInheritable Class LogWriter
         Catch ex As Exception
             MessageBox.Show(StringLookup.GetString(676631898) & location & StringLookup.GetString(676565607) & ex.ToString() & StringLookup.GetString(676565607), productName, MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
+            If writer IsNot Nothing Then
+                Try
+                    writer.Close()
+                Catch
+                End Try
+            End If
             GC.Collect()
         End Try
 
@@ -49,7 +55,7 @@ Friend NotInheritable Class LogWriter
     ''' </summary>
     Friend Shared Sub WriteLogText(ByVal location As String, ByVal text As String)
 
-        Dim writer As StreamWriter
+        Dim writer As StreamWriter = Nothing
         Dim logFolder As String
         Dim currentTime As DateTime = DateTime.Now
         Dim logFileName As String
@@ -69,6 +75,12 @@ Friend NotInheritable Class LogWriter
         Catch ex As Exception
             MessageBox.Show(StringLookup.GetString(676631831) & location & StringLookup.GetString(676565607) & ex.ToString() & StringLookup.GetString(676565607), productName, MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
+            If writer IsNot Nothing Then
+                Try
+                    writer.Close()
+                Catch
+                End Try
+            End If
             GC.Collect()
         End Try
 

@@ -29,6 +29,7 @@ Public Class MirrorControl
     ''' </summary>
     Private adtMirroredData As DataToMirrorTableAdapter = New DataToMirrorTableAdapter
     Private dtMirroredData As DataToMirrorDataTable
+    Private ReadOnly oMirrorLock As New Object
 
     Private iNumFiles As Integer = 0
     Private ptPerformance As PerformanceTimer = New PerformanceTimer
@@ -46,7 +47,9 @@ Public Class MirrorControl
 
             ' Unmanaged memory outside the garbage collector; it is released only through
             ' Marshal.FreeHGlobal.
-            Globals.g_lpIMAGEHLP = System.Runtime.InteropServices.Marshal.AllocHGlobal(33000)
+            If Globals.g_lpIMAGEHLP = IntPtr.Zero Then
+                Globals.g_lpIMAGEHLP = System.Runtime.InteropServices.Marshal.AllocHGlobal(33000)
+            End If
 
             Globals.g_bDataBaseInitialized = False
             Globals.g_bOpen2SelectCompany = False
@@ -643,6 +646,7 @@ Public Class MirrorControl
 
         ' Reloaded on every event so rows reset by ClearAll or changed by sb_UpdateCurrentRow are
         ' seen.
+        SyncLock oMirrorLock
         dtMirroredData = adtMirroredData.GetFilesToMirror()
 
         For Each drMirroredData In dtMirroredData
@@ -679,6 +683,8 @@ Public Class MirrorControl
         End Try
 
         '------------------------------------------------------------------------------------------
+
+        End SyncLock
 
         Globals.LastFileTouchTime = Now
         ' Hit flags are set from the name alone, whether or not the timestamp was newer. Some
@@ -746,6 +752,7 @@ Public Class MirrorControl
 
         '------------------------------------------------------------------------------------------
 
+        SyncLock oMirrorLock
         dtMirroredData = adtMirroredData.GetFilesToMirror()
 
 
@@ -847,6 +854,8 @@ Public Class MirrorControl
         End Try
 
         '------------------------------------------------------------------------------------------
+
+        End SyncLock
 
     End Sub
     ''' <summary>
@@ -1089,6 +1098,7 @@ Public Class MirrorControl
         Globals.g_bCurrentState = nPreviousState
         ChangeCurrentState(3)
 
+        SyncLock oMirrorLock
         dtDataToMirror = adtDataToMirror.GetFilesToMirror()
         For Each drDataToMirror In dtDataToMirror
             drDataToMirror.LastFileMirrorTime = #1/1/1900#
@@ -1102,6 +1112,7 @@ Public Class MirrorControl
         ' Reloads the field so later Update calls from the watcher do not write the old stamps
         ' back over the reset.
         dtMirroredData = adtMirroredData.GetFilesToMirror()
+        End SyncLock
 
         AuditTrailSync.ClearAuditTrailWithRetry()
         AddressSync.ClearAddressTableWithRetry()

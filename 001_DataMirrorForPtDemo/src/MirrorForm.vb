@@ -15,15 +15,18 @@ Friend NotInheritable Class MirrorForm
         Dim maxrows As Integer = 0
         Dim row As DataMirrorForPt_Demo.MirroredDataDataSet.DataToMirrorRow
         talocal.Connection.ConnectionString = DataMirrorForPt_Demo.Globals.ZZZconnection_string
-        ' The reloaded rows take their ticks by position, so the grid must list the same rows in
-        ' the same order.
+        ' Each tick is written to the reloaded row with its grid line's file name, whatever order
+        ' the grid shows.
         Dim localDT As DataMirrorForPt_Demo.MirroredDataDataSet.DataToMirrorDataTable = talocal.GetFilesToMirror
         maxrows = Me.MirrorGrid.RowCount
-        For Each row In localDT
+        For counter = 0 To maxrows - 1
+            If Me.MirrorGrid.Rows(counter).IsNewRow Then Continue For
+            row = CType(CType(Me.MirrorGrid.Rows(counter).DataBoundItem, System.Data.DataRowView).Row, DataMirrorForPt_Demo.MirroredDataDataSet.DataToMirrorRow)
+            row = localDT.FindByFileName(row.FileName)
+            If row Is Nothing Then Continue For
             ' Index 1 is the Mirror column; dragging columns on screen leaves that index
             ' unchanged.
             row.Mirror = Me.MirrorGrid.Rows(counter).Cells(1).Value
-            counter += 1
         Next
 
         talocal.Update(localDT)

@@ -342,6 +342,7 @@ Module MirrorOperations
                             For Each rowCR As Ds_ChangeOrders.Change_OrderRow In drChangeOrders
                                 Dim nChangeOrderIndex As Integer = rowCR.RecordNumber
                                 Dim taChangeOrdersDTL As New Ds_ChangeOrdersTableAdapters.Change_Order_DetailTableAdapter
+                                taChangeOrdersDTL.Connection.ConnectionString = Globals.gConnectionString
                                 taChangeOrdersDTL.DeleteChangeOrderDTLByCORecNo(nChangeOrderIndex)
                             Next
                             taChangeOrders.DeleteChangeOrderByJobIdx(nJobIndex)

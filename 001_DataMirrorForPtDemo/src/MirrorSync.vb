@@ -82,8 +82,8 @@ Module MirrorSync
 
         Try
             ' All clears share one Try. The first one that throws skips every clear after it, the
-            ' message is logged, and the sub still returns normally, so the caller cannot tell
-            ' that some tables kept their rows.
+            ' message is logged, and the exception is passed on, so the caller does not go on
+            ' with tables that kept their rows.
             customerTa.ClearDefaultCustomerData()
             taxTypesTa.ClearDefaultItemTaxTypes()
             payMethodTa.ClearDefaultPayMethod()
@@ -109,8 +109,9 @@ Module MirrorSync
             paymentMethodsTa.ClearPaymentMethods()
         Catch ex As Exception
             AppFunctions.AddLineToLog(StringLookup.GetString(676678042) & ex.Message)
-        End Try
-        ' These closes sit after the Try, so they run whether or not every clear succeeded.
+            Throw
+        Finally
+        ' These closes sit in the Finally, so they run whether or not every clear succeeded.
         customerTa.Connection.Close()
         taxTypesTa.ActiveConnection.Close()
         payMethodTa.Connection.Close()
@@ -157,13 +158,14 @@ Module MirrorSync
         glAccountsTa = Nothing
         jobTa = Nothing
         paymentMethodsTa = Nothing
+        End Try
 
         StatusReporter.ClearWaitAndAddLine("")
     End Sub
 
     ''' <summary>
     ''' ClearDefaultTables has to run before the imports because each import resends the rows its
-    ''' Fill loaded. A failed clear is only logged, and the imports below still run.
+    ''' Fill loaded. A failed clear is logged and passed on, so the imports below do not run.
     ''' </summary>
     Public Sub RefreshAllTables()
         'clears the mirrored tables and refills them all
@@ -242,8 +244,8 @@ Module MirrorSync
         'cycle through the records until all have been loaded
         Dim firstrecord As Boolean = True
         ' The first pass steps to the first record and later passes step to the next one. Each OK
-        ' status adds one row, and EndOfFile is the only way out of the loop. Any other status is
-        ' logged and the next step is tried.
+        ' status adds one row, and EndOfFile ends the loop. Any other status is
+        ' logged and also ends the loop.
         Do
             If firstrecord Then
                 status = bt.btStepFirst(0)
@@ -267,6 +269,7 @@ Module MirrorSync
                 Exit Do
             Else
                 AppFunctions.AddLineToLog(StringLookup.GetString(676678071) & status.ToString)
+                Exit Do
             End If
         Loop
         'now we will update the dataset with the new rows in a batch
@@ -468,13 +471,13 @@ Module MirrorSync
                 'since the statement data table has only one row, the index is always 1
                 sdr.Index = 1
                 sdr.DunningDays1 = .DunningDays(1)
-                sdr.DunningDays2 = .AgingDays(2)
-                sdr.DunningDays3 = .AgingDays(3)
-                sdr.DunningDays4 = .AgingDays(4)
+                sdr.DunningDays2 = .DunningDays(2)
+                sdr.DunningDays3 = .DunningDays(3)
+                sdr.DunningDays4 = .DunningDays(4)
                 sdr.DunningMessage1 = .DunningMessage(1)
-                sdr.DunningMessage2 = .AgingHeading(2)
-                sdr.DunningMessage3 = .AgingHeading(3)
-                sdr.DunningMessage4 = .AgingHeading(4)
+                sdr.DunningMessage2 = .DunningMessage(2)
+                sdr.DunningMessage3 = .DunningMessage(3)
+                sdr.DunningMessage4 = .DunningMessage(4)
                 sdr.FCWarningMessage = .FCWarningMessage
                 sdr.PrintAddress = .PrintAddress
                 sdr.PrintAnyActivity = .PrintAnyActivity
@@ -498,9 +501,9 @@ Module MirrorSync
         Dim sc As New SqlConnection(Globals.SqlConString)
         sc.Open()
 
-        ' The bulk copy is built from the connection string, so it manages its own connection
-        ' rather than using sc.
-        Dim bc As New SqlBulkCopy(sc.ConnectionString)
+        ' The bulk copy writes through the opened sc.
+        Dim bc As New SqlBulkCopy(sc)
+        Try
 
         ' Mappings are added by identical name, so every column of the DataTable has to exist
         ' under the same name in the destination table, or WriteToServer throws.
@@ -540,6 +543,7 @@ Module MirrorSync
         ' dsdt is never filled from SQL here, so only the row built above is sent.
         bc.WriteToServer(dsdt)
 
+        Finally
         bc.Close()
         sc.Close()
 
@@ -550,6 +554,7 @@ Module MirrorSync
         tta.ActiveConnection.Close()
         pta.Connection.Close()
         sta.Connection.Close()
+        End Try
         ' Reached only after all four uploads finish. An early exit or an exception anywhere above
         ' leaves the last update time unchanged.
         AppFunctions.SetLastUpdateTime(filename)
@@ -660,8 +665,9 @@ Module MirrorSync
         Dim sc As New SqlConnection(Globals.SqlConString)
         sc.Open()
 
-        Dim bc As New SqlBulkCopy(sc.ConnectionString)
+        Dim bc As New SqlBulkCopy(sc)
 
+        Try
         'telling the bulk copy what the source and destination names are so it can map the data
         'is neccessary with a datatable, even if source and destination names are identical.
         bc.DestinationTableName = StringLookup.GetString(676678422)
@@ -675,6 +681,7 @@ Module MirrorSync
         ' This only empties the in-memory table after the upload; it does not touch the server.
         drvt.Clear()
 
+        Finally
         bc.Close()
         sc.Close()
 
@@ -682,6 +689,7 @@ Module MirrorSync
         bt = Nothing
         dv = Nothing
         ta.Connection.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -757,6 +765,7 @@ Module MirrorSync
         status = bt2.btOpen(filepath, -2)
         If status <> statusCodes.OK Then
             bt2 = Nothing
+            bt.btClose()
             AppFunctions.AddLineToLog(StringLookup.GetString(676529306) & filename & StringLookup.GetString(676529287) & status)
             Exit Sub
         End If
@@ -797,7 +806,7 @@ Module MirrorSync
                 ' cases.
                 If Globals.Version >= 19 Then
                     'version 19 and later keep the payroll fields in their own file
-                    status = bt3.btOpen(Globals.GlobalDrivePath & StringLookup.GetString(676564225) & tableNames.DefaultPayrollFields, -2)
+                    status = bt3.btOpen(If(Globals.ThisMachineIsNotLive, Globals.GlobalPath, Globals.GlobalDrivePath) & StringLookup.GetString(676564225) & tableNames.DefaultPayrollFields, -2)
                     ' If the payroll fields file fails to open, the status is logged and the
                     ' employee and employer field tables get no new rows. The rest of the employee
                     ' data is still built.
@@ -1068,8 +1077,9 @@ Module MirrorSync
 
         ' A single SqlBulkCopy handles all seven tables, so ColumnMappings is cleared between
         ' them.
-        bc = New SqlBulkCopy(sc.ConnectionString)
+        bc = New SqlBulkCopy(sc)
 
+        Try
         bc.DestinationTableName = StringLookup.GetString(676678629)
         For Each col As DataColumn In drpeet.Columns
             colname = col.ColumnName
@@ -1125,6 +1135,7 @@ Module MirrorSync
         Next
         bc.WriteToServer(drw2ft)
 
+        Finally
         bc.Close()
         sc.Close()
 
@@ -1143,6 +1154,7 @@ Module MirrorSync
         lkta.Connection.Close()
         w2bta.Connection.Close()
         w2fta.Connection.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -1308,8 +1320,9 @@ Module MirrorSync
         Dim sc As New SqlConnection(Globals.SqlConString)
         sc.Open()
 
-        Dim bc As New SqlBulkCopy(sc.ConnectionString)
+        Dim bc As New SqlBulkCopy(sc)
 
+        Try
         bc.DestinationTableName = StringLookup.GetString(676678838)
         For Each col As DataColumn In gd1.Columns
             Dim colname As String = col.ColumnName
@@ -1350,6 +1363,7 @@ Module MirrorSync
         'all data is uploaded, now lets close up shop
         bc.WriteToServer(ac)
 
+        Finally
         bc.Close()
         sc.Close()
 
@@ -1361,6 +1375,7 @@ Module MirrorSync
         ta3.Connection.Close()
         ta4.Connection.Close()
         ta5.Connection.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -1565,8 +1580,9 @@ Module MirrorSync
 
         ' All four Btrieve handles are already closed by this point, so the uploads use only the
         ' in-memory tables.
-        bc = New SqlBulkCopy(sc.ConnectionString)
+        bc = New SqlBulkCopy(sc)
 
+        Try
         bc.DestinationTableName = StringLookup.GetString(676679116)
         For Each col As DataColumn In drdt.Columns
             colname = col.ColumnName
@@ -1598,6 +1614,7 @@ Module MirrorSync
         Next
         bc.WriteToServer(drgat)
 
+        Finally
         bc.Close()
         sc.Close()
 
@@ -1605,6 +1622,7 @@ Module MirrorSync
         plta.Connection.Close()
         smta.Connection.Close()
         glta.Connection.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -1692,8 +1710,9 @@ Module MirrorSync
         Dim sc As New SqlConnection(Globals.SqlConString)
         sc.Open()
 
-        Dim bc As New SqlBulkCopy(sc.ConnectionString)
+        Dim bc As New SqlBulkCopy(sc)
 
+        Try
         bc.DestinationTableName = StringLookup.GetString(676679269)
         For Each col As DataColumn In drjt.Columns
             Dim colname As String = col.ColumnName
@@ -1702,6 +1721,7 @@ Module MirrorSync
 
         bc.WriteToServer(drjt)
 
+        Finally
         bc.Close()
         sc.Close()
 
@@ -1709,5 +1729,6 @@ Module MirrorSync
         bt = Nothing
         dd = Nothing
         ta.Connection.Close()
+        End Try
     End Sub
 End Module

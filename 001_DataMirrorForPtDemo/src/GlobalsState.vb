@@ -677,6 +677,7 @@ Partial Module Globals
     Public g_blnUpdateAuditTrail As Boolean
     Public g_blnUpdateBomHistory As Boolean
     Public g_blnUpdateBomItems As Boolean
+    Public g_blnUpdateBudgets As Boolean
     Public g_blnUpdateCashBook As Boolean
     Public g_blnUpdateCosts As Boolean
     Public g_blnUpdateCustomer As Boolean

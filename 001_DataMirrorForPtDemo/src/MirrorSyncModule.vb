@@ -5,17 +5,19 @@ Friend Module MirrorSyncModule
 		'Updates the database for every record in every mirrored file regardless of WriteDate
 
 		Dim strProcedure As String = StringLookup.GetString(676684727)
+		Dim g_intPrevUpdateSpeed As Int16 = g_intUpdateSpeed
 
 		Try
 
 			Dim DataMirrorDA As New MirroredDataDataSetTableAdapters.DataToMirrorTableAdapter
 			DataMirrorDA.Connection.ConnectionString = g_MirroredDataDBConnStr
 
-			' The in-progress flag and update speed are restored at the end of the Try block.
+			' The in-progress flag and update speed are restored at the end of the Try block, or in
+			' the Catch block when a step outside the per-file handlers fails.
 			g_blnUpdateInProgress = True
 
 			' The current speed is saved so it can be restored once every file has been processed.
-			Dim g_intPrevUpdateSpeed As Int16 = g_intUpdateSpeed
+			g_intPrevUpdateSpeed = g_intUpdateSpeed
 			g_intUpdateSpeed = 3
 			' Lets pending window messages run so the changed state is picked up before the long
 			' loop starts.
@@ -138,7 +140,7 @@ Friend Module MirrorSyncModule
 							Try
 								BudgetSync.ExportBudgetsToServer()
 
-								g_blnUpdateAttachments = False
+								g_blnUpdateBudgets = False
 
 								SetLastUpdateTime(StringLookup.GetString(676470165))
 
@@ -515,6 +517,8 @@ Friend Module MirrorSyncModule
 		Catch ex As Exception
 
 			' Catches only failures outside the per-file handlers, such as loading the file list.
+			g_blnUpdateInProgress = False
+			g_intUpdateSpeed = g_intPrevUpdateSpeed
 			LogWriter.WriteLogAndNotify(strProcedure, ex.Message, SettingsAccess.AppSettings.bDisplayMessages, String.Empty, ex.ToString)
 
 		End Try
@@ -525,7 +529,7 @@ Friend Module MirrorSyncModule
 	''' <summary>
 	''' Re-runs the customer, journal header and line item readers for files marked Mirror, passing
 	''' arguments that differ from those used in SyncMirroredFiles. There is no handler here, so an
-	''' exception from a reader reaches the caller.
+	''' exception from a reader reaches the caller after the in-progress flag and speed are restored.
 	''' </summary>
 	Friend Sub RefreshMirroredReaders()
 
@@ -533,6 +537,7 @@ Friend Module MirrorSyncModule
 
 		Dim g_intPrevUpdateSpeed As Int16 = g_intUpdateSpeed
 		g_intUpdateSpeed = 3
+		Try
 		Application.DoEvents()
 		AddLineToLog(StringLookup.GetString(676469640))
 		AddLineToLog(StringLookup.GetString(676633054))
@@ -554,8 +559,10 @@ Friend Module MirrorSyncModule
 
 		AddLineToLog(StringLookup.GetString(676633010))
 
+		Finally
 		g_blnUpdateInProgress = False
 		g_intUpdateSpeed = g_intPrevUpdateSpeed
+		End Try
 		Application.DoEvents()
 
 	End Sub

@@ -258,7 +258,7 @@ Partial Public Class MirroredDataDataSet
             Me._agingHeading1Column.MaxLength = 15
             Me._agingHeading2Column.MaxLength = 15
             Me._agingHeading3Column.MaxLength = 15
-            Me._agingHeading4Column.MaxLength = 150
+            Me._agingHeading4Column.MaxLength = 15
             Me._guidColumn.MaxLength = 39
             Me._lastPONumberColumn.MaxLength = 200
             Me._nextCheckColumn.MaxLength = 20

@@ -219,19 +219,19 @@ Namespace MirroredDataDataSetTableAdapters
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "DELETE FROM ChartPurgeData"
-            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "DELETE FROM ChartPurgeData WHERE ([Index] = @Index)"
-            Me._commandCollection(2).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Index", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(3).Connection = Me.Connection
             Me._commandCollection(3).CommandText = "SELECT [Index], [JournalID], [HasPurgedTrx], [PurgedBalanceDebit], [PurgedBalance"& _ 
                 "Credit], [PurgedBalanceNet] FROM dbo.ChartPurgeData WHERE ([Index] = @Index)"
-            Me._commandCollection(3).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Index", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
@@ -305,16 +305,16 @@ Namespace MirroredDataDataSetTableAdapters
                 Me.Adapter.DeleteCommand.Parameters(2).Value = CType(1,Object)
                 Me.Adapter.DeleteCommand.Parameters(3).Value = Global.System.DBNull.Value
             End If
-            If (Original_PurgedBalanceCredit.HasValue = true) Then
+            If (Original_PurgedBalanceDebit.HasValue = true) Then
                 Me.Adapter.DeleteCommand.Parameters(4).Value = CType(0,Object)
-                Me.Adapter.DeleteCommand.Parameters(5).Value = CType(Original_PurgedBalanceCredit.Value,Double)
+                Me.Adapter.DeleteCommand.Parameters(5).Value = CType(Original_PurgedBalanceDebit.Value,Double)
             Else
                 Me.Adapter.DeleteCommand.Parameters(4).Value = CType(1,Object)
                 Me.Adapter.DeleteCommand.Parameters(5).Value = Global.System.DBNull.Value
             End If
-            If (Original_PurgedBalanceDebit.HasValue = true) Then
+            If (Original_PurgedBalanceCredit.HasValue = true) Then
                 Me.Adapter.DeleteCommand.Parameters(6).Value = CType(0,Object)
-                Me.Adapter.DeleteCommand.Parameters(7).Value = CType(Original_PurgedBalanceDebit.Value,Double)
+                Me.Adapter.DeleteCommand.Parameters(7).Value = CType(Original_PurgedBalanceCredit.Value,Double)
             Else
                 Me.Adapter.DeleteCommand.Parameters(6).Value = CType(1,Object)
                 Me.Adapter.DeleteCommand.Parameters(7).Value = Global.System.DBNull.Value
@@ -353,13 +353,13 @@ Namespace MirroredDataDataSetTableAdapters
             Else
                 Me.Adapter.InsertCommand.Parameters(2).Value = Global.System.DBNull.Value
             End If
-            If (PurgedBalanceCredit.HasValue = true) Then
-                Me.Adapter.InsertCommand.Parameters(3).Value = CType(PurgedBalanceCredit.Value,Double)
+            If (PurgedBalanceDebit.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(3).Value = CType(PurgedBalanceDebit.Value,Double)
             Else
                 Me.Adapter.InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
             End If
-            If (PurgedBalanceDebit.HasValue = true) Then
-                Me.Adapter.InsertCommand.Parameters(4).Value = CType(PurgedBalanceDebit.Value,Double)
+            If (PurgedBalanceCredit.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(4).Value = CType(PurgedBalanceCredit.Value,Double)
             Else
                 Me.Adapter.InsertCommand.Parameters(4).Value = Global.System.DBNull.Value
             End If
@@ -395,13 +395,13 @@ Namespace MirroredDataDataSetTableAdapters
             Else
                 Me.Adapter.UpdateCommand.Parameters(2).Value = Global.System.DBNull.Value
             End If
-            If (PurgedBalanceCredit.HasValue = true) Then
-                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(PurgedBalanceCredit.Value,Double)
+            If (PurgedBalanceDebit.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(PurgedBalanceDebit.Value,Double)
             Else
                 Me.Adapter.UpdateCommand.Parameters(3).Value = Global.System.DBNull.Value
             End If
-            If (PurgedBalanceDebit.HasValue = true) Then
-                Me.Adapter.UpdateCommand.Parameters(4).Value = CType(PurgedBalanceDebit.Value,Double)
+            If (PurgedBalanceCredit.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(4).Value = CType(PurgedBalanceCredit.Value,Double)
             Else
                 Me.Adapter.UpdateCommand.Parameters(4).Value = Global.System.DBNull.Value
             End If
@@ -419,16 +419,16 @@ Namespace MirroredDataDataSetTableAdapters
                 Me.Adapter.UpdateCommand.Parameters(8).Value = CType(1,Object)
                 Me.Adapter.UpdateCommand.Parameters(9).Value = Global.System.DBNull.Value
             End If
-            If (Original_PurgedBalanceCredit.HasValue = true) Then
+            If (Original_PurgedBalanceDebit.HasValue = true) Then
                 Me.Adapter.UpdateCommand.Parameters(10).Value = CType(0,Object)
-                Me.Adapter.UpdateCommand.Parameters(11).Value = CType(Original_PurgedBalanceCredit.Value,Double)
+                Me.Adapter.UpdateCommand.Parameters(11).Value = CType(Original_PurgedBalanceDebit.Value,Double)
             Else
                 Me.Adapter.UpdateCommand.Parameters(10).Value = CType(1,Object)
                 Me.Adapter.UpdateCommand.Parameters(11).Value = Global.System.DBNull.Value
             End If
-            If (Original_PurgedBalanceDebit.HasValue = true) Then
+            If (Original_PurgedBalanceCredit.HasValue = true) Then
                 Me.Adapter.UpdateCommand.Parameters(12).Value = CType(0,Object)
-                Me.Adapter.UpdateCommand.Parameters(13).Value = CType(Original_PurgedBalanceDebit.Value,Double)
+                Me.Adapter.UpdateCommand.Parameters(13).Value = CType(Original_PurgedBalanceCredit.Value,Double)
             Else
                 Me.Adapter.UpdateCommand.Parameters(12).Value = CType(1,Object)
                 Me.Adapter.UpdateCommand.Parameters(13).Value = Global.System.DBNull.Value

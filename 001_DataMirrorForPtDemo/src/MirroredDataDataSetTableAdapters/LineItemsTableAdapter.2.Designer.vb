@@ -50,7 +50,7 @@ Namespace MirroredDataDataSetTableAdapters
             Me._commands(4) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commands(4).Connection = Me.Connection
             Me._commands(4).CommandText = "select * from LineItems where ID  = @ID"
-            Me._commands(4).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commands(4).CommandType = Global.System.Data.CommandType.Text
             Me._commands(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commands(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ID", Global.System.Data.SqlDbType.[Char], 20, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             

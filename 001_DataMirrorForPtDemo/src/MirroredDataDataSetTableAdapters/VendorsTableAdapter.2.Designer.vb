@@ -17,7 +17,7 @@ Namespace MirroredDataDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitCommands()
-            Me._commands = New Global.System.Data.SqlClient.SqlCommand(6) {}
+            Me._commands = New Global.System.Data.SqlClient.SqlCommand(7) {}
             Me._commands(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commands(0).Connection = Me.Connection
             Me._commands(0).CommandText = "SELECT VendorIDX, VendorID, VendorName, CurrentVendor" & _ 
@@ -52,6 +52,12 @@ Namespace MirroredDataDataSetTableAdapters
             Me._commands(5).CommandType = Global.System.Data.CommandType.StoredProcedure
             Me._commands(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commands(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@VendorID", Global.System.Data.SqlDbType.[Char], 20, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commands(7) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commands(7).Connection = Me.Connection
+            Me._commands(7).CommandText = "SELECT VendorIDX, VendorID, VendorName, CurrentVendor" & _ 
+                " FROM dbo.Vendors WHERE VendorID = @VendorID"
+            Me._commands(7).CommandType = Global.System.Data.CommandType.Text
+            Me._commands(7).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@VendorID", Global.System.Data.SqlDbType.[Char], 20, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commands(6) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commands(6).Connection = Me.Connection
             Me._commands(6).CommandText = Global.StringLookup.GetString(676720681)
@@ -89,11 +95,11 @@ Namespace MirroredDataDataSetTableAdapters
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
         Public Overloads Overridable Function GetVendorByID(ByVal VendorID As String) As MirroredDataDataSet.VendorsDataTable
-            Me.Adapter.SelectCommand = Me.CommandCollection(5)
+            Me.Adapter.SelectCommand = Me.CommandCollection(7)
             If (VendorID Is Nothing) Then
-                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(1).Value = CType(VendorID,String)
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(VendorID,String)
             End If
             Dim dataTable As MirroredDataDataSet.VendorsDataTable = New MirroredDataDataSet.VendorsDataTable()
             Me.Adapter.Fill(dataTable)

@@ -8,7 +8,8 @@ Module JournalSerialImporter
 
 
     ''' <summary>
-    ''' A failed clear is only logged, and the import that called it carries on.
+    ''' A failed clear is only logged; the import that called it then finds the rows still there and
+    ''' stops.
     ''' </summary>
     Public Sub ClearJournalSerialNumbers()
 
@@ -45,6 +46,7 @@ Module JournalSerialImporter
         Dim fn As String
         fn = "JrnlSNo"
         Dim updRcdCt As Integer
+        Dim copyFailed As Boolean = False
 
         stat = 0
         updRcdCt = 0
@@ -89,12 +91,21 @@ Module JournalSerialImporter
             Catch ex As Exception
                 AppFunctions.AddLineToLog("fill error: " & ex.Message)
             End Try
+            ' Rows still present mean the clear did not happen, so nothing is copied.
+            If qdata.Rows.Count > 0 Then
+                stat = btrJSN.btClose
+                btrJSN = Nothing
+                jsnRecord = Nothing
+                jsnTad.Connection.Close()
+                StatusReporter.SetMDFStatusLabel(String.Empty)
+                Exit Sub
+            End If
 
             addnew = True
             StatusReporter.SetProgressBarMaximum(btrJSN.NumberOfRecords - 1)
         Else
             ' The key is the number as text with "*" appended.
-            btrJSN.SetKeyString(CStr(jsnum) & "*", Len(jsnum) + 1, 0)
+            btrJSN.SetKeyString(CStr(jsnum) & "*", Len(CStr(jsnum)) + 1, 0)
             stat = btrJSN.btGetEqual(0, 0)
             ' Any status other than OK exits without writing to SQL.
             If stat <> bt.OK Then
@@ -188,7 +199,16 @@ Module JournalSerialImporter
 
             Dim sourceConnectionString As String = Globals.msSqlConnString
             Dim connection As SqlConnection = New SqlConnection(sourceConnectionString)
-            connection.Open()
+            Try
+                connection.Open()
+            Catch
+                stat = btrJSN.btClose
+                btrJSN = Nothing
+                jsnRecord = Nothing
+                jsnTad.Connection.Close()
+                StatusReporter.SetMDFStatusLabel(String.Empty)
+                Throw
+            End Try
             Dim bulkCopy As SqlBulkCopy = New SqlBulkCopy(connection.ConnectionString)
             bulkCopy.DestinationTableName = "JobSerialNo"
 
@@ -199,10 +219,11 @@ Module JournalSerialImporter
             Next
 
             Try
-                ' A failed bulk copy is only logged. The last update time below is still recorded.
+                ' A failed bulk copy is logged, and the last update time below is then not recorded.
                 bulkCopy.WriteToServer(qdata)
             Catch ex As Exception
                 AppFunctions.AddLineToLog(ex.Message)
+                copyFailed = True
             End Try
 
             If stat <> bt.EndOfFile Then
@@ -221,7 +242,7 @@ Module JournalSerialImporter
         jsnTad.Connection.Close()
 
         StatusReporter.SetMDFStatusLabel(String.Empty)
-        AppFunctions.SetLastUpdateTime(fn)
+        If Not copyFailed Then AppFunctions.SetLastUpdateTime(fn)
     End Sub
 
 End Module
@@ -478,12 +499,13 @@ GetNextRcd:
 
             Catch ex As Exception
                 AppFunctions.AddLineToLog("Update Error  " & ex.Message)
+                If index = "-1" Then stat = btrEvtLg.btStepNext(0) Else stat = bt.EndOfFile
             End Try
         Loop
 
         Try
             ' Writes the final partial batch.
-            If updRcdCt > 0 Then
+            If updRcdCt > 0 AndAlso index = "-1" Then
                 UpdateEventLogQuery(qdata)
             End If
         Catch ex As Exception

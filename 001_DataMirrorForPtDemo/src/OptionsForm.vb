@@ -53,7 +53,7 @@ Friend NotInheritable Class OptionsForm
 
     Private Sub FirstNumberTextBox_TextChanged(sender As Object, e As System.EventArgs) Handles FirstNumberTextBox.TextChanged
         If Globals.loadingScreen Then Return
-        If IsNumeric(FirstNumberTextBox.Text) Then
+        If IsNumeric(FirstNumberTextBox.Text) AndAlso FitsInteger(FirstNumberTextBox.Text) Then
             actionOptions = True
         Else
             MsgBox("Value must be a number.")
@@ -65,7 +65,7 @@ Friend NotInheritable Class OptionsForm
 
     Private Sub SecondNumberTextBox_TextChanged(sender As Object, e As System.EventArgs) Handles SecondNumberTextBox.TextChanged
         If Globals.loadingScreen Then Return
-        If IsNumeric(SecondNumberTextBox.Text) Then
+        If IsNumeric(SecondNumberTextBox.Text) AndAlso FitsInteger(SecondNumberTextBox.Text) Then
             actionOptions = True
         Else
             MsgBox("Value must be a number.")
@@ -83,7 +83,7 @@ Friend NotInheritable Class OptionsForm
             ' TrimEnd drops trailing spaces and line breaks, which the multiline box allows.
             Globals.ELVOTIA_Mirror_Folder = FolderPathTextBox.Text.ToString.TrimEnd
             ' IsNumeric accepts "12.5", which CInt rounds to 12. A value outside the Int32 range
-            ' passes IsNumeric but throws here.
+            ' is rejected when typed, so it does not reach here.
             Globals.Grid_Col_Len = CInt(FirstNumberTextBox.Text.ToString)
             Globals.Grid_Alert_Minutes = CInt(SecondNumberTextBox.Text.ToString)
 
@@ -115,4 +115,13 @@ Friend NotInheritable Class OptionsForm
     Private Sub FlagThreeCheckBox_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles FlagThreeCheckBox.CheckedChanged
         AppSettings.include_MirrorRunBuildScript = FlagThreeCheckBox.Checked
     End Sub
+
+    Private Shared Function FitsInteger(text As String) As Boolean
+        Try
+            Dim value As Integer = CInt(text)
+            Return True
+        Catch ex As OverflowException
+            Return False
+        End Try
+    End Function
 End Class

@@ -132,6 +132,8 @@ Friend NotInheritable Class PayTypeImporter
                     If NextStatement = "GetFirst" Then
                         StatusReporter.UpdateProgressBar(GenericRowCount - 1)
                         result = BtrievePayType.btStepNext(0)
+                    Else
+                        result = BtrieveStatusCodes.EndOfFile
                     End If
                 Loop
                 ' The loop stops on any status other than OK; only EndOfFile counts as a normal
@@ -159,6 +161,7 @@ Friend NotInheritable Class PayTypeImporter
                 sc.Open()
 
                 Dim bulkCopy As New SqlBulkCopy(sc.ConnectionString)
+                Try
                 bulkCopy.DestinationTableName = "PAYROLL_PayTypes"
                 Dim bulkCopy_columnname As String
                 ' Columns are mapped by name, so every MySource column name must exist in
@@ -174,9 +177,11 @@ Friend NotInheritable Class PayTypeImporter
 
                 If result <> BtrieveStatusCodes.EndOfFile Then MySource.Clear()
 
+                Finally
                 bulkCopy.Close()
 
                 sc.Close()
+                End Try
 
             End If
 
@@ -187,6 +192,7 @@ Friend NotInheritable Class PayTypeImporter
         Catch ex As Exception
             AppFunctions.AddLineToLog("EXCEPTION: " & ex.Message)
             LogWriter.WriteLogAndNotify(ProcessName, ex.Message, SettingsAccess.AppSettings.bDisplayMessages, String.Empty, ex.ToString)
+            result = BtrievePayType.btClose()
 
         Finally
             BtrievePayType = Nothing

@@ -227,6 +227,7 @@ Public Module Routines_for_Customers
             Case False
 
                 While iStat = oPublicDef.OK
+                    Dim bStepped As Boolean = False
 
                     Try
 
@@ -273,10 +274,11 @@ Public Module Routines_for_Customers
                             Call StatusReporter.sbIncrementProgressBar(iCtr2 - 1)
 
                             iStat = oBtrv.btStepNext(0)
+                            bStepped = True
 
-                            ' Writes to SQL Server every 1000 customers and once more at end
-                            ' of file. This keeps the in-memory tables to at most one batch.
-                            If iStat = oPublicDef.EndOfFile Or iCounter >= 1000 Then
+                            ' Writes to SQL Server every 1000 customers and once more when
+                            ' reading stops. This keeps the in-memory tables to at most one batch.
+                            If iStat <> oPublicDef.OK Or iCounter >= 1000 Then
 
                                 iCounter = 0
 
@@ -289,6 +291,7 @@ Public Module Routines_for_Customers
 
                                 Dim bcCustomerItems As SqlClient.SqlBulkCopy
                                 bcCustomerItems = New SqlClient.SqlBulkCopy(tSqlConnection.ConnectionString)
+                                Try
                                 bcCustomerItems.DestinationTableName = "Customers"
 
                                 ' Columns are mapped by name, so column order in the SQL table
@@ -322,11 +325,12 @@ Public Module Routines_for_Customers
 
                                 End If
 
-                                bcCustomerItems.Close()
-
                                 If iStat <> oPublicDef.EndOfFile Then tCustomers.Clear()
 
+                                Finally
+                                bcCustomerItems.Close()
                                 tSqlConnection.Close()
+                                End Try
                             End If
                         Else
                             ' A single customer makes exactly one pass through the loop;
@@ -337,6 +341,10 @@ Public Module Routines_for_Customers
 
                     Catch ex As Exception
                         Call AddLineToLog("Error Reading Customer Records: " & ex.Message)
+                        ' A record that failed before the step is skipped, so the loop moves on.
+                        If Not bStepped Then
+                            If CustomerID = "ALL" Then iStat = oBtrv.btStepNext(0) Else iStat = oPublicDef.EndOfFile
+                        End If
                     End Try
                 End While
 
@@ -410,6 +418,9 @@ Public Module Routines_for_Customers
                     ' A read error stops the sync before any local row is added or deleted.
                     If iStat <> oPublicDef.EndOfFile Then
                         Call AddLineToLog("Error getting next customer record in YEAR. Error: " & iStat.ToString)
+                        iStat = oBtrv.btClose()
+                        taCustomers.Connection.Close()
+                        taCustomersHistory.Connection.Close()
                         Exit Sub
                     End If
 
@@ -475,6 +486,9 @@ Public Module Routines_for_Customers
                 Catch ex As Exception
                     Call AddLineToLog("Error Bulk Updating customers.")
                     MessageBox.Show("Error Bulk Updating customers. " & vbCrLf & " Error: " & ex.Message & vbCrLf & "CustomerID: " & CustID, "Database Error")
+                    iStat = oBtrv.btClose()
+                    taCustomers.Connection.Close()
+                    taCustomersHistory.Connection.Close()
                     Exit Sub
                 End Try
         End Select

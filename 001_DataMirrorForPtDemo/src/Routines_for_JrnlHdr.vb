@@ -228,6 +228,7 @@ Public Module Routines_for_JrnlHdr
                             Throw New Exception("Unable to open database file: " & sTableName & " Error: " & aStatus)
                         End If
                         aldJH.Initialize(aldbtf.ThreadIndex)
+                        aldbtf.SetKeyInt32(iRecNum, 0)
                     Loop
 
                     ' A record still not found after the retries, or any other read error, throws.
@@ -444,7 +445,7 @@ Public Module Routines_for_JrnlHdr
                                 Dim conn As SqlConnection
                                 conn = New SqlConnection(MirrorDBConnectString)
                                 conn.Open()
-                                Dim bulkCopy As New SqlBulkCopy(conn.ConnectionString)
+                                Dim bulkCopy As New SqlBulkCopy(conn)
 
                                 bulkCopy.DestinationTableName = "dbo.JrnlHdr"
                                 ' Columns are mapped by name, so every column of the JrnlHdr
@@ -461,13 +462,15 @@ Public Module Routines_for_JrnlHdr
                                 Catch ex As Exception
                                     sStatus = "Table Update Error on: " & dt.Count & " Error: " & ex.Message
                                     AppFunctions.AddLineToLog(App_MirrorFileAccessError & sStatus)
+                                    bulkCopy.Close()
+                                    conn.Close()
                                     Throw New Exception(sStatus)
                                 End Try
                                 ' Close the connection.
                                 If aStatus <> aldbts.EndOfFile Then dt.Clear()
                                 bulkCopy.Close()
 
-                                bulkCopy = New SqlBulkCopy(conn.ConnectionString)
+                                bulkCopy = New SqlBulkCopy(conn)
 
                                 If bJournalDocumentImages Then
                                     If sJrnl = 0 Then
@@ -501,6 +504,9 @@ Public Module Routines_for_JrnlHdr
                                 StatusReporter.AddLineToGUI("Mirror Journal Rows for journal number: " & CShort(sJrnl))
                             End If
                         Loop
+                        If aStatus <> aldbts.EndOfFile Then
+                            Throw New Exception("Unable to read next transaction of JrnlHdr error: " & aStatus)
+                        End If
                     Catch e As Exception
                         AppFunctions.AddLineToLog("Mirror Journal Header - error updating table for journal: " & sJrnl & " Error: " & e.Message)
                         Throw New Exception("Mirror Journal Header - error updating table for journal: " & sJrnl & " Error: " & e.Message)
@@ -553,7 +559,7 @@ Public Module Routines_for_JrnlHdr
 
                     If bJournalDocumentImages Then
                         'save off DD in file JrnlHdrDirectDepositData
-                        If (sJrnl = 0) Then  'only insert for Jrnl from 0 stack
+                        If (aldJH.JournalID = 0) Then  'only insert for Jrnl from 0 stack
                             Try
                                 ' The old direct-deposit rows for this NRecord are removed first,
                                 ' so the four new slots replace them instead of duplicating.

@@ -2,16 +2,20 @@ Imports System.Data.SqlClient
 
 Module TaxAuthoritySync
 
+    Private clearTaxAuthoritiesFailed As Boolean
+
     Sub ClearTaxAuthorityTable()
         Dim dta As DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.TaxAuthoritiesTableAdapter = New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.TaxAuthoritiesTableAdapter
         dta.Connection.ConnectionString = DataMirrorForPt_Demo.Globals.SqlConnectionString
 
         StatusReporter.SubStatus2("TaxAuthorities")
+        clearTaxAuthoritiesFailed = False
 
         Try
-            ' A failure is only logged and not rethrown, so the full reload still goes on.
+            ' A failure is logged and not rethrown; the full reload checks the flag and stops.
             dta.ClearTaxAuthorities()
         Catch ex As Exception
+            clearTaxAuthoritiesFailed = True
             DataMirrorForPt_Demo.AppFunctions.AddLineToLog("TaxAuthorities: clearing: " & ex.Message)
         End Try
         dta.Connection.Close()
@@ -83,6 +87,13 @@ Module TaxAuthoritySync
             ' The table is cleared only once the file is known to hold at least one record. An
             ' empty file leaves the SQL table as it was.
             ClearTaxAuthorityTable()
+            If clearTaxAuthoritiesFailed Then
+                iStatus = bts.btClose()
+                bts = Nothing
+                re = Nothing
+                dta.Connection.Close()
+                Exit Sub
+            End If
 
             StatusReporter.SubStatus2("TaxAuthorities: " & bts.NumberOfRecords & " to process.")
             DataMirrorForPt_Demo.AppFunctions.AddLineToLog("TaxAuthorities: " & bts.NumberOfRecords & " to process.")
@@ -169,11 +180,15 @@ Module TaxAuthoritySync
             If iStatus <> MiscFuncs.EndOfFile Then
                 StatusReporter.ResetProgressBar()
                 DataMirrorForPt_Demo.AppFunctions.AddLineToLog("TaxAuthorities: Error reading file, Error = " & iStatus.ToString())
+                bts.btClose()
+                dta.Connection.Close()
                 Exit Sub
             End If
         Else
             StatusReporter.ResetProgressBar()
             DataMirrorForPt_Demo.AppFunctions.AddLineToLog("TaxAuthorities: Error reading first record, Error = " & iStatus.ToString())
+            bts.btClose()
+            dta.Connection.Close()
             Exit Sub
         End If
 
@@ -184,21 +199,29 @@ Module TaxAuthoritySync
 
         If TaxAuthorityID = PICK_FIRST_ALWAYS Then
             conn = New SqlConnection(DataMirrorForPt_Demo.Globals.SqlConnectionString)
-            conn.Open()
-            Dim bulkCopy As SqlBulkCopy = New SqlBulkCopy(conn.ConnectionString)
-            bulkCopy.DestinationTableName = "TaxAuthorities"
-            ' Columns are mapped by name, so column order need not match the SQL table. Every
-            ' DataTable column must exist there.
-            For Each col As DataColumn In tbl.Columns
-                ColumnName = col.ColumnName
-                bulkCopy.ColumnMappings.Add(ColumnName, ColumnName)
-            Next
-            bulkCopy.WriteToServer(tbl)
-            If iStatus <> MiscFuncs.EndOfFile Then
-                tbl.Clear()
-            End If
-            bulkCopy.Close()
-            conn.Close()
+            Try
+                conn.Open()
+                Using bulkCopy As SqlBulkCopy = New SqlBulkCopy(conn.ConnectionString)
+                    bulkCopy.DestinationTableName = "TaxAuthorities"
+                    ' Columns are mapped by name, so column order need not match the SQL table. Every
+                    ' DataTable column must exist there.
+                    For Each col As DataColumn In tbl.Columns
+                        ColumnName = col.ColumnName
+                        bulkCopy.ColumnMappings.Add(ColumnName, ColumnName)
+                    Next
+                    bulkCopy.WriteToServer(tbl)
+                    If iStatus <> MiscFuncs.EndOfFile Then
+                        tbl.Clear()
+                    End If
+                    bulkCopy.Close()
+                End Using
+            Catch ex As Exception
+                bts.btClose()
+                dta.Connection.Close()
+                Throw
+            Finally
+                conn.Close()
+            End Try
         Else
             dta.Update(tbl)
         End If

@@ -1,5 +1,7 @@
 Module TaxCodeSync
 
+    Private clearTaxCodesFailed As Boolean
+
     ''' <summary>
     ''' Clear out all the TaxCode data
     ''' </summary>
@@ -9,9 +11,11 @@ Module TaxCodeSync
         Dim taxcodeTA As New MirroredDataDataSetTableAdapters.TaxCodesTableAdapter
         taxcodeTA.Connection.ConnectionString = Globals.sqlServerConnectionString
         StatusReporter.PrintToMainStatusLine("Updating Tax Codes table...")
+        clearTaxCodesFailed = False
         Try
             taxcodeTA.ClearTaxCodes()
         Catch ex As Exception
+            clearTaxCodesFailed = True
             AppFunctions.AddLineToLog("Error Clearing Tax Codes Table: " & ex.Message)
         End Try
         taxcodeTA.Connection.Close()
@@ -67,6 +71,13 @@ Module TaxCodeSync
                 Exit Sub
             End If
             ClearTaxCodes()
+            If clearTaxCodesFailed Then
+                rv = btr.btClose()
+                btr = Nothing
+                mc = Nothing
+                taxcodeTA.Connection.Close()
+                Exit Sub
+            End If
             AppFunctions.AddLineToLog("Adding " & btr.NumberOfRecords & " records.")
             StatusReporter.PrintToMainStatusLine("Adding " & btr.NumberOfRecords & " records.")
             taxcodeTA.FillTaxCodes(cdt)
@@ -158,17 +169,24 @@ Module TaxCodeSync
             Dim sourceConnection As New Data.SqlClient.SqlConnection(Globals.sqlServerConnectionString)
             sourceConnection.Open()
             Dim bulkCopy As New Data.SqlClient.SqlBulkCopy(sourceConnection.ConnectionString)
-            bulkCopy.DestinationTableName = "TaxCode"
-            For Each cCol As Data.DataColumn In cdt.Columns
-                Dim col As String = cCol.ColumnName
-                bulkCopy.ColumnMappings.Add(col, col)
-            Next
-            bulkCopy.WriteToServer(cdt)
-            If rv <> bts.EndOfFile Then
-                cdt.Clear()
-            End If
-            bulkCopy.Close()
-            sourceConnection.Close()
+            Try
+                bulkCopy.DestinationTableName = "TaxCode"
+                For Each cCol As Data.DataColumn In cdt.Columns
+                    Dim col As String = cCol.ColumnName
+                    bulkCopy.ColumnMappings.Add(col, col)
+                Next
+                bulkCopy.WriteToServer(cdt)
+                If rv <> bts.EndOfFile Then
+                    cdt.Clear()
+                End If
+            Catch
+                btr.btClose()
+                taxcodeTA.Connection.Close()
+                Throw
+            Finally
+                bulkCopy.Close()
+                sourceConnection.Close()
+            End Try
         Else
             taxcodeTA.Update(cdt)
         End If

@@ -3,6 +3,8 @@ Imports System.Data.SqlClient
 
 Module TaxTableImporter
 
+    Private blnTaxTablesCleared As Boolean
+
     '============================================================================================================================
     Public Sub ClearTaxTables()
 
@@ -19,12 +21,15 @@ Module TaxTableImporter
 
         StatusReporter.SetStatus("Deleting data from the Tax Tables...")
 
+        blnTaxTablesCleared = False
+
         Try
 
             daTaxTable.ClearTaxTable()
             ' Both deletes share one Try. If the header delete throws, the detail delete is
             ' skipped and a single log entry covers both.
             daTaxTableDetail.ClearTaxTableDetail()
+            blnTaxTablesCleared = True
 
         Catch ex As Exception
 
@@ -75,9 +80,9 @@ Module TaxTableImporter
         '==========================================================================================================================
         '==========================================================================================================================
 
-        Dim Connection As SqlClient.SqlConnection
+        Dim Connection As SqlClient.SqlConnection = Nothing
 
-        Dim theBulkCopy As SqlClient.SqlBulkCopy
+        Dim theBulkCopy As SqlClient.SqlBulkCopy = Nothing
 
         Dim colName As String
 
@@ -141,10 +146,12 @@ Module TaxTableImporter
 
             ReturnFromPvdata = pvData.btStepFirst(0)
 
-            If ReturnFromPvdata = bts.EndOfFile Then
+            If Not ReturnFromPvdata = bts.OK Then
 
-                'The data file is empty. Close the Tax_Table file, set Btrieve structure to nothing,
+                'The data file is empty or unreadable. Close the Tax_Table file, set Btrieve structure to nothing,
                 'and exit the procedure.
+
+                If Not ReturnFromPvdata = bts.EndOfFile Then AddLineToLog("Btrieve Error " & strDataFile & " " & ReturnFromPvdata)
 
                 ReturnFromPvdata = pvData.btClose()
                 pvData = Nothing
@@ -159,6 +166,14 @@ Module TaxTableImporter
                 'into the Tax Btrieve structure (ptTax).
 
                 ClearTaxTables()
+
+                If Not blnTaxTablesCleared Then
+                    ReturnFromPvdata = pvData.btClose()
+                    pvData = Nothing
+                    ptTax = Nothing
+                    dbTaxTable.Connection.Close()
+                    Exit Sub
+                End If
 
                 StatusReporter.SetStatus("Total records in the Btrieve file: " & pvData.NumberOfRecords & " ... reading data")
                 AddLineToLog("Total records in the Btrieve file: " & pvData.NumberOfRecords & " ... reading data")
@@ -208,8 +223,8 @@ Module TaxTableImporter
 
                 Try
 
-                    ' The single-record lookup is keyed by strInd. Only the first row is used, and
-                    ' no match or an exception leads to an insert.
+                    ' The single-record lookup is keyed by strInd. Only the first row is used, no
+                    ' match leads to an insert, and an exception ends the import.
                     mptTaxTable = dbTaxTable.GetTaxTableByID(strInd)
 
                     For Each xRecord In mptTaxTable
@@ -224,9 +239,15 @@ Module TaxTableImporter
 
                 Catch ex As Exception
 
-                    blnNewRecord = True
+                    AddLineToLog("  Error reading Tax Table " & strInd & ": " & ex.Message)
 
-                    AddLineToLog("  Tax Table " & strInd & " not found in the database - will be inserted: " & ex.Message)
+                    pvData.btClose()
+                    pvData = Nothing
+                    ptTax = Nothing
+                    dbTaxTable.Connection.Close()
+                    StatusReporter.SetStatus(String.Empty)
+
+                    Exit Sub
 
                 End Try
 
@@ -332,6 +353,14 @@ Module TaxTableImporter
 
                 AddLineToLog("Btrieve Loop Error after reading Tax_Table records: " & ReturnFromPvdata.ToString)
 
+                pvData.btClose()
+                pvData = Nothing
+                ptTax = Nothing
+                dbTaxTable.Connection.Close()
+                StatusReporter.SetStatus(String.Empty)
+
+                Exit Sub
+
             End If
 
         Else
@@ -345,12 +374,14 @@ Module TaxTableImporter
             StatusReporter.SetStatus("Writing Data to Database...")
         End If
 
+        Try
+
         If strInd = "All" Then
 
             Connection = New SqlConnection(DBConnectionString)
             Connection.Open()
 
-            theBulkCopy = New SqlBulkCopy(Connection.ConnectionString)
+            theBulkCopy = New SqlBulkCopy(Connection)
 
             theBulkCopy.DestinationTableName = "TaxTable"
 
@@ -408,6 +439,11 @@ Module TaxTableImporter
 
         End If
 
+        Finally
+
+        If theBulkCopy IsNot Nothing Then theBulkCopy.Close()
+        If Connection IsNot Nothing Then Connection.Close()
+
         ReturnFromPvdata = pvData.btClose()
 
         pvData = Nothing
@@ -415,6 +451,8 @@ Module TaxTableImporter
 
         dbTaxTable.Connection.Close()
         dbTaxTableDetail.Connection.Close()
+
+        End Try
 
         StatusReporter.SetStatus(String.Empty)
 

@@ -3,6 +3,8 @@ Imports System.Data.SqlClient
 
 Module TicketRegisterImporter
 
+    Private blnTicketRegisterCleared As Boolean
+
     '============================================================================================================================
     Public Sub ClearTicketRegister()
 
@@ -19,10 +21,13 @@ Module TicketRegisterImporter
 
         StatusReporter.SetStatus("Deleting data from the Ticket Register table...")
 
+        blnTicketRegisterCleared = False
+
 Retry:
         Try
 
             daTicketRegister.ClearTicketRegister()
+            blnTicketRegisterCleared = True
 
         Catch ex As Exception
 
@@ -161,10 +166,12 @@ Retry:
 
                 ReturnFromPvdata = pvData.btStepFirst(0)
 
-                If ReturnFromPvdata = bts.EndOfFile Then
+                If Not ReturnFromPvdata = bts.OK Then
 
-                    'The data file is empty. Close the Ticket_Register file, set Btrieve structure to nothing,
+                    'The data file is empty or unreadable. Close the Ticket_Register file, set Btrieve structure to nothing,
                     'and exit the procedure.
+
+                    If Not ReturnFromPvdata = bts.EndOfFile Then AddLineToLog("Btrieve Error " & strDataFile & " " & ReturnFromPvdata)
 
                     ReturnFromPvdata = pvData.btClose()
                     pvData = Nothing
@@ -183,9 +190,18 @@ Retry:
 
                     Try
                         ' This Try sits inside the "All" branch. A failure in the clear, the
-                        ' status calls or the fill is logged, and the import still goes on to read
-                        ' and bulk copy.
+                        ' status calls or the fill is logged, and the import ends before it reads
+                        ' or bulk copies.
                         ClearTicketRegister()
+
+                        If Not blnTicketRegisterCleared Then
+                            pvData.btClose()
+                            pvData = Nothing
+                            ptTicket = Nothing
+                            daTicketRegister.Connection.Close()
+                            StatusReporter.SetStatus(String.Empty)
+                            Exit Sub
+                        End If
 
                         StatusReporter.SetStatus("Total records in the Btrieve file: " & pvData.NumberOfRecords & " ... reading data")
                         AddLineToLog("Total records in the Btrieve file: " & pvData.NumberOfRecords & " ... reading data")
@@ -194,6 +210,12 @@ Retry:
 
                     Catch ex As Exception
                         AddLineToLog("      Error clearing and filling the TicketRegister Table: " & ex.Message)
+                        pvData.btClose()
+                        pvData = Nothing
+                        ptTicket = Nothing
+                        daTicketRegister.Connection.Close()
+                        StatusReporter.SetStatus(String.Empty)
+                        Exit Sub
                     End Try
 
                     ' Steps to the first record again after the clear and fill, so ptTicket holds
@@ -240,15 +262,21 @@ Retry:
 
                     Try
 
-                        ' Keyed by strInd. An exception leaves a new empty table, so a failed
-                        ' lookup and a lookup with no match both take the insert path below.
+                        ' Keyed by strInd. An exception is logged and ends the import; a lookup
+                        ' with no match takes the insert path below.
                         TicketRegisterDataTable = daTicketRegister.GetTicketByNumber(strInd)
 
-                    Catch
+                    Catch ex As Exception
 
-                        'Item and/or record was not found. Handle as new record.
+                        'The lookup itself failed. Log it and end the import.
 
-                        TicketRegisterDataTable = New MirroredDataDataSet.TicketRegisterDataTable
+                        AddLineToLog("      Error reading Ticket " & strInd & ": " & ex.Message)
+                        pvData.btClose()
+                        pvData = Nothing
+                        ptTicket = Nothing
+                        daTicketRegister.Connection.Close()
+                        StatusReporter.SetStatus(String.Empty)
+                        Exit Sub
 
                     End Try
 
@@ -388,6 +416,12 @@ Retry:
                 If Not ReturnFromPvdata = bts.EndOfFile Then
 
                     AddLineToLog("Btrieve Loop Error after reading Ticket_Register records: " & ReturnFromPvdata.ToString)
+                    pvData.btClose()
+                    pvData = Nothing
+                    ptTicket = Nothing
+                    daTicketRegister.Connection.Close()
+                    StatusReporter.SetStatus(String.Empty)
+                    Exit Sub
 
                 End If
 
@@ -411,31 +445,37 @@ Retry:
                 Connection = New SqlConnection(DBConnectionString)
                 Connection.Open()
 
-                theBulkCopy = New SqlBulkCopy(Connection.ConnectionString)
+                theBulkCopy = New SqlBulkCopy(Connection)
 
-                ' The destination is named here, separately from strDataFile and from the adapter.
-                ' Every column of TicketRegisterDataTable must exist under the same name in that
-                ' table.
-                theBulkCopy.DestinationTableName = "TasksOnPassport"
+                Try
 
-                For Each Column In TicketRegisterDataTable.Columns
+                    ' The destination is named here, separately from strDataFile and from the adapter.
+                    ' Every column of TicketRegisterDataTable must exist under the same name in that
+                    ' table.
+                    theBulkCopy.DestinationTableName = "TasksOnPassport"
 
-                    colName = Column.ColumnName
+                    For Each Column In TicketRegisterDataTable.Columns
 
-                    theBulkCopy.ColumnMappings.Add(colName, colName)
+                        colName = Column.ColumnName
 
-                Next
+                        theBulkCopy.ColumnMappings.Add(colName, colName)
 
-                theBulkCopy.WriteToServer(TicketRegisterDataTable)
+                    Next
 
-                If Not ReturnFromPvdata = bts.EndOfFile Then
+                    theBulkCopy.WriteToServer(TicketRegisterDataTable)
 
-                    TicketRegisterDataTable.Clear()
+                    If Not ReturnFromPvdata = bts.EndOfFile Then
 
-                End If
+                        TicketRegisterDataTable.Clear()
 
-                theBulkCopy.Close()
-                Connection.Close()
+                    End If
+
+                Finally
+
+                    theBulkCopy.Close()
+                    Connection.Close()
+
+                End Try
 
             Else
 

@@ -2,17 +2,20 @@ Imports System.Data.SqlClient
 
 Module VendorSync
     Private lPubDefs As New PublicDefinitions.BtrieveStatus
+    Private lVendorTablesCleared As Boolean
 
     Sub ClearVendorTables()
         Dim lVendorTableAdapter As New MirroredDataDataSetTableAdapters.VendorsTableAdapter
         lVendorTableAdapter.Connection().ConnectionString = gConnectionString
         UpdateStatus("Clear Vendor")
         ' Each clear has its own Try, so a failed vendor clear still lets the history clear run.
-        ' Failures are only logged.
+        ' Failures are logged and leave lVendorTablesCleared False.
+        lVendorTablesCleared = True
         Try
             lVendorTableAdapter.ClearVendors()
         Catch ex As Exception
             AddLineToLog("Exception in Vendor table clear: " & ex.Message)
+            lVendorTablesCleared = False
         End Try
         lVendorTableAdapter.Connection.Close()
         lVendorTableAdapter = Nothing
@@ -23,6 +26,7 @@ Module VendorSync
             lVendorHistTableAdapter.ClearVendorHistory()
         Catch ex As Exception
             AddLineToLog("Exception in Vendor History table clear: " & ex.Message)
+            lVendorTablesCleared = False
         End Try
         lVendorHistTableAdapter.Connection.Close()
         lVendorHistTableAdapter = Nothing
@@ -138,6 +142,13 @@ Module VendorSync
             ' empty or unreadable file leaves them untouched. History is cleared even when
             ' gFullmirror is off.
             ClearVendorTables()
+            If Not lVendorTablesCleared Then
+                lVendorTableAdapter.Connection.Close()
+                lStatus = lTable.btClose
+                lTable = Nothing
+                lVendor = Nothing
+                Exit Sub
+            End If
             lSpeedHack = True
 
             UpdateStatus("Vendors Table - " & lTable.NumberOfRecords & " records")
@@ -173,9 +184,13 @@ Module VendorSync
                     Exit For
                 Next
             Catch ex As Exception
-                AddLineToLog("Exception accessing mirror file for " & pAction & ": ")
-                ' If the mirror lookup fails, the vendor is treated as new and inserted.
-                lSpeedHack = True
+                AddLineToLog("Exception accessing mirror file for " & pAction & ": " & ex.Message)
+                ' If the mirror lookup fails, the import ends here rather than insert the vendor again.
+                lTable.btClose()
+                lTable = Nothing
+                lVendor = Nothing
+                UpdateStatus("")
+                Exit Sub
             End Try
         End If
 
@@ -233,11 +248,22 @@ Module VendorSync
                 End If
             Catch ex As Exception
                 AddLineToLog("Exception in Vendor prep: " & ex.Message)
+                If pAction = cUFA Then
+                    lStatus = lTable.btStepNext(0)
+                Else
+                    lStatus = lPubDefs.EndOfFile
+                End If
             End Try
         Loop
 
         If lStatus <> lPubDefs.EndOfFile Then
             AddLineToLog("Status <> expected value: " & lStatus.ToString)
+            lVendorTableAdapter.Connection.Close()
+            lStatus = lTable.btClose
+            lTable = Nothing
+            lVendor = Nothing
+            UpdateStatus("")
+            Exit Sub
         End If
         UpdateStatus("SQL table update")
 
@@ -245,10 +271,11 @@ Module VendorSync
             reportProgressRecordCount()
 
             Dim lDestinationConnection = New SqlConnection(gConnectionString)
+            Dim lBulkCopy As SqlBulkCopy = Nothing
+            Try
             lDestinationConnection.Open()
 
-            Dim lBulkCopy As SqlBulkCopy
-            lBulkCopy = New SqlBulkCopy(lDestinationConnection.ConnectionString)
+            lBulkCopy = New SqlBulkCopy(lDestinationConnection)
             lBulkCopy.DestinationTableName = "dbo.pt_Vendors"
             Dim lColumn As DataColumn
             ' Mappings are matched by name, so each data table column needs a destination column
@@ -282,8 +309,13 @@ Module VendorSync
                     lVendorHistoryDT.Clear()
                 End If
             End If
-            lBulkCopy.Close()
-            lDestinationConnection.Close()
+            Catch
+                lTable.btClose()
+                Throw
+            Finally
+                If lBulkCopy IsNot Nothing Then lBulkCopy.Close()
+                lDestinationConnection.Close()
+            End Try
         Else
             'single record update
             Try

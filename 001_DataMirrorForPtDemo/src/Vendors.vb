@@ -93,6 +93,12 @@ Public Class Vendors
         ' in case your software is interacting with older databases.
         ' Discontinued fields should be set to -1
 
+        MHDB_IDXNOTES = -1
+        MHDB_IDXUSEPAYDEFAULTS = -1
+        MHDB_IDXDEFAULTPAYMETHOD = -1
+        MHDB_IDXDEFAULTCASHACCT = -1
+        MHDB_LASTSAVEDAT = -1
+
         If (mdVersion >= 21) Then
 
             ' Offsets must match the stored layout byte for byte, and the widths the accessors
@@ -426,7 +432,7 @@ Public Class Vendors
             MHDB_IDXACCTNUM = 1429
             MHDB_IDXNEXTACCTNUM = 1455
             MHDB_IDXEMAIL = 1459
-            MHDB_MESSAGEMEMO = 1574
+            MHDB_MESSAGEMEMO = 1524
             MHDB_DEFAULTVENDORADDY = -1
             MHDB_IDXFORMDELIVERY = -1
             MHDB_IDXFORMDELIVERY2 = -1
@@ -914,7 +920,7 @@ Public Class Vendors
     ''' <returns>Notes.</returns>
     Public Property Notes() As String
         Get
-            ' Only versions 26 and later assign MHDB_IDXNOTES (256 bytes at 2652).
+            ' Only versions 26 and later place MHDB_IDXNOTES (256 bytes at 2652); older ones leave -1.
             Return MHDBGetAlpha(miNamespaceObject, MHDB_IDXNOTES, 256)
         End Get
         Set(value As String)
@@ -1181,9 +1187,8 @@ Public Class Vendors
     ''' <returns> Use Payment Defaults.</returns>
     Public Property UsePaymentDefaults() As Integer
         Get
-            ' Long at 2640 from version 21. The 21+ branch is the only place that assigns this
-            ' offset, together with DefaultPaymentMethod at 2644 and DefaultCashAcctRecNum at
-            ' 2648.
+            ' Long at 2640 from version 21, together with DefaultPaymentMethod at 2644 and
+            ' DefaultCashAcctRecNum at 2648. Older versions leave all three at -1.
             Return MHDBGetLong(miNamespaceObject, MHDB_IDXUSEPAYDEFAULTS)
         End Get
         Set(value As Integer)

@@ -303,11 +303,13 @@ Public Class WorkTicket
         Get
             Dim i As Short
             i = gm_IntegerRange(1, 300, Index) - 1
+            If bv_ComponentPOCreated < 0 Then ComponentPOCreated = False : Exit Property
             ComponentPOCreated = gm_GetFldBool(pbNumber, bv_COMPONENT + bv_ComponentPOCreated + (i * bv_iCOMSize))
         End Get
         Set(ByVal Value As Boolean)
             Dim i As Short
             i = gm_IntegerRange(1, 300, Index) - 1
+            If bv_ComponentPOCreated < 0 Then Exit Property
             Call gs_PutFldBool(pbNumber, bv_COMPONENT + bv_ComponentPOCreated + (i * bv_iCOMSize), Value)
         End Set
     End Property

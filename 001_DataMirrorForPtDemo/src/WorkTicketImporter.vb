@@ -3,6 +3,8 @@ Option Strict Off
 Imports System.Data.SqlClient
 
 Module WorkTicketImporter
+    Private bWorkTicketsCleared As Boolean
+
     Public Sub ClearWorkTicketTables()
         Dim wth As New MirroredDataDataSetTableAdapters.Work_Ticket_HeaderTableAdapter
         wth.Connection.ConnectionString = Globals.MirroredDBConnectionString
@@ -10,12 +12,14 @@ Module WorkTicketImporter
         wtd.Connection.ConnectionString = Globals.MirroredDBConnectionString
         Dim ief As Integer = 0
         StatusReporter.Status_Update(StringLookup.GetString(676683866))
-        ' Up to five attempts are made (ief 0 to 4). Only the fifth failure is logged, and the
-        ' routine then carries on as if the tables had been cleared.
+        ' Up to five attempts are made (ief 0 to 4). Only the fifth failure is logged, and it
+        ' leaves bWorkTicketsCleared False.
+        bWorkTicketsCleared = False
         Do While ief <= 4
             Try
                 wth.ClearWorkTicketHeader()
                 wtd.ClearWorkTicketDetail()
+                bWorkTicketsCleared = True
                 Exit Do
             Catch ex As Exception
                 ief += 1
@@ -85,7 +89,8 @@ Module WorkTicketImporter
         dtwtd = wtd.GetWorkTicketDetailByRecordNumber(0)
         If Type = "All" Then
             status = bx.btStepFirst(0)
-            If (status = btrStatus.EndOfFile) Then
+            If (status <> btrStatus.OK) Then
+                If (status <> btrStatus.EndOfFile) Then AddLineToLog("Start record: " & status.ToString)
                 status = bx.btClose
                 bx = Nothing
                 wt = Nothing
@@ -96,6 +101,14 @@ Module WorkTicketImporter
             ' The mirror tables are cleared only once the data file is known to hold at least one
             ' record, so an empty file leaves the existing mirror data in place.
             ClearWorkTicketTables()
+            If Not bWorkTicketsCleared Then
+                status = bx.btClose
+                bx = Nothing
+                wt = Nothing
+                wth.Connection.Close()
+                wtd.Connection.Close()
+                Exit Sub
+            End If
             StatusReporter.Status_Update("There are " & bx.NumberOfRecords & " Work Ticket records to Mirror.")
             AddLineToLog("There are " & bx.NumberOfRecords & " Work Ticket records to Mirror.")
 
@@ -130,8 +143,8 @@ Module WorkTicketImporter
             bkey = True
             Try
                 ' If a header row for this ticket already exists, bkey becomes False and that row
-                ' is overwritten in place. If there is no row, or the read fails, a new row is
-                ' added instead.
+                ' is overwritten in place. If there is no row, a new row is added instead; if the
+                ' read fails, the import ends.
                 dtwth = wth.GetWorkTicketByNumber(Type)
                 For Each rowwth In dtwth
                     work_Ticket_HeaderRow = rowwth
@@ -140,7 +153,13 @@ Module WorkTicketImporter
                 Next
             Catch ex As Exception
                 AddLineToLog("Error Reading and filling Work Ticket Number " & Type & ", " & ex.Message)
-                bkey = True
+                bx.btClose()
+                bx = Nothing
+                wt = Nothing
+                wth.Connection.Close()
+                wtd.Connection.Close()
+                StatusReporter.Status_Update(String.Empty)
+                Exit Sub
             End Try
         End If
 
@@ -180,6 +199,14 @@ Module WorkTicketImporter
                 End If
 
                 Dim ws As Short
+
+                If s.NComponents <= 0 AndAlso Type <> "All" Then
+                    Try
+                        wtd.DeleteWorkTicketDetailByRecordNumber(s.RecordNumber)
+                    Catch ex As Exception
+                        AddLineToLog("Error clearing work tickets detail " & s.RecordNumber & ", " & ex.Message)
+                    End Try
+                End If
 
                 If s.NComponents > 0 Then
                     ' components, write all of the components
@@ -237,9 +264,18 @@ Module WorkTicketImporter
                 End If
 
             Loop
-            ' Any status other than EndOfFile means the file walk stopped early. The rows gathered
-            ' so far are still copied below.
-            If (status <> btrStatus.EndOfFile) Then AddLineToLog("end of file" & status.ToString)
+            ' Any status other than EndOfFile means the file walk stopped early. The import then
+            ' ends without copying the rows gathered so far.
+            If (status <> btrStatus.EndOfFile) Then
+                AddLineToLog("end of file" & status.ToString)
+                status = bx.btClose
+                bx = Nothing
+                wt = Nothing
+                wth.Connection.Close()
+                wtd.Connection.Close()
+                StatusReporter.Status_Update(String.Empty)
+                Exit Sub
+            End If
         Else
             AddLineToLog("Start record: " & status.ToString)
         End If
@@ -248,12 +284,14 @@ Module WorkTicketImporter
             StatusReporter.Status_Update("Copying records to the database")
         End If
 
+        Try
         If Type = "All" Then
             Dim myConnection As New SqlConnection(Globals.MirroredDBConnectionString)
+            Dim myBulkCopy As SqlBulkCopy = Nothing
+            Try
             myConnection.Open()
-            ' This SqlBulkCopy is built from the connection string, so it opens its own connection
-            ' separate from myConnection.
-            Dim myBulkCopy As SqlBulkCopy = New SqlBulkCopy(myConnection.ConnectionString)
+            ' This SqlBulkCopy runs on myConnection, which is already open.
+            myBulkCopy = New SqlBulkCopy(myConnection)
             myBulkCopy.DestinationTableName = "Work_Ticket_Header"
 
             ' Columns are mapped by name, so every DataTable column must exist under the same name
@@ -273,18 +311,22 @@ Module WorkTicketImporter
             Next
             myBulkCopy.WriteToServer(dtwtd)
             If status <> btrStatus.EndOfFile Then dtwtd.Clear()
-            myBulkCopy.Close()
-            myConnection.Close()
+            Finally
+                If myBulkCopy IsNot Nothing Then myBulkCopy.Close()
+                myConnection.Close()
+            End Try
         Else
             ' In single-ticket mode only the header is written here. The detail rows were already
             ' written inside the loop.
             wth.Update(dtwth)
         End If
+        Finally
         status = bx.btClose
         bx = Nothing
         wt = Nothing
         wth.Connection.Close()
         wtd.Connection.Close()
+        End Try
         StatusReporter.Status_Update(String.Empty)
         ' The update time is recorded even when row errors were logged. Only the early exits above
         ' skip it.

@@ -40,6 +40,8 @@ Public Class FormTaxAuthorities
 
         Catch ex As Exception
             MsgBox("Could not connect to Sql database" + vbCrLf + ex.Message)
+        Finally
+            ConnectionString.Dispose()
         End Try
     End Sub
 End Class

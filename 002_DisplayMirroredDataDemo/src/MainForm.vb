@@ -388,8 +388,8 @@ Public Class MainForm
                         ButtonState(True)
                     Case "S"
                         btnMirrorControl.Text = "Stop Mirroring"
-                        SetLED("Green")
                         Mirroring = True
+                        SetLED("Green")
                         oControl.StartMirroring()
                     Case "C"
                         ButtonState(False)

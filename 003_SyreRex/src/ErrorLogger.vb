@@ -7,7 +7,7 @@ Friend NotInheritable Class ErrorLogger
     ''' </summary>
     ''' <remarks></remarks>
     Friend Sub WriteLog(ByVal origen As String, ByVal mensaje As String, ByVal detalle As String, ByVal mostrar As Boolean, ByVal titulo As String, ByVal extra As String)
-        Dim escritor As StreamWriter
+        Dim escritor As StreamWriter = Nothing
         Dim directorio As String
         Dim nombreFichero As String = StringTable.GetString(-1133682841)
         directorio = StringTable.GetString(-1133682831)
@@ -41,6 +41,9 @@ Friend NotInheritable Class ErrorLogger
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString(-1133684549) & origen & StringTable.GetString(-1133688664) & ex.Message, titulo, MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
+            If escritor IsNot Nothing Then
+                escritor.Close()
+            End If
             GC.Collect()
         End Try
     End Sub

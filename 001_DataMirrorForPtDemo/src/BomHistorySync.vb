@@ -146,7 +146,7 @@ Module BomHistorySync
 
         Dim lConnection = New SqlConnection(gConnectionString)
         lConnection.Open()
-        lBulkCopy = New SqlBulkCopy(lConnection.ConnectionString)
+        lBulkCopy = New SqlBulkCopy(lConnection)
         lBulkCopy.DestinationTableName = "dbo.pt_BOMHIST"
 
         ' Mappings are matched by name, so every data table column needs a destination column of

@@ -198,7 +198,7 @@ Friend NotInheritable Class ChangeOrderSynchronizer
                         StatusReporter.PrintToScreen(StringLookup.GetString(676630872))
                         Dim sqlConnection = New SqlClient.SqlConnection(ptConnectionString)
                         sqlConnection.Open()
-                        Dim bulkCopy = New SqlClient.SqlBulkCopy(sqlConnection.ConnectionString)
+                        Dim bulkCopy = New SqlClient.SqlBulkCopy(sqlConnection)
                         bulkCopy.DestinationTableName = StringLookup.GetString(676630880)
 
                         For Each col As DataColumn In changeOrdersDT.Columns

@@ -188,7 +188,7 @@ Module PhaseMirrorModule
                 cn = New SqlClient.SqlConnection(Globals.ConnectionString)
                 cn.Open()
 
-                bulkCopy = New SqlClient.SqlBulkCopy(cn.ConnectionString)
+                bulkCopy = New SqlClient.SqlBulkCopy(cn)
 
                 bulkCopy.DestinationTableName = "Phase"
                 ' Every DataTable column is mapped to a column of the same name, so the SQL table

@@ -75,7 +75,7 @@ Friend NotInheritable Class SqlTableHelper
     Public Sub BulkCopyTable(tableName As String, dtWork As DataTable)
         Dim sqlConnection = New SqlClient.SqlConnection(ptConnectionString)
         sqlConnection.Open()
-        Dim bulkCopy = New SqlClient.SqlBulkCopy(sqlConnection.ConnectionString)
+        Dim bulkCopy = New SqlClient.SqlBulkCopy(sqlConnection)
         bulkCopy.DestinationTableName = tableName
 
         For Each col As DataColumn In dtWork.Columns

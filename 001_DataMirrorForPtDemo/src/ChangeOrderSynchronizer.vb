@@ -26,6 +26,7 @@ Friend NotInheritable Class ChangeOrderSynchronizer
             AddLineToLog(StringLookup.GetString(676634475) & ChangeOrderNumber)
             StatusReporter.PrintToScreen(StringLookup.GetString(676634475) & ChangeOrderNumber)
             Dim changeOrdersDetailTA As New Ds_ChangeOrdersTableAdapters.Change_Order_DetailTableAdapter()
+            changeOrdersDetailTA.Connection.ConnectionString = ptConnectionString
             changeOrdersDetailTA.DeleteChangeOrderDTLByCORecNo(changeOrderRecNo)
             AddLineToLog(StringLookup.GetString(676634376) & ChangeOrderNumber)
             StatusReporter.PrintToScreen(StringLookup.GetString(676634401) & ChangeOrderNumber)

@@ -1,5 +1,7 @@
 Module PhaseMirrorModule
 
+    Private clearFailed As Boolean
+
     Public Sub ClearPhaseTable()
 
         Dim m_Adapter As MirroredDataDataSetTableAdapters.PhaseTableAdapter
@@ -7,11 +9,13 @@ Module PhaseMirrorModule
         m_Adapter.Connection.ConnectionString = Globals.ConnectionString
 
         Call StatusReporter.WriteProgressText("Clearing Phase Table")
+        clearFailed = False
         Try
             m_Adapter.ClearPhase()
         Catch ex As Exception
-            ' A failed clear is logged but not rethrown, so the bulk copy still runs against the
-            ' uncleared table.
+            ' A failed clear is logged but not rethrown; ImportPhases checks clearFailed and stops
+            ' before the bulk copy.
+            clearFailed = True
             Call AppFunctions.AddLineToLog("ClearPhase Error : " & ex.Message)
         End Try
 
@@ -82,7 +86,8 @@ Module PhaseMirrorModule
             If PhaseID = String.Empty Then
 
                 Status = BT.btStepFirst(0)
-                If Status = PubDef.EndOfFile Then
+                If Status <> PubDef.OK Then
+                    If Status <> PubDef.EndOfFile Then Call AppFunctions.AddLineToLog("Error Getting Phase Table: " & Status.ToString)
                     Status = BT.btClose
                     BT = Nothing
                     np = Nothing
@@ -93,6 +98,13 @@ Module PhaseMirrorModule
                 ' The SQL table is cleared only after the first Btrieve step finds a record, so an
                 ' empty file leaves the mirror as it was.
                 ClearPhaseTable()
+                If clearFailed Then
+                    Status = BT.btClose
+                    BT = Nothing
+                    np = Nothing
+                    adp.Connection.Close()
+                    Return
+                End If
 
                 Call StatusReporter.WriteProgressText("Phase Records: " & BT.NumberOfRecords & StringLookup.GetString(676686013))
                 Call AppFunctions.AddLineToLog("Phase Records: " & BT.NumberOfRecords & StringLookup.GetString(676686013))
@@ -142,8 +154,8 @@ Module PhaseMirrorModule
                 End Try
             End If
 
-            ' In full mode this is always OK here, because end-of-file on the first step already
-            ' returned.
+            ' In full mode this is always OK here, because any other status on the first step
+            ' already returned.
             If Status = PubDef.OK Then
                 Do While Status = PubDef.OK
                     If OKToInsert Then
@@ -180,43 +192,48 @@ Module PhaseMirrorModule
                 Call AppFunctions.AddLineToLog("Error Getting Phase Table: " & Status.ToString)
             End If
 
-            If PhaseID = String.Empty Then
+            cn = Nothing
+            bulkCopy = Nothing
+            Try
+                If PhaseID = String.Empty Then
 
-                Call StatusReporter.ClearProgressBar()
-                Call StatusReporter.WriteProgressText("Saving Phase Table")
+                    Call StatusReporter.ClearProgressBar()
+                    Call StatusReporter.WriteProgressText("Saving Phase Table")
 
-                cn = New SqlClient.SqlConnection(Globals.ConnectionString)
-                cn.Open()
+                    cn = New SqlClient.SqlConnection(Globals.ConnectionString)
+                    cn.Open()
 
-                bulkCopy = New SqlClient.SqlBulkCopy(cn)
+                    bulkCopy = New SqlClient.SqlBulkCopy(cn)
 
-                bulkCopy.DestinationTableName = "Phase"
-                ' Every DataTable column is mapped to a column of the same name, so the SQL table
-                ' must have all of them.
-                For Each column In dt.Columns
-                    strColumn = column.ColumnName
-                    bulkCopy.ColumnMappings.Add(strColumn, strColumn)
-                Next
+                    bulkCopy.DestinationTableName = "Phase"
+                    ' Every DataTable column is mapped to a column of the same name, so the SQL
+                    ' table must have all of them.
+                    For Each column In dt.Columns
+                        strColumn = column.ColumnName
+                        bulkCopy.ColumnMappings.Add(strColumn, strColumn)
+                    Next
 
-                bulkCopy.WriteToServer(dt)
+                    bulkCopy.WriteToServer(dt)
 
-                If Status <> PubDef.EndOfFile Then
-                    dt.Clear()
+                    If Status <> PubDef.EndOfFile Then
+                        dt.Clear()
+                    End If
+                Else
+                    adp.Update(dt)
                 End If
+            Finally
+                If bulkCopy IsNot Nothing Then bulkCopy.Close()
+                If cn IsNot Nothing Then cn.Close()
 
-                bulkCopy.Close()
-                cn.Close()
-            Else
-                adp.Update(dt)
-            End If
+                Call BT.btClose()
+                BT = Nothing
+                np = Nothing
+                adp.Connection.Close()
 
-            Status = BT.btClose()
-            BT = Nothing
-            np = Nothing
-            adp.Connection.Close()
-
-            Call StatusReporter.WriteProgressText(String.Empty)
-            Call AppFunctions.SetLastUpdateTime(FileName)
+                Call StatusReporter.WriteProgressText(String.Empty)
+            End Try
+            ' A read that stopped before end of file leaves the last update time unchanged.
+            If Status = PubDef.EndOfFile Then Call AppFunctions.SetLastUpdateTime(FileName)
 
         End If
     End Sub

@@ -86,9 +86,10 @@ Module BomHistorySync
         ' This must follow btOpen because it uses the ThreadIndex of the open file.
         lBOMHistory.Initialize(lTable.ThreadIndex)
         lStatus = lTable.btStepFirst(0)
-        ' An empty source file returns here, before the clears below, so the SQL tables keep their
-        ' previous contents.
-        If lStatus = lPubDefs.EndOfFile Then
+        ' An empty source file, or a first step that fails, returns here, before the clears below, so
+        ' the SQL tables keep their previous contents.
+        If lStatus <> lPubDefs.OK Then
+            If lStatus <> lPubDefs.EndOfFile Then AddLineToLog("Status <> zero - Stopped by status: " & lStatus.ToString)
             lStatus = lTable.btClose
             lTable = Nothing
             Exit Sub
@@ -99,8 +100,8 @@ Module BomHistorySync
         Dim lAssemblyDT As New MirroredDataDataSet.BOM_HistoryDataTable
         Dim lComponentDT As New MirroredDataDataSet.BOM_History_ComponentsDataTable
 
-        ' The mirror tables are emptied before the new rows are built. Any first-step status other
-        ' than end of file reaches this point, and in that case the read loop below is skipped.
+        ' The mirror tables are emptied before the new rows are built. Only a first step that read a
+        ' record reaches this point.
         lBOMHistoryTableAdapter.ClearBOMHistory()
         lBOMHistoryComponentsTableAdapter.ClearBOMHistoryComponents()
         ' Fill runs after the clears, which is why both data tables start with no rows.
@@ -145,47 +146,50 @@ Module BomHistorySync
         End If
 
         Dim lConnection = New SqlConnection(gConnectionString)
-        lConnection.Open()
-        lBulkCopy = New SqlBulkCopy(lConnection)
-        lBulkCopy.DestinationTableName = "dbo.pt_BOMHIST"
+        lBulkCopy = Nothing
+        Try
+            lConnection.Open()
+            lBulkCopy = New SqlBulkCopy(lConnection)
+            lBulkCopy.DestinationTableName = "dbo.pt_BOMHIST"
 
-        ' Mappings are matched by name, so every data table column needs a destination column of
-        ' the same name.
-        For Each lColumn As DataColumn In lAssemblyDT.Columns
-            Dim column As String = lColumn.ColumnName
-            lBulkCopy.ColumnMappings.Add(column, column)
-        Next
+            ' Mappings are matched by name, so every data table column needs a destination column
+            ' of the same name.
+            For Each lColumn As DataColumn In lAssemblyDT.Columns
+                Dim column As String = lColumn.ColumnName
+                lBulkCopy.ColumnMappings.Add(column, column)
+            Next
 
-        lBulkCopy.WriteToServer(lAssemblyDT)
-
-
-        ' The assembly mappings must be dropped before the same bulk copy is reused for the
-        ' components table.
-        lBulkCopy.ColumnMappings.Clear()
-        lBulkCopy.DestinationTableName = "dbo.pt_BOMHistComp"
-
-        For Each lColumn As DataColumn In lComponentDT.Columns
-            Dim column As String = lColumn.ColumnName
-            lBulkCopy.ColumnMappings.Add(column, column)
-        Next
-        lBulkCopy.WriteToServer(lComponentDT)
-
-        lBulkCopy.Close()
-
-        lConnection.Close()
+            lBulkCopy.WriteToServer(lAssemblyDT)
 
 
-        lStatus = lTable.btClose
-        lTable = Nothing
-        lBOMHistory = Nothing
+            ' The assembly mappings must be dropped before the same bulk copy is reused for the
+            ' components table.
+            lBulkCopy.ColumnMappings.Clear()
+            lBulkCopy.DestinationTableName = "dbo.pt_BOMHistComp"
 
-        lBOMHistoryTableAdapter.Connection.Close()
+            For Each lColumn As DataColumn In lComponentDT.Columns
+                Dim column As String = lColumn.ColumnName
+                lBulkCopy.ColumnMappings.Add(column, column)
+            Next
+            lBulkCopy.WriteToServer(lComponentDT)
+        Finally
+            If lBulkCopy IsNot Nothing Then lBulkCopy.Close()
 
-        UpdateStatus("")
+            lConnection.Close()
 
-        ' Reached only after a completed import. The early exits above leave the last update time
-        ' unchanged.
-        SetLastUpdateTime(lFileName)
+
+            lTable.btClose()
+            lTable = Nothing
+            lBOMHistory = Nothing
+
+            lBOMHistoryTableAdapter.Connection.Close()
+
+            UpdateStatus("")
+        End Try
+
+        ' Reached only after a completed import, and set only when the read reached end of file.
+        ' The early exits above and a failed read leave the last update time unchanged.
+        If lStatus = lPubDefs.EndOfFile Then SetLastUpdateTime(lFileName)
 
     End Sub
 End Module

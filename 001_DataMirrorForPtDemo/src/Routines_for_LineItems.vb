@@ -16,6 +16,7 @@ Module Routines_for_LineItems
     ''' return codes.
     ''' </summary>
     Dim bts As PublicDefinitions.BtrieveStatus = New PublicDefinitions.BtrieveStatus()
+    Private clearFailed As Boolean
     Public Sub ClearLineItems()
 
         Dim taLineItems As New LineItemsTableAdapter
@@ -45,11 +46,13 @@ Module Routines_for_LineItems
         taLineItemPriceLevels.Connection.ConnectionString = GC_CONN_STRING
 
         ErrCount = 0
+        clearFailed = False
 
         StatusReporter.DoWork("LineItems")
 
         ' A failure restarts from the first table, so tables already cleared are cleared again.
-        ' There are at most five attempts; the fifth failure is logged and the method carries on.
+        ' There are at most five attempts; the fifth failure is logged and sets clearFailed, so
+        ' ReadLineItemData writes no rows over the uncleared tables.
         RetryLoop:
 
         Try
@@ -66,6 +69,7 @@ Module Routines_for_LineItems
 
             If ErrCount > 4 Then
                 AddLineToLog("ERROR: Exception error clearing LineItems data - " & ex.Message)
+                clearFailed = True
             Else
                 StatusReporter.DoWork("LineItems  -(try " & ErrCount)
 
@@ -198,6 +202,7 @@ Module Routines_for_LineItems
 
                     If ItemID = "ALL" AndAlso iRet = bts.OK Then
                         ClearLineItems()
+                        If clearFailed Then Exit Try
                         AddLineToLog("Reading " & oBtrv.NumberOfRecords & " LineItems records. ")
                         StatusReporter.sbSetInfo("Reading " & oBtrv.NumberOfRecords & " LineItems records. ")
                         StatusReporter.sbSetProgressBarMax(oBtrv.NumberOfRecords - 1)

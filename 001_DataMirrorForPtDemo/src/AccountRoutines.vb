@@ -7,16 +7,19 @@ Imports System.Data.SqlClient
 Public Module AccountRoutines
 
     Dim oPublicDef As New PublicDefinitions.BtrieveStatus
+    Private clearFailed As Boolean
 
     ''' <summary>
-    ''' Errors are only logged, so a reload continues after them.
+    ''' Errors are only logged; SyncAccounts checks clearFailed and stops before writing rows.
     ''' </summary>
     Public Sub ClearAccounts()
         Dim taContacts As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.ContactsTableAdapter
         taContacts.Connection.ConnectionString = Globals.gConnectionString
+        clearFailed = False
         Try
             taContacts.ClearContacts()
         Catch ex As Exception
+            clearFailed = True
             AddLineToLog("Error clearing contact table. Error: " & ex.Message)
         End Try
         taContacts.Connection.Close()
@@ -66,7 +69,18 @@ Public Module AccountRoutines
         iStat = oBtrv.btStepFirst(0)
 
         If CustomerIndex = 0 Then
+            ' A first read that fails, or a failed clear, ends the reload and leaves the rows
+            ' already mirrored.
+            If iStat <> oPublicDef.OK AndAlso iStat <> oPublicDef.EndOfFile Then
+                Call AddLineToLog("Error Reading Contact Records: " & iStat.ToString)
+                oBtrv.btClose()
+                Exit Sub
+            End If
             ClearAccounts()
+            If clearFailed Then
+                oBtrv.btClose()
+                Exit Sub
+            End If
             Call StatusReporter.sbSetInfo("Reading " & oBtrv.NumberOfRecords & " Contact records. ")
             Call StatusReporter.sbSetProgressBarMax(oBtrv.NumberOfRecords - 1)
         End If

@@ -198,23 +198,27 @@ Friend NotInheritable Class ChangeOrderSynchronizer
                         StatusReporter.ClearCounterMessages()
                         StatusReporter.PrintToScreen(StringLookup.GetString(676630872))
                         Dim sqlConnection = New SqlClient.SqlConnection(ptConnectionString)
-                        sqlConnection.Open()
-                        Dim bulkCopy = New SqlClient.SqlBulkCopy(sqlConnection)
-                        bulkCopy.DestinationTableName = StringLookup.GetString(676630880)
+                        Dim bulkCopy As SqlClient.SqlBulkCopy = Nothing
+                        Try
+                            sqlConnection.Open()
+                            bulkCopy = New SqlClient.SqlBulkCopy(sqlConnection)
+                            bulkCopy.DestinationTableName = StringLookup.GetString(676630880)
 
-                        For Each col As DataColumn In changeOrdersDT.Columns
-                            Dim txt As String = col.ColumnName
-                            bulkCopy.ColumnMappings.Add(txt, txt)
-                        Next
-                        bulkCopy.WriteToServer(changeOrdersDT)
+                            For Each col As DataColumn In changeOrdersDT.Columns
+                                Dim txt As String = col.ColumnName
+                                bulkCopy.ColumnMappings.Add(txt, txt)
+                            Next
+                            bulkCopy.WriteToServer(changeOrdersDT)
 
-                        If BTStatus = bts.EndOfFile Then
-                            'all is well
-                        Else
-                            changeOrdersDT.Clear()
-                        End If
-                        bulkCopy.Close()
-                        sqlConnection.Close()
+                            If BTStatus = bts.EndOfFile Then
+                                'all is well
+                            Else
+                                changeOrdersDT.Clear()
+                            End If
+                        Finally
+                            If bulkCopy IsNot Nothing Then bulkCopy.Close()
+                            sqlConnection.Close()
+                        End Try
                     Else
                         ' Only the one row added above is new, so Update inserts just that change
                         ' order.

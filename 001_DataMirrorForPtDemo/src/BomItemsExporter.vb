@@ -118,10 +118,15 @@ Module BomItemsExporter
                     drBOMItemsRow.RevisionNumber = .RevisionNumber
                     dtBOMItems.Rows.Add(drBOMItemsRow)
                 End With
-                ' Any status other than OK ends the loop, EndOfFile included. The rows gathered so
-                ' far are still bulk copied.
+                ' Any status other than OK ends the loop. Only EndOfFile goes on to the bulk copy;
+                ' any other status is logged and nothing is copied or stamped.
                 iStatusCode = BtrieveFile.btStepNext(0)
             End While
+            If iStatusCode <> objbts.EndOfFile Then
+                AddLineToLog("Retrieval failure. Returned status of " & iStatusCode.ToString)
+                StatusReporter.SetStatusBarText("")
+                Exit Sub
+            End If
         Else
             ' Not reached: a first read that returned neither OK nor EndOfFile exits above.
             AddLineToLog("Retrieval failure. Returned status of " & iStatusCode.ToString)

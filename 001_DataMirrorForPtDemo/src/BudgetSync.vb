@@ -1,17 +1,20 @@
 Module BudgetSync
 
+    Private bClearFailed As Boolean
 
     ''' <summary>
-    ''' A failure while clearing is logged, not rethrown, so the export goes on even if the old rows
-    ''' were not removed.
+    ''' A failure while clearing is logged, not rethrown, and sets bClearFailed, so the export
+    ''' stops when the old rows were not removed.
     ''' </summary>
     Public Sub ClearBudgetTable()
 
         StatusReporter.StaticLogText(StringLookup.GetString(676682559))
+        bClearFailed = False
         Try
             AppFunctions.ClearTable(StringLookup.GetString(676568152))
         Catch ex As Exception
             AppFunctions.AddLineToLog(StringLookup.GetString(676563201) & ex.Message)
+            bClearFailed = True
         End Try
         StatusReporter.StaticLogText(String.Empty)
 
@@ -72,6 +75,10 @@ Module BudgetSync
             Return
         End If
         ClearBudgetTable()
+        If bClearFailed Then
+            status = iBt.btClose()
+            Return
+        End If
         StatusReporter.StaticLogText(StringLookup.GetString(676529512) & iBt.NumberOfRecords & StringLookup.GetString(676682703))
         AppFunctions.AddLineToLog(StringLookup.GetString(676529512) & iBt.NumberOfRecords & StringLookup.GetString(676682703))
         Dim iSQLConnection1 As SqlClient.SqlConnection = Nothing
@@ -110,10 +117,11 @@ Module BudgetSync
 
             End While
             ' The loop stops on any status other than OK. Only EndOfFile means the whole file was
-            ' read; other codes are logged.
+            ' read; other codes are logged and end the export before the bulk copy.
             If status <> bts.EndOfFile Then
                 AppFunctions.AddLineToLog(StringLookup.GetString(676682741) & status.ToString)
-
+                StatusReporter.StaticLogText(String.Empty)
+                Return
             End If
         Else
             ' A first step that returns neither OK nor EndOfFile has already returned above, so

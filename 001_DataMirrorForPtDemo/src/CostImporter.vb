@@ -3,6 +3,8 @@ Imports System.Data.SqlClient
 
 Module CostImporter
 
+    Private blnCostsCleared As Boolean
+
     '============================================================================================================================
     Public Sub ClearCosts()
 
@@ -17,13 +19,16 @@ Module CostImporter
 
         StatusReporter.SetStatus("Deleting data from the Cost table...")
 
+        blnCostsCleared = False
+
         Try
 
             daCost.ClearCost()
+            blnCostsCleared = True
 
         Catch ex As Exception
 
-            ' A failed delete is logged but not rethrown, so ImportCosts carries on after it.
+            ' A failed delete is logged but not rethrown; ImportCosts stops on blnCostsCleared.
             AddLineToLog("    Error deleting records in Cost: " & ex.Message)
 
         End Try
@@ -170,6 +175,14 @@ Module CostImporter
                 'into the Cost Btrieve structure (ptCost).
 
                 ClearCosts()
+
+                If Not blnCostsCleared Then
+                    ReturnFromPvdata = pvData.btClose()
+                    pvData = Nothing
+                    ptCost = Nothing
+                    dbCost.Connection.Close()
+                    Exit Sub
+                End If
 
                 StatusReporter.SetStatus("Total records in the Btrieve file: " & pvData.NumberOfRecords & " ... reading data")
                 AddLineToLog("Total records in the Btrieve file: " & pvData.NumberOfRecords & " ... reading data")

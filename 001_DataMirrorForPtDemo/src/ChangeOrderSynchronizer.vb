@@ -75,14 +75,14 @@ Friend NotInheritable Class ChangeOrderSynchronizer
                     changeOrder.Initialize(importBtr.ThreadIndex)
                     Dim changeOrdersDT As New Ds_ChangeOrders.Change_OrderDataTable()
                     If whatFirm = StringLookup.GetString(676564958) Then
-                        ' An empty file exits before the clear, so the SQL table keeps its
-                        ' existing rows.
+                        ' An empty file exits before the clear and a failed first read skips it,
+                        ' so the SQL table keeps its existing rows.
                         BTStatus = importBtr.btStepFirst(0)
                         If BTStatus = bts.EndOfFile Then
                             BTStatus = importBtr.btClose
                             Exit Try
                         End If
-                        changeOrdersTA.ClearChangeOrders()
+                        If BTStatus = bts.OK Then changeOrdersTA.ClearChangeOrders()
                         AddLineToLog(StringLookup.GetString(676529512) & CStr(importBtr.NumberOfRecords) & StringLookup.GetString(676630607))
                         StatusReporter.PrintToScreen(StringLookup.GetString(676529512) & CStr(importBtr.NumberOfRecords) & StringLookup.GetString(676630607))
                         ' The DataTable's column names become the bulk-copy mappings, so each one

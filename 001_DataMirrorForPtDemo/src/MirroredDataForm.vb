@@ -209,7 +209,7 @@ Module JournalSerialImporter
                 StatusReporter.SetMDFStatusLabel(String.Empty)
                 Throw
             End Try
-            Dim bulkCopy As SqlBulkCopy = New SqlBulkCopy(connection.ConnectionString)
+            Dim bulkCopy As SqlBulkCopy = New SqlBulkCopy(connection)
             bulkCopy.DestinationTableName = "JobSerialNo"
 
             For Each column As DataColumn In qdata.Columns
@@ -248,6 +248,7 @@ Module JournalSerialImporter
 End Module
 Module EventLogImporter
 
+    Private eventLogCopyFailed As Boolean
 
     ''' <summary>
     ''' Tries up to nine times, with ct going from 0 to 8 and no delay between attempts. The ninth
@@ -316,6 +317,7 @@ Module EventLogImporter
         updRcdCt = 0
         fn = "EventLog"
         updRecs = False
+        eventLogCopyFailed = False
         If AppFunctions.UpdateMirroredFile(fn) = False Then Exit Sub
 
         fullFN = AppFunctions.BuildFullFilename(fn)
@@ -499,6 +501,7 @@ GetNextRcd:
 
             Catch ex As Exception
                 AppFunctions.AddLineToLog("Update Error  " & ex.Message)
+                eventLogCopyFailed = True
                 If index = "-1" Then stat = btrEvtLg.btStepNext(0) Else stat = bt.EndOfFile
             End Try
         Loop
@@ -510,6 +513,7 @@ GetNextRcd:
             End If
         Catch ex As Exception
             AppFunctions.AddLineToLog("Last Update Error " & ex.Message)
+            eventLogCopyFailed = True
         End Try
 
         If stat <> bt.EndOfFile Then
@@ -528,19 +532,19 @@ GetNextRcd:
         EvLog = Nothing
         EvLgTad.Connection.Close()
         StatusReporter.SetMDFStatusLabel(String.Empty)
-        AppFunctions.SetLastUpdateTime(fn)
+        If Not eventLogCopyFailed Then AppFunctions.SetLastUpdateTime(fn)
     End Sub
 
     ''' <summary>
     ''' Bulk copies a batch into EventLogCutoffMonths. A BatchSize of 500 sends a 1,000-row batch as
     ''' two server batches, and the timeout is 120 seconds. Errors are logged, not rethrown, so the
-    ''' caller clears the batch either way.
+    ''' caller clears the batch either way; the last update time is then not recorded.
     ''' </summary>
     Private Sub UpdateEventLogQuery(ByVal qdata As MirroredDataDataSet.EventLogDataTable)
         Dim sourceConnectionString As String = Globals.msSqlConnString
         Dim connection As SqlConnection = New SqlConnection(sourceConnectionString)
         connection.Open()
-        Dim bulkCopy As SqlBulkCopy = New SqlBulkCopy(connection.ConnectionString)
+        Dim bulkCopy As SqlBulkCopy = New SqlBulkCopy(connection)
 
         bulkCopy.DestinationTableName = "EventLogCutoffMonths"
 
@@ -555,6 +559,7 @@ GetNextRcd:
             bulkCopy.WriteToServer(qdata)
         Catch ex As Exception
             AppFunctions.AddLineToLog("Error bulk writing to server " + ex.Message)
+            eventLogCopyFailed = True
         End Try
         bulkCopy.Close()
         connection.Close()

@@ -3,12 +3,14 @@ Imports System.Data.SqlClient
 Friend NotInheritable Class PayTypeImporter
 
     Dim PayTypesTableAdapter As DataMirrorForPt_Demo.ds_PayTypesTableAdapters.PayTypesTableAdapter
+    Dim PayTypesClearFailed As Boolean
 
     ''' <summary>
-    ''' Failures here are only logged, never rethrown, so the import that calls this carries on even
-    ''' if the table was not cleared.
+    ''' Failures here are only logged, never rethrown; the import that calls this stops when the
+    ''' table was not cleared.
     ''' </summary>
     Friend Sub ClearPayTypesTable()
+        PayTypesClearFailed = False
         Try
 
             PayTypesTableAdapter = New DataMirrorForPt_Demo.ds_PayTypesTableAdapters.PayTypesTableAdapter
@@ -19,6 +21,7 @@ Friend NotInheritable Class PayTypeImporter
 
 
         Catch ex As Exception
+            PayTypesClearFailed = True
             AppFunctions.AddLineToLog("EXCEPTION: " & ex.Message)
         Finally
             PayTypesTableAdapter.Connection.Close()
@@ -91,6 +94,10 @@ Friend NotInheritable Class PayTypeImporter
                     ' Clearing waits until a first record has been read, so the table is only
                     ' emptied when there is data to replace it.
                     ClearPayTypesTable()
+                    If PayTypesClearFailed Then
+                        result = BtrievePayType.btClose()
+                        Exit Try
+                    End If
                     AppFunctions.AddLineToLog("Total PayTypes = " & BtrievePayType.NumberOfRecords & ".")
                     StatusReporter.SetGeneralPurposeCode("Total PayTypes = " & BtrievePayType.NumberOfRecords & ".")
 
@@ -160,7 +167,7 @@ Friend NotInheritable Class PayTypeImporter
                 Dim sc As New SqlConnection(Globals.SQLServerConnectionString)
                 sc.Open()
 
-                Dim bulkCopy As New SqlBulkCopy(sc.ConnectionString)
+                Dim bulkCopy As New SqlBulkCopy(sc)
                 Try
                 bulkCopy.DestinationTableName = "PAYROLL_PayTypes"
                 Dim bulkCopy_columnname As String

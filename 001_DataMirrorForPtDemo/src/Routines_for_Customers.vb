@@ -5,10 +5,11 @@ Imports System.Data.SqlClient
 Public Module Routines_for_Customers
 
     Dim oPublicDef As New PublicDefinitions.BtrieveStatus
+    Dim bClearFailed As Boolean
 
     ''' <summary>
     ''' Both clears share one Try, so if the customer clear fails the history clear is not
-    ''' attempted. Errors are only logged, and a reload continues after them.
+    ''' attempted. Errors are only logged; a reload stops after them.
     ''' </summary>
     Public Sub ClearCustomers()
         Dim taCustomers As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.CustomersTableAdapter
@@ -19,11 +20,13 @@ Public Module Routines_for_Customers
 
 
         Call StatusReporter.sbSetInfo("Clearing out tables ... ")
+        bClearFailed = False
         Try
             taCustomers.ClearCustomers()
             taCustomersHistory.ClearCustomerHistory()
 
         Catch ex As Exception
+            bClearFailed = True
             Call AddLineToLog("Error clearing customer tables. Error: " & ex.Message)
         End Try
 
@@ -100,6 +103,7 @@ Public Module Routines_for_Customers
 
         Dim iStat As Short
         Dim bBulkInsert As Boolean = False
+        Dim bCopyFailed As Boolean = False
 
         Dim sFullFilename As String = String.Empty
         Dim sFilename As String
@@ -156,6 +160,12 @@ Public Module Routines_for_Customers
                 Call StatusReporter.sbSetInfo("Reloading customer tables ... ")
 
                 ClearCustomers()
+                If bClearFailed Then
+                    iStat = oBtrv.btClose()
+                    oBtrv = Nothing
+                    oCustomers = Nothing
+                    Exit Sub
+                End If
 
                 bAddRecord = True
 
@@ -290,7 +300,7 @@ Public Module Routines_for_Customers
                                 ' Use Bulk copy object to push datatable
 
                                 Dim bcCustomerItems As SqlClient.SqlBulkCopy
-                                bcCustomerItems = New SqlClient.SqlBulkCopy(tSqlConnection.ConnectionString)
+                                bcCustomerItems = New SqlClient.SqlBulkCopy(tSqlConnection)
                                 Try
                                 bcCustomerItems.DestinationTableName = "Customers"
 
@@ -342,6 +352,9 @@ Public Module Routines_for_Customers
                     Catch ex As Exception
                         Call AddLineToLog("Error Reading Customer Records: " & ex.Message)
                         ' A record that failed before the step is skipped, so the loop moves on.
+                        ' A failure after it is the bulk write, and the last update time is then
+                        ' not recorded.
+                        If bStepped Then bCopyFailed = True
                         If Not bStepped Then
                             If CustomerID = "ALL" Then iStat = oBtrv.btStepNext(0) Else iStat = oPublicDef.EndOfFile
                         End If
@@ -501,7 +514,7 @@ Public Module Routines_for_Customers
         taCustomersHistory.Connection.Close()
         taCustomersHistory = Nothing
         Call StatusReporter.sbSetInfo(String.Empty)
-        Call SetLastUpdateTime(sFilename)
+        If Not bCopyFailed Then Call SetLastUpdateTime(sFilename)
 
     End Sub
 

@@ -13,6 +13,7 @@ Public Module Routines_for_JrnlHdr
     Private dtJrnlHdr As JrnlDataSet.JrnlHdrDataTable
     Private iCurrentRecNum As Integer
     Private bTaskCompleted As Boolean
+    Private bClearFailed As Boolean
 
     Public Sub ClearJrnlHdr()
         'use Friend routines instead of Public methods in TableAdapater becuause
@@ -27,7 +28,8 @@ Public Module Routines_for_JrnlHdr
 
         StatusReporter.AddLineToGUI("Clear Jrnl Hdr Files")
         ' This allows up to nine attempts. Attempts 1–8 report a deadlock to the screen, and the
-        ' ninth failure is logged and abandoned with no exception.
+        ' ninth failure is logged and abandoned with no exception; the -1 load then stops.
+        bClearFailed = False
         Do Until iError > 8
             Try
                 ' Both clears share one Try, so if the direct-deposit clear fails the header clear
@@ -37,6 +39,7 @@ Public Module Routines_for_JrnlHdr
             Catch exError As Exception
                 iError += 1
                 If iError > 8 Then
+                    bClearFailed = True
                     AppFunctions.AddLineToLog("Error clearing data from JrnlHdr Tables: " & exError.Message)
                 Else
                     StatusReporter.AddLineToGUI("deadlock running aldTA.ClearJrnlHdr() iteration: " & iError)
@@ -87,6 +90,7 @@ Public Module Routines_for_JrnlHdr
             Else
                 If NRecord = -1 Then
                     ClearJrnlHdr()
+                    If bClearFailed Then Return False
                 End If
                 For Each dr As JrnlDataSet.DataToMirrorJournalsRow In dt.Rows
                     If dr.Mirror Then

@@ -201,7 +201,7 @@ Module TaxAuthoritySync
             conn = New SqlConnection(DataMirrorForPt_Demo.Globals.SqlConnectionString)
             Try
                 conn.Open()
-                Using bulkCopy As SqlBulkCopy = New SqlBulkCopy(conn.ConnectionString)
+                Using bulkCopy As SqlBulkCopy = New SqlBulkCopy(conn)
                     bulkCopy.DestinationTableName = "TaxAuthorities"
                     ' Columns are mapped by name, so column order need not match the SQL table. Every
                     ' DataTable column must exist there.

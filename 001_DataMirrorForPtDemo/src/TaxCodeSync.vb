@@ -168,7 +168,7 @@ Module TaxCodeSync
         If specificTaxCodeToSync = "*" Then
             Dim sourceConnection As New Data.SqlClient.SqlConnection(Globals.sqlServerConnectionString)
             sourceConnection.Open()
-            Dim bulkCopy As New Data.SqlClient.SqlBulkCopy(sourceConnection.ConnectionString)
+            Dim bulkCopy As New Data.SqlClient.SqlBulkCopy(sourceConnection)
             Try
                 bulkCopy.DestinationTableName = "TaxCode"
                 For Each cCol As Data.DataColumn In cdt.Columns

@@ -39,6 +39,8 @@ Public Class FormWorkTickets
 
         Catch ex As Exception
             MsgBox("Could not connect to Sql database" + vbCrLf + ex.Message)
+        Finally
+            ConnectionString.Dispose()
         End Try
     End Sub
 End Class

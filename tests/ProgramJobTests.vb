@@ -211,6 +211,7 @@ Public Class ProgramJobTests
             ' The mirror timer runs during the read; its tick calls kernel32 (absent here), so it is
             ' kept from ticking.
             mc.TimerInterval = 60000
+            Dim speed = Part(Type001("Globals"), "g_intUpdateSpeed")
             mc.ReadAllPTData()
             Dim entries = DirectCast(Part(Type001("Globals"), "g_alLogEntries"), IList)
             Assert.Equal("Reading PT Data...", entries(entries.Count - 1).Text)
@@ -218,7 +219,75 @@ Public Class ProgramJobTests
             Assert.True(server.Reached())
             Assert.Equal({"MessageBoxForm"}, c.Closed)
             Assert.False(mc.TimerEnabled)
+            ' The failed read leaves no update in progress and the update speed as it was.
+            Assert.False(CBool(Part(Type001("Globals"), "g_blnUpdateInProgress")))
+            Assert.Equal(speed, Part(Type001("Globals"), "g_intUpdateSpeed"))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub RecordLayouts_FieldsDoNotOverlap()
+        ' Each record picks its layout from the version of its slot, as btOpen leaves it.
+        Dim globals = Type001("Globals"), slots As New List(Of Short)
+        Dim slotOf = Function(version As Double) As Short
+                         Dim n = CShort(Invoke(globals, "TakeBtrieveSlot"))
+                         slots.Add(n)
+                         Invoke(globals, "BtrieveSlots", CInt(n)).Version = version
+                         Return n
+                     End Function
+        Try
+            Dim general As New GeneralData
+            general.Initialize(slotOf(16))
+            general.Ten99UnprintedThisYear = True
+            Assert.False(general.Ten99UnprintedNextYear)
+
+            Dim vendor As New DefaultVendorData
+            vendor.Initialize(slotOf(14))
+            vendor.NetDueDays = 30
+            vendor.AgingHeading(1) = "Current"
+            Assert.Equal(30S, vendor.NetDueDays)
+
+            Dim estimate As New JobEstimate
+            estimate.Initialize(slotOf(0))
+            estimate.JobIndex = 5
+            estimate.LastUpdateCounter = 9
+            Assert.Equal(5, estimate.JobIndex)
+
+            Dim company As New CompanyInformation
+            company.Initialize(slotOf(12))
+            company.DirDepRoutingNumber = "123456789"
+            company.DirDepAccountNumber = "1234"
+            Assert.Equal("123456789", company.DirDepRoutingNumber)
+        Finally
+            For Each n In slots
+                Invoke(globals, "ReleaseBtrieveSlot", CInt(n))
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LastUpdateTime_PaddedFileNameRecordedOnItsRow()
+        Dim field = GetType(AppFunctions).GetField("FilesToMirror", Any)
+        Dim saved = field.GetValue(Nothing)
+        Dim files = DirectCast(Activator.CreateInstance(Type001("MirroredDataDataSet+DataToMirrorDataTable")), DataTable)
+        Dim row As Object = files.NewRow()
+        row.FileName = "CHART.DAT"
+        row.Mirror = True
+        files.Rows.Add(DirectCast(row, DataRow))
+        files.AcceptChanges()
+        Try
+            field.SetValue(Nothing, files)
+            ' The mirror loop passes the name padded; the write to the mirror database fails here.
+            Using server As New MirrorServerHere
+                Try
+                    AppFunctions.SetLastUpdateTime("CHART.DAT   ")
+                Catch ex As InvalidOperationException
+                End Try
+            End Using
+            Assert.False(row.IsLastUpdatedTimeNull)
+        Finally
+            field.SetValue(Nothing, saved)
+        End Try
     End Sub
 
     <Fact>

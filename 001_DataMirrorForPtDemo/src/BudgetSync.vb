@@ -1,17 +1,20 @@
 Module BudgetSync
 
+    Private bClearFailed As Boolean
 
     ''' <summary>
-    ''' A failure while clearing is logged, not rethrown, so the export goes on even if the old rows
-    ''' were not removed.
+    ''' A failure while clearing is logged, not rethrown, and sets bClearFailed, so the export
+    ''' stops when the old rows were not removed.
     ''' </summary>
     Public Sub ClearBudgetTable()
 
         StatusReporter.StaticLogText(StringLookup.GetString(676682559))
+        bClearFailed = False
         Try
             AppFunctions.ClearTable(StringLookup.GetString(676568152))
         Catch ex As Exception
             AppFunctions.AddLineToLog(StringLookup.GetString(676563201) & ex.Message)
+            bClearFailed = True
         End Try
         StatusReporter.StaticLogText(String.Empty)
 
@@ -61,7 +64,10 @@ Module BudgetSync
         ' (EndOfFile) leaves the existing SQL rows untouched.
         status = iBt.btStepFirst(0)
 
-        If status = bts.EndOfFile Then
+        If status <> bts.OK Then
+            If status <> bts.EndOfFile Then
+                AppFunctions.AddLineToLog(StringLookup.GetString(676682683) & status.ToString)
+            End If
             status = iBt.btClose()
             iBt = Nothing
             iBudgetBTR = Nothing
@@ -69,8 +75,15 @@ Module BudgetSync
             Return
         End If
         ClearBudgetTable()
+        If bClearFailed Then
+            status = iBt.btClose()
+            Return
+        End If
         StatusReporter.StaticLogText(StringLookup.GetString(676529512) & iBt.NumberOfRecords & StringLookup.GetString(676682703))
         AppFunctions.AddLineToLog(StringLookup.GetString(676529512) & iBt.NumberOfRecords & StringLookup.GetString(676682703))
+        Dim iSQLConnection1 As SqlClient.SqlConnection = Nothing
+        Dim bulkCopy As SqlClient.SqlBulkCopy = Nothing
+        Try
         iBudgetsTA.FillBudgets(iTableBudgets)
 
         Dim iFirstRun As Boolean = True
@@ -104,25 +117,25 @@ Module BudgetSync
 
             End While
             ' The loop stops on any status other than OK. Only EndOfFile means the whole file was
-            ' read; other codes are logged.
+            ' read; other codes are logged and end the export before the bulk copy.
             If status <> bts.EndOfFile Then
                 AppFunctions.AddLineToLog(StringLookup.GetString(676682741) & status.ToString)
-
+                StatusReporter.StaticLogText(String.Empty)
+                Return
             End If
         Else
-            ' When the first step returns neither OK nor EndOfFile, no rows are added, but the
-            ' bulk copy below still runs.
+            ' A first step that returns neither OK nor EndOfFile has already returned above, so
+            ' this branch is not reached.
             AppFunctions.AddLineToLog(StringLookup.GetString(676682683) & status.ToString)
         End If
 
         StatusReporter.StaticLogText()
         StatusReporter.StaticLogText(StringLookup.GetString(676682819))
-        Dim iSQLConnection1 As New SqlClient.SqlConnection(Globals.sSQLConnectionString)
+        iSQLConnection1 = New SqlClient.SqlConnection(Globals.sSQLConnectionString)
         iSQLConnection1.Open()
 
-        ' Built from the connection string, so SqlBulkCopy opens its own connection, separate from
-        ' iSQLConnection1.
-        Dim bulkCopy As New SqlClient.SqlBulkCopy(iSQLConnection1.ConnectionString)
+        ' Given the opened iSQLConnection1, SqlBulkCopy writes through it.
+        bulkCopy = New SqlClient.SqlBulkCopy(iSQLConnection1)
 
         bulkCopy.DestinationTableName = StringLookup.GetString(676568152)
         Dim column As DataColumn
@@ -138,9 +151,15 @@ Module BudgetSync
             iTableBudgets.Clear()
         End If
 
-        bulkCopy.Close()
-        iSQLConnection1.Close()
-        status = iBt.btClose()
+        Finally
+            If bulkCopy IsNot Nothing Then
+                bulkCopy.Close()
+            End If
+            If iSQLConnection1 IsNot Nothing Then
+                iSQLConnection1.Close()
+            End If
+            status = iBt.btClose()
+        End Try
         iBt = Nothing
         iBudgetBTR = Nothing
         StatusReporter.StaticLogText(String.Empty)

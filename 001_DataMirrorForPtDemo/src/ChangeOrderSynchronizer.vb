@@ -26,6 +26,7 @@ Friend NotInheritable Class ChangeOrderSynchronizer
             AddLineToLog(StringLookup.GetString(676634475) & ChangeOrderNumber)
             StatusReporter.PrintToScreen(StringLookup.GetString(676634475) & ChangeOrderNumber)
             Dim changeOrdersDetailTA As New Ds_ChangeOrdersTableAdapters.Change_Order_DetailTableAdapter()
+            changeOrdersDetailTA.Connection.ConnectionString = ptConnectionString
             changeOrdersDetailTA.DeleteChangeOrderDTLByCORecNo(changeOrderRecNo)
             AddLineToLog(StringLookup.GetString(676634376) & ChangeOrderNumber)
             StatusReporter.PrintToScreen(StringLookup.GetString(676634401) & ChangeOrderNumber)
@@ -74,14 +75,14 @@ Friend NotInheritable Class ChangeOrderSynchronizer
                     changeOrder.Initialize(importBtr.ThreadIndex)
                     Dim changeOrdersDT As New Ds_ChangeOrders.Change_OrderDataTable()
                     If whatFirm = StringLookup.GetString(676564958) Then
-                        ' An empty file exits before the clear, so the SQL table keeps its
-                        ' existing rows.
+                        ' An empty file exits before the clear and a failed first read skips it,
+                        ' so the SQL table keeps its existing rows.
                         BTStatus = importBtr.btStepFirst(0)
                         If BTStatus = bts.EndOfFile Then
                             BTStatus = importBtr.btClose
                             Exit Try
                         End If
-                        changeOrdersTA.ClearChangeOrders()
+                        If BTStatus = bts.OK Then changeOrdersTA.ClearChangeOrders()
                         AddLineToLog(StringLookup.GetString(676529512) & CStr(importBtr.NumberOfRecords) & StringLookup.GetString(676630607))
                         StatusReporter.PrintToScreen(StringLookup.GetString(676529512) & CStr(importBtr.NumberOfRecords) & StringLookup.GetString(676630607))
                         ' The DataTable's column names become the bulk-copy mappings, so each one
@@ -197,23 +198,27 @@ Friend NotInheritable Class ChangeOrderSynchronizer
                         StatusReporter.ClearCounterMessages()
                         StatusReporter.PrintToScreen(StringLookup.GetString(676630872))
                         Dim sqlConnection = New SqlClient.SqlConnection(ptConnectionString)
-                        sqlConnection.Open()
-                        Dim bulkCopy = New SqlClient.SqlBulkCopy(sqlConnection.ConnectionString)
-                        bulkCopy.DestinationTableName = StringLookup.GetString(676630880)
+                        Dim bulkCopy As SqlClient.SqlBulkCopy = Nothing
+                        Try
+                            sqlConnection.Open()
+                            bulkCopy = New SqlClient.SqlBulkCopy(sqlConnection)
+                            bulkCopy.DestinationTableName = StringLookup.GetString(676630880)
 
-                        For Each col As DataColumn In changeOrdersDT.Columns
-                            Dim txt As String = col.ColumnName
-                            bulkCopy.ColumnMappings.Add(txt, txt)
-                        Next
-                        bulkCopy.WriteToServer(changeOrdersDT)
+                            For Each col As DataColumn In changeOrdersDT.Columns
+                                Dim txt As String = col.ColumnName
+                                bulkCopy.ColumnMappings.Add(txt, txt)
+                            Next
+                            bulkCopy.WriteToServer(changeOrdersDT)
 
-                        If BTStatus = bts.EndOfFile Then
-                            'all is well
-                        Else
-                            changeOrdersDT.Clear()
-                        End If
-                        bulkCopy.Close()
-                        sqlConnection.Close()
+                            If BTStatus = bts.EndOfFile Then
+                                'all is well
+                            Else
+                                changeOrdersDT.Clear()
+                            End If
+                        Finally
+                            If bulkCopy IsNot Nothing Then bulkCopy.Close()
+                            sqlConnection.Close()
+                        End Try
                     Else
                         ' Only the one row added above is new, so Update inserts just that change
                         ' order.

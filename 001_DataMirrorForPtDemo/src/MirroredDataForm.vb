@@ -8,7 +8,8 @@ Module JournalSerialImporter
 
 
     ''' <summary>
-    ''' A failed clear is only logged, and the import that called it carries on.
+    ''' A failed clear is only logged; the import that called it then finds the rows still there and
+    ''' stops.
     ''' </summary>
     Public Sub ClearJournalSerialNumbers()
 
@@ -45,6 +46,7 @@ Module JournalSerialImporter
         Dim fn As String
         fn = "JrnlSNo"
         Dim updRcdCt As Integer
+        Dim copyFailed As Boolean = False
 
         stat = 0
         updRcdCt = 0
@@ -89,12 +91,21 @@ Module JournalSerialImporter
             Catch ex As Exception
                 AppFunctions.AddLineToLog("fill error: " & ex.Message)
             End Try
+            ' Rows still present mean the clear did not happen, so nothing is copied.
+            If qdata.Rows.Count > 0 Then
+                stat = btrJSN.btClose
+                btrJSN = Nothing
+                jsnRecord = Nothing
+                jsnTad.Connection.Close()
+                StatusReporter.SetMDFStatusLabel(String.Empty)
+                Exit Sub
+            End If
 
             addnew = True
             StatusReporter.SetProgressBarMaximum(btrJSN.NumberOfRecords - 1)
         Else
             ' The key is the number as text with "*" appended.
-            btrJSN.SetKeyString(CStr(jsnum) & "*", Len(jsnum) + 1, 0)
+            btrJSN.SetKeyString(CStr(jsnum) & "*", Len(CStr(jsnum)) + 1, 0)
             stat = btrJSN.btGetEqual(0, 0)
             ' Any status other than OK exits without writing to SQL.
             If stat <> bt.OK Then
@@ -188,8 +199,17 @@ Module JournalSerialImporter
 
             Dim sourceConnectionString As String = Globals.msSqlConnString
             Dim connection As SqlConnection = New SqlConnection(sourceConnectionString)
-            connection.Open()
-            Dim bulkCopy As SqlBulkCopy = New SqlBulkCopy(connection.ConnectionString)
+            Try
+                connection.Open()
+            Catch
+                stat = btrJSN.btClose
+                btrJSN = Nothing
+                jsnRecord = Nothing
+                jsnTad.Connection.Close()
+                StatusReporter.SetMDFStatusLabel(String.Empty)
+                Throw
+            End Try
+            Dim bulkCopy As SqlBulkCopy = New SqlBulkCopy(connection)
             bulkCopy.DestinationTableName = "JobSerialNo"
 
             For Each column As DataColumn In qdata.Columns
@@ -199,10 +219,11 @@ Module JournalSerialImporter
             Next
 
             Try
-                ' A failed bulk copy is only logged. The last update time below is still recorded.
+                ' A failed bulk copy is logged, and the last update time below is then not recorded.
                 bulkCopy.WriteToServer(qdata)
             Catch ex As Exception
                 AppFunctions.AddLineToLog(ex.Message)
+                copyFailed = True
             End Try
 
             If stat <> bt.EndOfFile Then
@@ -221,12 +242,13 @@ Module JournalSerialImporter
         jsnTad.Connection.Close()
 
         StatusReporter.SetMDFStatusLabel(String.Empty)
-        AppFunctions.SetLastUpdateTime(fn)
+        If Not copyFailed Then AppFunctions.SetLastUpdateTime(fn)
     End Sub
 
 End Module
 Module EventLogImporter
 
+    Private eventLogCopyFailed As Boolean
 
     ''' <summary>
     ''' Tries up to nine times, with ct going from 0 to 8 and no delay between attempts. The ninth
@@ -295,6 +317,7 @@ Module EventLogImporter
         updRcdCt = 0
         fn = "EventLog"
         updRecs = False
+        eventLogCopyFailed = False
         If AppFunctions.UpdateMirroredFile(fn) = False Then Exit Sub
 
         fullFN = AppFunctions.BuildFullFilename(fn)
@@ -478,16 +501,19 @@ GetNextRcd:
 
             Catch ex As Exception
                 AppFunctions.AddLineToLog("Update Error  " & ex.Message)
+                eventLogCopyFailed = True
+                If index = "-1" Then stat = btrEvtLg.btStepNext(0) Else stat = bt.EndOfFile
             End Try
         Loop
 
         Try
             ' Writes the final partial batch.
-            If updRcdCt > 0 Then
+            If updRcdCt > 0 AndAlso index = "-1" Then
                 UpdateEventLogQuery(qdata)
             End If
         Catch ex As Exception
             AppFunctions.AddLineToLog("Last Update Error " & ex.Message)
+            eventLogCopyFailed = True
         End Try
 
         If stat <> bt.EndOfFile Then
@@ -506,19 +532,19 @@ GetNextRcd:
         EvLog = Nothing
         EvLgTad.Connection.Close()
         StatusReporter.SetMDFStatusLabel(String.Empty)
-        AppFunctions.SetLastUpdateTime(fn)
+        If Not eventLogCopyFailed Then AppFunctions.SetLastUpdateTime(fn)
     End Sub
 
     ''' <summary>
     ''' Bulk copies a batch into EventLogCutoffMonths. A BatchSize of 500 sends a 1,000-row batch as
     ''' two server batches, and the timeout is 120 seconds. Errors are logged, not rethrown, so the
-    ''' caller clears the batch either way.
+    ''' caller clears the batch either way; the last update time is then not recorded.
     ''' </summary>
     Private Sub UpdateEventLogQuery(ByVal qdata As MirroredDataDataSet.EventLogDataTable)
         Dim sourceConnectionString As String = Globals.msSqlConnString
         Dim connection As SqlConnection = New SqlConnection(sourceConnectionString)
         connection.Open()
-        Dim bulkCopy As SqlBulkCopy = New SqlBulkCopy(connection.ConnectionString)
+        Dim bulkCopy As SqlBulkCopy = New SqlBulkCopy(connection)
 
         bulkCopy.DestinationTableName = "EventLogCutoffMonths"
 
@@ -533,6 +559,7 @@ GetNextRcd:
             bulkCopy.WriteToServer(qdata)
         Catch ex As Exception
             AppFunctions.AddLineToLog("Error bulk writing to server " + ex.Message)
+            eventLogCopyFailed = True
         End Try
         bulkCopy.Close()
         connection.Close()

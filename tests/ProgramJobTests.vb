@@ -170,7 +170,7 @@ Public Class ProgramJobTests
         Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N"))).FullName
         Dim messages As New List(Of String), openAfterRefusal As Boolean, stepNo = 0
         Dim mc As New MirrorControl
-        Using kept As New GlobalsKept("g_bUI_Canceled", "byz"), tmr As New Timer With {.Interval = 50}
+        Using kept As New GlobalsKept("g_bUI_Canceled", "g_sCompanyFolder"), tmr As New Timer With {.Interval = 50}
             ' Plays the person at the dialog: gives the empty folder and presses OK, closes the
             ' message (msgbox_text holds the text of Mono's message box), then presses Cancel (the
             ' dialog is closed by force if it is still open later).

@@ -22,29 +22,29 @@ Public Module AppFunctions
     Public Sub GetOptionalData()
 
         Dim OptionalDataTableAdapter As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.OptionalDataTableAdapter
-        OptionalDataTableAdapter.Connection.ConnectionString = Globals.byx
+        OptionalDataTableAdapter.Connection.ConnectionString = Globals.g_sMirrorConnString
 
         Dim OptionalDataDataTable As MirroredDataDataSet.OptionalDataDataTable = OptionalDataTableAdapter.GetOptionalData
 
         For Each OptionalDataRow As MirroredDataDataSet.OptionalDataRow In OptionalDataDataTable
 
-            Globals.can = OptionalDataRow.IncludeChartHistory
-            Globals.cao = OptionalDataRow.IncludeChartPurgeData
-            Globals.cap = OptionalDataRow.IncludeCustomerHistory
-            Globals.caq = OptionalDataRow.IncludeEmployeeDirectDepositData
-            Globals.car = OptionalDataRow.IncludeEmployeeEEDetail
-            Globals.cas = OptionalDataRow.IncludeEmployeeERDetail
-            Globals.cat = OptionalDataRow.IncludeEmployeePayInfo
-            Globals.cau = OptionalDataRow.IncludeEmployeePayrollDetail
-            Globals.cav = OptionalDataRow.IncludeJrnlHdrDirectDeposit
-            Globals.caw = OptionalDataRow.IncludeLineItemAttributes
-            Globals.cax = OptionalDataRow.IncludeLineItemComponents
-            Globals.cay = OptionalDataRow.IncludeLineItemHistory
-            Globals.caz = OptionalDataRow.IncludeLineItemPriceLevels
-            Globals.cba = OptionalDataRow.IncludeVendorHistory
-            Globals.cbb = OptionalDataRow.IncludeAttachments
-            Globals.cbc = OptionalDataRow.IncludeBudgets
-            Globals.cbg = OptionalDataRow.StartingPeriod
+            Globals.g_bIncludeChartHistory = OptionalDataRow.IncludeChartHistory
+            Globals.g_bIncludeChartPurgeData = OptionalDataRow.IncludeChartPurgeData
+            Globals.g_bIncludeCustomerHistory = OptionalDataRow.IncludeCustomerHistory
+            Globals.g_bIncludeEmployeeDirectDepositData = OptionalDataRow.IncludeEmployeeDirectDepositData
+            Globals.g_bIncludeEmployeeEEDetail = OptionalDataRow.IncludeEmployeeEEDetail
+            Globals.g_bIncludeEmployeeERDetail = OptionalDataRow.IncludeEmployeeERDetail
+            Globals.g_bIncludeEmployeePayInfo = OptionalDataRow.IncludeEmployeePayInfo
+            Globals.g_bIncludeEmployeePayrollDetail = OptionalDataRow.IncludeEmployeePayrollDetail
+            Globals.g_bIncludeJrnlHdrDirectDeposit = OptionalDataRow.IncludeJrnlHdrDirectDeposit
+            Globals.g_bIncludeLineItemAttributes = OptionalDataRow.IncludeLineItemAttributes
+            Globals.g_bIncludeLineItemComponents = OptionalDataRow.IncludeLineItemComponents
+            Globals.g_bIncludeLineItemHistory = OptionalDataRow.IncludeLineItemHistory
+            Globals.g_bIncludeLineItemPriceLevels = OptionalDataRow.IncludeLineItemPriceLevels
+            Globals.g_bIncludeVendorHistory = OptionalDataRow.IncludeVendorHistory
+            Globals.g_bIncludeAttachments = OptionalDataRow.IncludeAttachments
+            Globals.g_bIncludeBudgets = OptionalDataRow.IncludeBudgets
+            Globals.g_nStartingPeriod = OptionalDataRow.StartingPeriod
 
             If OptionalDataRow.IsJournalStartDateNull Then
                 ' A null start date is held as 1 Jan 1900. PutOptionalData writes that value back,
@@ -63,34 +63,34 @@ Public Module AppFunctions
 
     Public Sub PutOptionalData()
 
-        ' Globals.cbd blocks the save, so values are not written back while this flag is set.
-        If Globals.cbd = True Then Exit Sub
+        ' Globals.g_bLoadingOptionalData blocks the save, so values are not written back while this flag is set.
+        If Globals.g_bLoadingOptionalData = True Then Exit Sub
 
         Dim OptionalDataTableAdapter As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.OptionalDataTableAdapter
-        OptionalDataTableAdapter.Connection.ConnectionString = Globals.byx
+        OptionalDataTableAdapter.Connection.ConnectionString = Globals.g_sMirrorConnString
 
         Dim OptionalDataDataTable As MirroredDataDataSet.OptionalDataDataTable = OptionalDataTableAdapter.GetOptionalData
 
         For Each OptionalDataRow As MirroredDataDataSet.OptionalDataRow In OptionalDataDataTable
 
-            OptionalDataRow.IncludeChartHistory = Globals.can
-            OptionalDataRow.IncludeChartPurgeData = Globals.can
-            OptionalDataRow.IncludeChartPurgeData = Globals.cao
-            OptionalDataRow.IncludeCustomerHistory = Globals.cap
-            OptionalDataRow.IncludeEmployeeDirectDepositData = Globals.caq
-            OptionalDataRow.IncludeEmployeeEEDetail = Globals.car
-            OptionalDataRow.IncludeEmployeeERDetail = Globals.cas
-            OptionalDataRow.IncludeEmployeePayInfo = Globals.cat
-            OptionalDataRow.IncludeEmployeePayrollDetail = Globals.cau
-            OptionalDataRow.IncludeJrnlHdrDirectDeposit = Globals.cav
-            OptionalDataRow.IncludeLineItemAttributes = Globals.caw
-            OptionalDataRow.IncludeLineItemComponents = Globals.cax
-            OptionalDataRow.IncludeLineItemHistory = Globals.cay
-            OptionalDataRow.IncludeLineItemPriceLevels = Globals.caz
-            OptionalDataRow.IncludeVendorHistory = Globals.cba
-            OptionalDataRow.IncludeAttachments = Globals.cbb
-            OptionalDataRow.IncludeBudgets = Globals.cbc
-            OptionalDataRow.StartingPeriod = Globals.cbg
+            OptionalDataRow.IncludeChartHistory = Globals.g_bIncludeChartHistory
+            OptionalDataRow.IncludeChartPurgeData = Globals.g_bIncludeChartHistory
+            OptionalDataRow.IncludeChartPurgeData = Globals.g_bIncludeChartPurgeData
+            OptionalDataRow.IncludeCustomerHistory = Globals.g_bIncludeCustomerHistory
+            OptionalDataRow.IncludeEmployeeDirectDepositData = Globals.g_bIncludeEmployeeDirectDepositData
+            OptionalDataRow.IncludeEmployeeEEDetail = Globals.g_bIncludeEmployeeEEDetail
+            OptionalDataRow.IncludeEmployeeERDetail = Globals.g_bIncludeEmployeeERDetail
+            OptionalDataRow.IncludeEmployeePayInfo = Globals.g_bIncludeEmployeePayInfo
+            OptionalDataRow.IncludeEmployeePayrollDetail = Globals.g_bIncludeEmployeePayrollDetail
+            OptionalDataRow.IncludeJrnlHdrDirectDeposit = Globals.g_bIncludeJrnlHdrDirectDeposit
+            OptionalDataRow.IncludeLineItemAttributes = Globals.g_bIncludeLineItemAttributes
+            OptionalDataRow.IncludeLineItemComponents = Globals.g_bIncludeLineItemComponents
+            OptionalDataRow.IncludeLineItemHistory = Globals.g_bIncludeLineItemHistory
+            OptionalDataRow.IncludeLineItemPriceLevels = Globals.g_bIncludeLineItemPriceLevels
+            OptionalDataRow.IncludeVendorHistory = Globals.g_bIncludeVendorHistory
+            OptionalDataRow.IncludeAttachments = Globals.g_bIncludeAttachments
+            OptionalDataRow.IncludeBudgets = Globals.g_bIncludeBudgets
+            OptionalDataRow.StartingPeriod = Globals.g_nStartingPeriod
             OptionalDataRow.JournalStartDate = AppSettings.kh
             Exit For
 
@@ -127,7 +127,7 @@ Public Module AppFunctions
     Friend Sub ReadStoredVersion(ByRef versionText As String, ByRef versionNumber As Decimal)
 
         Dim VersionTableAdapter As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.VersionTableAdapter
-        VersionTableAdapter.Connection.ConnectionString = Globals.byx
+        VersionTableAdapter.Connection.ConnectionString = Globals.g_sMirrorConnString
 
         Try
             versionText = String.Empty
@@ -162,7 +162,7 @@ Public Module AppFunctions
     Friend Sub CheckAndUpdateVersion()
         '        Updates the db mirror version number to the Mirror App's version
         Dim VersionTableAdapter As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.VersionTableAdapter
-        VersionTableAdapter.Connection.ConnectionString = Globals.byx
+        VersionTableAdapter.Connection.ConnectionString = Globals.g_sMirrorConnString
 
         Try
 
@@ -385,7 +385,7 @@ Public Module AppFunctions
 
         Catch ex As Exception
             Dim VersionTableAdapter As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.VersionTableAdapter
-            VersionTableAdapter.Connection.ConnectionString = Globals.byx
+            VersionTableAdapter.Connection.ConnectionString = Globals.g_sMirrorConnString
 
             Dim VersionDataTable As MirroredDataDataSet.VersionDataTable = VersionTableAdapter.GetVersion
 
@@ -416,21 +416,21 @@ Public Module AppFunctions
     Public Function fn_GetCompanyData() As Boolean
 
         Dim CurrentCompanyTableAdapter As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.CurrentCompanyTableAdapter
-        CurrentCompanyTableAdapter.Connection.ConnectionString = Globals.byx
+        CurrentCompanyTableAdapter.Connection.ConnectionString = Globals.g_sMirrorConnString
 
         Dim objFindCompany As New CompanySelectForm
 
-        Globals.byy = String.Empty
-        Globals.byz = String.Empty
+        Globals.g_sCompanyTitle = String.Empty
+        Globals.g_sCompanyFolder = String.Empty
 
         Try
 
             'get current company name and path
-            Globals.byy = CurrentCompanyTableAdapter.GetCurrentCompanyName.ToString.TrimEnd()
-            Globals.byz = CurrentCompanyTableAdapter.GetCurrentCompanyPath.ToString.TrimEnd()
+            Globals.g_sCompanyTitle = CurrentCompanyTableAdapter.GetCurrentCompanyName.ToString.TrimEnd()
+            Globals.g_sCompanyFolder = CurrentCompanyTableAdapter.GetCurrentCompanyPath.ToString.TrimEnd()
 
             'check for existing file
-            Dim strFilename As String = Globals.byz & "\COMPANY.DDB"
+            Dim strFilename As String = Globals.g_sCompanyFolder & "\COMPANY.DDB"
             ' When COMPANY.DDB is missing under the stored path, the company is set up again. The
             ' path comes either from the preset values or from the selection dialog.
             If Not File.Exists(strFilename) Then
@@ -446,9 +446,9 @@ Public Module AppFunctions
                         Exit Function
                     End If
                 Else
-                    Globals.byy = AppSettings.kb
-                    Globals.byz = AppSettings.ka
-                    strFilename = Globals.byz & "\COMPANY.DDB"
+                    Globals.g_sCompanyTitle = AppSettings.kb
+                    Globals.g_sCompanyFolder = AppSettings.ka
+                    strFilename = Globals.g_sCompanyFolder & "\COMPANY.DDB"
                     If Not File.Exists(strFilename) Then
                         MessageBox.Show(StringLookup.GetString(676565116) & strFilename, StringLookup.GetString(676565208), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Err.Raise(1000)
@@ -467,8 +467,8 @@ Public Module AppFunctions
 
                 Try
                     'get current company name and path
-                    Globals.byz = CurrentCompanyTableAdapter.GetCurrentCompanyPath.ToString.TrimEnd()
-                    Globals.byy = CurrentCompanyTableAdapter.GetCurrentCompanyName.ToString.TrimEnd()
+                    Globals.g_sCompanyFolder = CurrentCompanyTableAdapter.GetCurrentCompanyPath.ToString.TrimEnd()
+                    Globals.g_sCompanyTitle = CurrentCompanyTableAdapter.GetCurrentCompanyName.ToString.TrimEnd()
                 Catch ex As Exception
                     MessageBox.Show("Error getting Company Path/Name.  ERROR: " & ex.Message, StringLookup.GetString(676565208), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Err.Raise(1000)
@@ -492,7 +492,7 @@ Public Module AppFunctions
     Public Sub SaveCompanyData()
 
         Dim DataDataSetTableAdapter As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.CurrentCompanyTableAdapter
-        DataDataSetTableAdapter.Connection.ConnectionString = Globals.byx
+        DataDataSetTableAdapter.Connection.ConnectionString = Globals.g_sMirrorConnString
 
         Dim CurrentCompanyDataTable As MirroredDataDataSet.CurrentCompanyDataTable
 
@@ -514,10 +514,10 @@ Public Module AppFunctions
             Dim CurrentCompanyRow As MirroredDataDataSet.CurrentCompanyRow = CurrentCompanyDataTable.NewCurrentCompanyRow()
 
             ' Empty values are replaced so the columns are never written empty.
-            If String.IsNullOrEmpty(Globals.byz) Then Globals.byz = "1/1/1990"
-            If String.IsNullOrEmpty(Globals.byy) Then Globals.byy = "1/1/1990"
-            CurrentCompanyRow.CompanyName = Globals.byy
-            CurrentCompanyRow.CompanyPath = Globals.byz
+            If String.IsNullOrEmpty(Globals.g_sCompanyFolder) Then Globals.g_sCompanyFolder = "1/1/1990"
+            If String.IsNullOrEmpty(Globals.g_sCompanyTitle) Then Globals.g_sCompanyTitle = "1/1/1990"
+            CurrentCompanyRow.CompanyName = Globals.g_sCompanyTitle
+            CurrentCompanyRow.CompanyPath = Globals.g_sCompanyFolder
             CurrentCompanyDataTable.Rows.Add(CurrentCompanyRow)
 
             DataDataSetTableAdapter.Update(CurrentCompanyDataTable)
@@ -530,19 +530,19 @@ Public Module AppFunctions
             'clear out any mirror directory that may be present
             'get ready to clear out anything in the dataMirror directory
             Dim FileSys As FileIO.FileSystem
-            Dim FileName As String = Globals.bzp & "\ARMSTD.EXE"
+            Dim FileName As String = Globals.g_sFileMirrorPath & "\ARMSTD.EXE"
             FileSys = New FileIO.FileSystem
             If FileIO.FileSystem.FileExists(FileName) Then
                 ' This warning stops the method before the directory below, including any such
                 ' files, is deleted.
-                MessageBox.Show("Error will Robinson. Standard Programs are located in your Data Mirror Directory (" & Globals.bzp & "). Please move them out of this directory and try again.",
+                MessageBox.Show("Error will Robinson. Standard Programs are located in your Data Mirror Directory (" & Globals.g_sFileMirrorPath & "). Please move them out of this directory and try again.",
                                                   "Data Mirror. Do not Advance! Do not Pass Go!",
                                                   MessageBoxButtons.OK)
                 Exit Sub
             End If
 
             'and remove the Directory if present.
-            Dim dirDirectory As New System.IO.DirectoryInfo(Globals.bzp)
+            Dim dirDirectory As New System.IO.DirectoryInfo(Globals.g_sFileMirrorPath)
 
             If (dirDirectory.Exists) Then
                 ' The delete is recursive and removes everything in the mirror folder. The folder
@@ -551,7 +551,7 @@ Public Module AppFunctions
             End If
 
         Catch ex As Exception
-            Err.Raise(102, "DataMirror", "In function SaveCompanyData " & vbCr & "An error occurred cleaning out the Data Mirror directory (" & Globals.bzp & StringLookup.GetString(676565607) & ex.Message)
+            Err.Raise(102, "DataMirror", "In function SaveCompanyData " & vbCr & "An error occurred cleaning out the Data Mirror directory (" & Globals.g_sFileMirrorPath & StringLookup.GetString(676565607) & ex.Message)
         End Try
 
         CheckMirroredFilePath()
@@ -570,24 +570,24 @@ Public Module AppFunctions
         'adjust sub if supply separate server login
         Dim SvrCSB As SqlConnectionStringBuilder = New SqlConnectionStringBuilder
 
-        DatabaseHelper.hj()
+        DatabaseHelper.sb_CopyServerLogin()
         SvrCSB(StringLookup.GetString(676565551)) = False
-        SvrCSB(StringLookup.GetString(676565707)) = Globals.bzh
-        SvrCSB(StringLookup.GetString(676565745)) = Globals.bzg
+        SvrCSB(StringLookup.GetString(676565707)) = Globals.g_sSvrInitialCatalog
+        SvrCSB(StringLookup.GetString(676565745)) = Globals.g_sSvrDataSource
 
         ' Both values must be non-empty for them to be used. Otherwise the other setting is used
         ' instead.
-        If Globals.bzi <> String.Empty And Globals.bzj <> String.Empty Then
-            SvrCSB(StringLookup.GetString(676565731)) = Globals.bzi
-            SvrCSB(StringLookup.GetString(676565649)) = Globals.bzj
+        If Globals.g_sSvrUsername <> String.Empty And Globals.g_sSvrPassword <> String.Empty Then
+            SvrCSB(StringLookup.GetString(676565731)) = Globals.g_sSvrUsername
+            SvrCSB(StringLookup.GetString(676565649)) = Globals.g_sSvrPassword
             SvrCSB(StringLookup.GetString(676565551)) = True
         Else
             SvrCSB(StringLookup.GetString(676565632)) = "True"
         End If
-        ' GetOptions and GetOptionalData read through Globals.byx, so it is assigned before the
+        ' GetOptions and GetOptionalData read through Globals.g_sMirrorConnString, so it is assigned before the
         ' loads below.
-        Globals.byx = SvrCSB.ConnectionString
-        FilesToMirrorAdapter.Connection.ConnectionString = Globals.byx
+        Globals.g_sMirrorConnString = SvrCSB.ConnectionString
+        FilesToMirrorAdapter.Connection.ConnectionString = Globals.g_sMirrorConnString
 
         ' Retrieve current settings
         GetAuditTrailMirrorFlag()
@@ -606,17 +606,17 @@ Public Module AppFunctions
 
         MsCsb.AttachDBFilename = String.Empty
         MsCsb(StringLookup.GetString(676565551)) = False
-        MsCsb(StringLookup.GetString(676565707)) = Globals.bzd
-        MsCsb(StringLookup.GetString(676565745)) = Globals.bzc
+        MsCsb(StringLookup.GetString(676565707)) = Globals.g_sInitialCatalog
+        MsCsb(StringLookup.GetString(676565745)) = Globals.g_sDataSource
 
-        If Globals.bze <> String.Empty And Globals.bzf <> String.Empty Then
-            MsCsb(StringLookup.GetString(676565731)) = Globals.bze
-            MsCsb(StringLookup.GetString(676565649)) = Globals.bzf
+        If Globals.g_sSqlUsername <> String.Empty And Globals.g_sSqlPassword <> String.Empty Then
+            MsCsb(StringLookup.GetString(676565731)) = Globals.g_sSqlUsername
+            MsCsb(StringLookup.GetString(676565649)) = Globals.g_sSqlPassword
             MsCsb(StringLookup.GetString(676565551)) = True
         Else
             MsCsb(StringLookup.GetString(676565632)) = "True"
         End If
-        Globals.byx = MsCsb.ConnectionString
+        Globals.g_sMirrorConnString = MsCsb.ConnectionString
 
         'Test Connection
         'First can we open a connection to the data base.
@@ -626,36 +626,36 @@ Public Module AppFunctions
             Application.DoEvents()
 
             TestServerConnection(MsCsb)
-            ' Globals.bzb is set only after a successful test. The catch below relies on it to
+            ' Globals.g_sSelectedServer is set only after a successful test. The catch below relies on it to
             ' tell whether a server was picked.
-            Globals.bzb = MsCsb.DataSource
+            Globals.g_sSelectedServer = MsCsb.DataSource
         Catch
 
-            MessageBox.Show("Failed to open connection to: " & Globals.bzc & vbCrLf &
+            MessageBox.Show("Failed to open connection to: " & Globals.g_sDataSource & vbCrLf &
                             "The server name may be incorrect or the server may not be recognising you as valid." & vbCrLf &
                             "We'll now open the dialog box so you can reenter it.")
 
             Dim frmServerSelection As New ServerSelectionForm
             frmServerSelection.ShowDialog()
 
-            ' The selection form is expected to fill Globals.bzb. If it is still empty, the user
+            ' The selection form is expected to fill Globals.g_sSelectedServer. If it is still empty, the user
             ' gave no server, and startup stops here.
-            If Globals.bzb = String.Empty Then
+            If Globals.g_sSelectedServer = String.Empty Then
                 SqlConnection.ClearAllPools()
                 StatusReporter.afz(String.Empty)
                 Throw New InvalidOperationException("You must supply the server name to program.")
             End If
 
-            DatabaseHelper.hl()
+            DatabaseHelper.sb_UseSelectedServer()
 
-            MsCsb.DataSource = Globals.bzb
-            Globals.byx = MsCsb.ConnectionString
+            MsCsb.DataSource = Globals.g_sSelectedServer
+            Globals.g_sMirrorConnString = MsCsb.ConnectionString
         End Try
 
         ' Drops pooled connections made with earlier connection strings before the chosen one is
         ' used.
         SqlConnection.ClearAllPools()
-        FilesToMirrorAdapter.Connection.ConnectionString = Globals.byx
+        FilesToMirrorAdapter.Connection.ConnectionString = Globals.g_sMirrorConnString
 
         Dim BlDbExist As Boolean = False
 
@@ -709,7 +709,7 @@ Public Module AppFunctions
 
         SqlConnection.ClearAllPools()
 
-        Dim LogCsb As New SqlConnectionStringBuilder(Globals.byx)
+        Dim LogCsb As New SqlConnectionStringBuilder(Globals.g_sMirrorConnString)
         ' Masks the password before the string is shown in the status text or put into an
         ' exception message.
         If LogCsb.Password <> String.Empty Then LogCsb.Password = "********"
@@ -718,7 +718,7 @@ Public Module AppFunctions
         WaitForEventTimerTick()
         Application.DoEvents()
 
-        Dim mysqlConnection As New SqlConnection(Globals.byx)
+        Dim mysqlConnection As New SqlConnection(Globals.g_sMirrorConnString)
 
         Try
             mysqlConnection.Open()
@@ -812,7 +812,7 @@ Public Module AppFunctions
 
         'for post SQL 2003 - just full or simple recovery - 
         'no flags or other settings which are really only for 2000
-        Dim MasterDbFilename As String = Globals.bzd
+        Dim MasterDbFilename As String = Globals.g_sInitialCatalog
         Dim strRecovery As String
 
         Dim sb As StringBuilder = New StringBuilder(StringLookup.GetString(676566564))
@@ -829,7 +829,7 @@ Public Module AppFunctions
             strRecovery = "simple"
         End If
 
-        ' {0} is Globals.bzd and {1} is the recovery model, either "full" or "simple".
+        ' {0} is Globals.g_sInitialCatalog and {1} is the recovery model, either "full" or "simple".
         Dim cmdString As String = String.Format(sb.ToString, MasterDbFilename, strRecovery)
         sb = Nothing
 
@@ -837,7 +837,7 @@ Public Module AppFunctions
         Dim msSqlConn As New SqlConnection
         Try
 
-            msSqlConn.ConnectionString = Globals.byx
+            msSqlConn.ConnectionString = Globals.g_sMirrorConnString
 
             Dim SqlCmd As New SqlCommand
             With SqlCmd
@@ -881,8 +881,8 @@ Public Module AppFunctions
         sb.AppendLine(StringLookup.GetString(676563161))
 
         ' {0} is the database name and {1} is the data folder. SetDefaultDataPath must run first
-        ' so that Globals.bzk is filled in.
-        Dim createDBSql As String = String.Format(sb.ToString, dbName, Globals.bzk)
+        ' so that Globals.g_sSqlDataPath is filled in.
+        Dim createDBSql As String = String.Format(sb.ToString, dbName, Globals.g_sSqlDataPath)
         sb = Nothing
 
         Try
@@ -936,7 +936,7 @@ Public Module AppFunctions
 
         Dim itemsChanged As Integer = 0
 
-        Dim resourceManager As ResourceManager = ScriptResources.rz()
+        Dim resourceManager As ResourceManager = ScriptResources.GetResourceManager()
         Dim resources As ResourceSet = resourceManager.GetResourceSet(Thread.CurrentThread.CurrentUICulture, True, True)
         Dim resourceEnumerator As IDictionaryEnumerator = resources.GetEnumerator()
 
@@ -958,10 +958,10 @@ Public Module AppFunctions
                 Dim scriptBuilder As New StringBuilder
                 scriptBuilder.Append(script)
 
-                Dim formattedScript As String = String.Format(scriptBuilder.ToString(), Globals.bzk, CurrentDBaseName)
+                Dim formattedScript As String = String.Format(scriptBuilder.ToString(), Globals.g_sSqlDataPath, CurrentDBaseName)
 
                 Try
-                    Using connSqlTable As New SqlConnection(Globals.byx)
+                    Using connSqlTable As New SqlConnection(Globals.g_sMirrorConnString)
                         connSqlTable.Open()
                         Application.DoEvents()
                         Dim commSqlTable As SqlCommand = connSqlTable.CreateCommand()
@@ -1055,10 +1055,10 @@ Public Module AppFunctions
                 Dim scriptBuilder As New StringBuilder
                 scriptBuilder.Append(script)
 
-                Dim formattedScript As String = String.Format(scriptBuilder.ToString(), Globals.bzk, CurrentDBaseName)
+                Dim formattedScript As String = String.Format(scriptBuilder.ToString(), Globals.g_sSqlDataPath, CurrentDBaseName)
 
                 Try
-                    Using connSqlTable As New SqlConnection(Globals.byx)
+                    Using connSqlTable As New SqlConnection(Globals.g_sMirrorConnString)
                         connSqlTable.Open()
                         Application.DoEvents()
                         Dim commSqlTable As SqlCommand = connSqlTable.CreateCommand()
@@ -1113,10 +1113,10 @@ Public Module AppFunctions
                 Dim scriptBuilder As New StringBuilder
                 scriptBuilder.Append(script)
 
-                Dim formattedScript As String = String.Format(scriptBuilder.ToString(), Globals.bzk, CurrentDBaseName)
+                Dim formattedScript As String = String.Format(scriptBuilder.ToString(), Globals.g_sSqlDataPath, CurrentDBaseName)
 
                 Try
-                    Using connSqlColumn As New SqlConnection(Globals.byx)
+                    Using connSqlColumn As New SqlConnection(Globals.g_sMirrorConnString)
                         connSqlColumn.Open()
                         Application.DoEvents()
                         Dim commSqlColumn As SqlCommand = connSqlColumn.CreateCommand()
@@ -1205,7 +1205,7 @@ Public Module AppFunctions
             AddLineToLog(StringLookup.GetString(676563400) & CStr(itemsChanged) & StringLookup.GetString(676563874))
 
             Try
-                Using conDbSql As New SqlConnection(Globals.byx)
+                Using conDbSql As New SqlConnection(Globals.g_sMirrorConnString)
                     conDbSql.Open()
                     Dim resCmd As SqlCommand = conDbSql.CreateCommand()
                     resCmd.CommandText = vScripts.ToString
@@ -1257,24 +1257,24 @@ Public Module AppFunctions
                     If (DbPath.EndsWith("\", StringComparison.InvariantCulture)) Then
                         DbPath = DbPath.Substring(0, DbPath.Length - 1)
                     End If
-                    Globals.bzk = DbPath
+                    Globals.g_sSqlDataPath = DbPath
                 End If
             Else
                 Dim keyInstance As String = StringLookup.GetString(676564281)
-                ' The instance name is the text after the last backslash of Globals.bzc. For
+                ' The instance name is the text after the last backslash of Globals.g_sDataSource. For
                 ' example, "SERVER\INST" gives "INST". With no backslash, LastIndexOf returns -1
                 ' and the whole name is used.
-                Dim i As Integer = Globals.bzc.LastIndexOf("\")
-                Dim UnicodeInstance As String = Globals.bzc.Substring(i + 1)
+                Dim i As Integer = Globals.g_sDataSource.LastIndexOf("\")
+                Dim UnicodeInstance As String = Globals.g_sDataSource.Substring(i + 1)
                 Dim keyTree As String = keyInstance & "\" & UnicodeInstance & StringLookup.GetString(676564439)
                 Dim regSysRng As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(keyTree, False)
                 Try
                     ' A missing key or value gives Nothing here, so the exception falls through to
                     ' the fixed default below.
-                    Globals.bzk = regSysRng.GetValue(StringLookup.GetString(676564420)).ToString + StringLookup.GetString(676564466)
+                    Globals.g_sSqlDataPath = regSysRng.GetValue(StringLookup.GetString(676564420)).ToString + StringLookup.GetString(676564466)
 
                 Catch
-                    Globals.bzk = StringLookup.GetString(676564462)
+                    Globals.g_sSqlDataPath = StringLookup.GetString(676564462)
                 End Try
 
             End If
@@ -1291,7 +1291,7 @@ Public Module AppFunctions
     Sub CheckMirroredFilePath()
 
         Dim dtData As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.OptionsTableAdapter
-        dtData.Connection.ConnectionString = Globals.byx
+        dtData.Connection.ConnectionString = Globals.g_sMirrorConnString
 
         Dim FileNamePath As String = StringLookup.GetString(676564455)
 
@@ -1324,7 +1324,7 @@ Public Module AppFunctions
 
             ' Matched without regard to case. Only the first TRANSACTION_LOG row counts.
             If dr.FileName.ToUpper = "TRANSACTION_LOG" Then
-                Globals.bzn = dr.Mirror 'get mirror flag for audit trail
+                Globals.g_bMirrorAuditTrail = dr.Mirror 'get mirror flag for audit trail
                 Exit For
             End If
 
@@ -1339,7 +1339,7 @@ Public Module AppFunctions
         ' -------------------------------------------------------------
 
         Dim FileName As String = StringLookup.GetString(676564393)
-        Dim FullFilename As String = Globals.bzp & "\" & FileName
+        Dim FullFilename As String = Globals.g_sFileMirrorPath & "\" & FileName
         Dim bFileExists As Boolean
 
         Try
@@ -1367,9 +1367,9 @@ Public Module AppFunctions
         End If
 
         Try
-            File.Copy(Globals.byz & "\" & FileName, FullFilename)
+            File.Copy(Globals.g_sCompanyFolder & "\" & FileName, FullFilename)
         Catch ex As Exception
-            Err.Raise(3, "<Copy Version To Mirror>", "Can't copy file from " & Globals.byz & " to " & Globals.bzp & "." & vbCrLf & "Error: " & ex.Message)
+            Err.Raise(3, "<Copy Version To Mirror>", "Can't copy file from " & Globals.g_sCompanyFolder & " to " & Globals.g_sFileMirrorPath & "." & vbCrLf & "Error: " & ex.Message)
             CopyVersionToMirror = False
             Exit Function
         End Try
@@ -1407,9 +1407,9 @@ Public Module AppFunctions
         Try
             stepNum = 1
             Try
-                LE.Millisecond = T.Millisecond + CInt(Globals.cbq)
+                LE.Millisecond = T.Millisecond + CInt(Globals.g_sLogMillisecondOffset)
             Catch
-                ' If Globals.cbq cannot be converted, 500 ms is used instead.
+                ' If Globals.g_sLogMillisecondOffset cannot be converted, 500 ms is used instead.
                 LE.Millisecond = 500
             End Try
 
@@ -1428,7 +1428,7 @@ Public Module AppFunctions
             LE.Text = Text
 
             stepNum = 5
-            Globals.byv.Add(LE)
+            Globals.g_alLogQueue.Add(LE)
 
             'this should always be done last so we do not slow down the process by waiting
             'for the screen to refresh
@@ -1447,7 +1447,7 @@ Public Module AppFunctions
 
         Try
             ' Open up a connection
-            Using msSqlConn As New SqlConnection(Globals.byx)
+            Using msSqlConn As New SqlConnection(Globals.g_sMirrorConnString)
 
                 msSqlConn.Open()
 
@@ -1467,7 +1467,7 @@ Public Module AppFunctions
     Public Sub ClearLog()
 
         Dim TransactionLogTableAdapter As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.Transaction_LogTableAdapter
-        TransactionLogTableAdapter.Connection.ConnectionString = Globals.byx
+        TransactionLogTableAdapter.Connection.ConnectionString = Globals.g_sMirrorConnString
 
         ' Clear out the transaction log
         TransactionLogTableAdapter.ClearTransactionLog()
@@ -1528,7 +1528,7 @@ Public Module AppFunctions
         Dim bNoFileDelay As Boolean = False
 
         'Don't carry on if flag is not checked
-        If Globals.bzo = False Then Return True
+        If Globals.g_bEnableFileMirror = False Then Return True
 
         Dim fname As String = Filename.ToUpper
 
@@ -1543,7 +1543,7 @@ Public Module AppFunctions
             ' case-sensitive.
             If fname = Filename.ToUpper Or Filename = "DatatoMirror" Then
 
-                Dim CheckFileName As String = Globals.byz & "\" & fname
+                Dim CheckFileName As String = Globals.g_sCompanyFolder & "\" & fname
 
                 If File.Exists(CheckFileName) = False Then
 
@@ -1589,7 +1589,7 @@ Public Module AppFunctions
 
                     ' True when the mirror folder has no copy of this file. This forces a copy
                     ' whatever the timestamps say.
-                    bNoFileDelay = (File.Exists(Globals.bzp & "\" & Filename) = False)
+                    bNoFileDelay = (File.Exists(Globals.g_sFileMirrorPath & "\" & Filename) = False)
                     Dim New_LastModifiedTime As Date
                     Dim FileLastWriteTime As Date
                     Dim LastModifiedTime As Date
@@ -1617,13 +1617,13 @@ Public Module AppFunctions
 
                         DR.LastModifiedTime = New_LastModifiedTime
                         'Update mirror file only
-                        If DR.Mirror = True And Globals.bzo = True Then
+                        If DR.Mirror = True And Globals.g_bEnableFileMirror = True Then
 
                             ' A value of 1 is raised to 2 for the duration of the copy, and the
                             ' saved value is restored afterwards.
-                            Dim bAuditFlag As Short = Globals.cbs
-                            If Globals.cbs = 1 Then
-                                Globals.cbs = 2
+                            Dim bAuditFlag As Short = Globals.g_nAuditTrailCopyState
+                            If Globals.g_nAuditTrailCopyState = 1 Then
+                                Globals.g_nAuditTrailCopyState = 2
                             End If
                             StatusReporter.afz(StringLookup.GetString(676560904) & Filename & StringLookup.GetString(676560900))
                             Dim BlFileWasCopied As Boolean
@@ -1652,7 +1652,7 @@ Public Module AppFunctions
                             End If
                             SetLastUpdateTime(DR.FileName)
                             StatusReporter.afz("")
-                            Globals.cbs = bAuditFlag
+                            Globals.g_nAuditTrailCopyState = bAuditFlag
 
                         End If
 
@@ -1685,8 +1685,8 @@ Public Module AppFunctions
 
     Public Function CopyFileToMirror(ByVal Filename As String) As Boolean
 
-        Dim CheckFileName As String = Globals.byz & "\" & Filename
-        Dim TargetFileName As String = Globals.bzp & "\" & Filename
+        Dim CheckFileName As String = Globals.g_sCompanyFolder & "\" & Filename
+        Dim TargetFileName As String = Globals.g_sFileMirrorPath & "\" & Filename
         Dim bFileExists = True
 
         Try
@@ -1766,17 +1766,17 @@ Public Module AppFunctions
     Public Sub GetOptions()
 
         Dim OptionsTableAdapter As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.OptionsTableAdapter
-        OptionsTableAdapter.Connection.ConnectionString = Globals.byx
+        OptionsTableAdapter.Connection.ConnectionString = Globals.g_sMirrorConnString
 
         Dim OptionsDataTable As MirroredDataDataSet.OptionsDataTable = OptionsTableAdapter.GetOptions
 
         For Each OptionsDataRow As MirroredDataDataSet.OptionsRow In OptionsDataTable
 
-            Globals.cbf = OptionsDataRow.ReadAllAuditTrailRecords
-            Globals.bzo = OptionsDataRow.EnableFileMirror
-            Globals.bzp = OptionsDataRow.FileMirrorPath.ToString.TrimEnd()
-            Globals.cbj = OptionsDataRow.TimerInterval
-            Globals.cbk = OptionsDataRow.DelayCount
+            Globals.g_bReadAllAuditTrailRecords = OptionsDataRow.ReadAllAuditTrailRecords
+            Globals.g_bEnableFileMirror = OptionsDataRow.EnableFileMirror
+            Globals.g_sFileMirrorPath = OptionsDataRow.FileMirrorPath.ToString.TrimEnd()
+            Globals.g_iTimerInterval = OptionsDataRow.TimerInterval
+            Globals.g_iDelayCount = OptionsDataRow.DelayCount
             AppSettings.kf = OptionsDataRow.FullTrxLogging
             AppSettings.ke = OptionsDataRow.LogDiagnostics
             AppSettings.kg = OptionsDataRow.DisableApplyChanges
@@ -1790,7 +1790,7 @@ Public Module AppFunctions
     Public Function fn_Check4Options() As Boolean
 
         Dim OptionsTableAdapter As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.OptionsTableAdapter
-        OptionsTableAdapter.Connection.ConnectionString = Globals.byx
+        OptionsTableAdapter.Connection.ConnectionString = Globals.g_sMirrorConnString
 
         Dim OptionsDataTable As MirroredDataDataSet.OptionsDataTable = OptionsTableAdapter.GetOptions
 
@@ -1825,22 +1825,22 @@ Public Module AppFunctions
     Public Sub PutOptions()
 
         ' With no options row, nothing is changed and Update writes nothing.
-        If Globals.cbe = True Then Exit Sub 'load in progress. Values haven t been set yet!
+        If Globals.g_bLoadingOptions = True Then Exit Sub 'load in progress. Values haven t been set yet!
 
         Dim OptionsTableAdapter As New DataMirrorForPt_Demo.MirroredDataDataSetTableAdapters.OptionsTableAdapter
-        OptionsTableAdapter.Connection.ConnectionString = Globals.byx
+        OptionsTableAdapter.Connection.ConnectionString = Globals.g_sMirrorConnString
 
         Dim OptionsDataTable As MirroredDataDataSet.OptionsDataTable = OptionsTableAdapter.GetOptions
 
         For Each OptionsDataRow As MirroredDataDataSet.OptionsRow In OptionsDataTable
 
-            OptionsDataRow.ReadAllAuditTrailRecords = Globals.cbf
+            OptionsDataRow.ReadAllAuditTrailRecords = Globals.g_bReadAllAuditTrailRecords
 
-            OptionsDataRow.EnableFileMirror = Globals.bzo
-            OptionsDataRow.FileMirrorPath = Globals.bzp.ToString
+            OptionsDataRow.EnableFileMirror = Globals.g_bEnableFileMirror
+            OptionsDataRow.FileMirrorPath = Globals.g_sFileMirrorPath.ToString
 
-            OptionsDataRow.TimerInterval = Globals.cbj
-            OptionsDataRow.DelayCount = Globals.cbk
+            OptionsDataRow.TimerInterval = Globals.g_iTimerInterval
+            OptionsDataRow.DelayCount = Globals.g_iDelayCount
             OptionsDataRow.FullTrxLogging = AppSettings.kf
             OptionsDataRow.LogDiagnostics = AppSettings.ke
             OptionsDataRow.DisableApplyChanges = AppSettings.kg
@@ -1856,12 +1856,12 @@ Public Module AppFunctions
     Public Function BuildFullFilename(ByVal myName As String) As String
 
         ' =========================================
-        If Globals.bzo = True Then
+        If Globals.g_bEnableFileMirror = True Then
             ' Files are read from the mirror folder while mirroring is on, and from the company
             ' folder otherwise.
-            Return Globals.bzp & "\" & myName
+            Return Globals.g_sFileMirrorPath & "\" & myName
         Else
-            Return Globals.byz & "\" & myName
+            Return Globals.g_sCompanyFolder & "\" & myName
         End If
 
     End Function
@@ -1869,7 +1869,7 @@ Public Module AppFunctions
     ' =========================================
     Public Sub WaitForEventTimerTick()
         ' =========================================
-        Globals.cbl = False 'Once timer event starts this will be set to true
+        Globals.g_bStatusTimerTicked = False 'Once timer event starts this will be set to true
 
         ' Blocks the calling thread for one second. Callers follow it with Application.DoEvents so
         ' the status text repaints.

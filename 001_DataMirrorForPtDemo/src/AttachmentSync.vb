@@ -26,8 +26,8 @@ Module AttachmentSync
         tsv.Connection.ConnectionString = Globals.sqlServerConnectionString
         Dim btr As New Btrieve
         Dim rv As Short
-        Dim cdt As AttachmentsDataSet.AttachmentDataTable
-        Dim dddx As AttachmentsDataSet.AttachmentRow
+        Dim attachmentTable As AttachmentsDataSet.AttachmentDataTable
+        Dim attachmentRow As AttachmentsDataSet.AttachmentRow
         Dim mc As New Attachment
         Dim bts As New PublicDefinitions.BtrieveStatus
         Dim Status As Short = 0
@@ -55,8 +55,8 @@ Module AttachmentSync
             End If
         Else
             mc.Initialize(btr.ThreadIndex)
-            cdt = New AttachmentsDataSet.AttachmentDataTable
-            dddx = cdt.NewAttachmentRow()
+            attachmentTable = New AttachmentsDataSet.AttachmentDataTable
+            attachmentRow = attachmentTable.NewAttachmentRow()
             rv = btr.btStepFirst(0)
             ' An empty file returns here, before ClearAttachments, so the existing SQL rows are
             ' kept.
@@ -80,7 +80,7 @@ Module AttachmentSync
             End If
             StatusReporter.PrintToMainStatusLine("Adding " & btr.NumberOfRecords & " records.")
             AppFunctions.AddLineToLog("Adding " & btr.NumberOfRecords & " records.")
-            tsv.FillAttachments(cdt)
+            tsv.FillAttachments(attachmentTable)
             Dim bb As Boolean = True
 
             ' Positions run from 0 to N-1 because LineCount - 1 is reported after each record. For
@@ -91,18 +91,18 @@ Module AttachmentSync
                     Try
                         ' bb is always True here, so every record becomes a new row.
                         If bb = True Then
-                            dddx = cdt.NewAttachmentRow()
+                            attachmentRow = attachmentTable.NewAttachmentRow()
                         End If
                         With mc
-                            dddx.BundleGUID = .BundleGUID
-                            dddx.Filename = .Filename
-                            dddx.GUID = .GUID
-                            dddx.LastModified = .LastModified
-                            dddx.LastUpdateCounter = .LastUpdateCounter
-                            dddx.OriginalSize = .OriginalSize
+                            attachmentRow.BundleGUID = .BundleGUID
+                            attachmentRow.Filename = .Filename
+                            attachmentRow.GUID = .GUID
+                            attachmentRow.LastModified = .LastModified
+                            attachmentRow.LastUpdateCounter = .LastUpdateCounter
+                            attachmentRow.OriginalSize = .OriginalSize
                         End With
                         If bb = True Then
-                            cdt.Rows.Add(dddx)
+                            attachmentTable.Rows.Add(attachmentRow)
                         End If
                     Catch ex As Exception
                         AppFunctions.AddLineToLog("Error adding record: " & ex.Message)
@@ -129,15 +129,15 @@ Module AttachmentSync
                 bulkCopy.DestinationTableName = "Attachment"
                 ' Columns are mapped by name, so the SQL Attachment table must have columns with the
                 ' same names as the DataTable.
-                For Each cCol As Data.DataColumn In cdt.Columns
+                For Each cCol As Data.DataColumn In attachmentTable.Columns
                     Dim col As String = cCol.ColumnName
                     bulkCopy.ColumnMappings.Add(col, col)
                 Next
                 ' Exceptions from WriteToServer are not caught here, so SetLastUpdateTime would
                 ' not run.
-                bulkCopy.WriteToServer(cdt)
+                bulkCopy.WriteToServer(attachmentTable)
                 If rv <> bts.EndOfFile Then
-                    cdt.Clear()
+                    attachmentTable.Clear()
                 End If
             Finally
                 bulkCopy.Close()

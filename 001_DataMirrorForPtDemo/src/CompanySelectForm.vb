@@ -1,6 +1,6 @@
 ''' <summary>
-''' Picks the company folder (the one holding COMPANY.DDB). OK leaves the folder in Globals.byz and
-''' the company's name in Globals.byy, for SaveCompanyData; the cancel flags tell the callers
+''' Picks the company folder (the one holding COMPANY.DDB). OK leaves the folder in Globals.g_sCompanyFolder and
+''' the company's name in Globals.g_sCompanyTitle, for SaveCompanyData; the cancel flags tell the callers
 ''' whether a company was chosen.
 ''' </summary>
 Friend NotInheritable Class CompanySelectForm
@@ -9,7 +9,7 @@ Friend NotInheritable Class CompanySelectForm
         ' Closing the form any other way than OK counts as a cancel.
         Globals.g_bUI_Canceled = True
         Globals.cbh = True
-        CompanyPathTextBox.Text = Globals.byz
+        CompanyPathTextBox.Text = Globals.g_sCompanyFolder
     End Sub
 
     Private Sub BrowseButton_Click(sender As Object, e As System.EventArgs) Handles BrowseButton.Click
@@ -27,8 +27,8 @@ Friend NotInheritable Class CompanySelectForm
             Exit Sub
         End If
 
-        Globals.byz = sPath
-        Globals.byy = ReadCompanyName(sPath)
+        Globals.g_sCompanyFolder = sPath
+        Globals.g_sCompanyTitle = ReadCompanyName(sPath)
         Globals.g_bUI_Canceled = False
         Globals.cbh = False
         Me.DialogResult = Windows.Forms.DialogResult.OK

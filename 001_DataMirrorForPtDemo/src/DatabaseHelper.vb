@@ -10,33 +10,33 @@ Friend Module DatabaseHelper
     ''' </summary>
     Friend Sub InitializeDatabase()
 
-        Globals.byx = AppSettings.MirroredDataConnectionString
-        Globals.bzc = Globals.g_sDfltDataSource
-        Globals.bzd = Globals.g_sDfltInitialCatalog
-        Globals.bze = Globals.g_sDfltUsername
-        Globals.bzf = Globals.g_sDfltPassword
+        Globals.g_sMirrorConnString = AppSettings.MirroredDataConnectionString
+        Globals.g_sDataSource = Globals.g_sDfltDataSource
+        Globals.g_sInitialCatalog = Globals.g_sDfltInitialCatalog
+        Globals.g_sSqlUsername = Globals.g_sDfltUsername
+        Globals.g_sSqlPassword = Globals.g_sDfltPassword
 
     End Sub
 
     ''' <summary>
-    ''' The server login of sb_InitializeConnString_4Svr (bzg server, bzh catalog, bzi user, bzj
+    ''' The server login of sb_InitializeConnString_4Svr (g_sSvrDataSource server, g_sSvrInitialCatalog catalog, g_sSvrUsername user, g_sSvrPassword
     ''' password) takes the server, catalog and login Connect chose.
     ''' </summary>
-    Friend Sub hj()
+    Friend Sub sb_CopyServerLogin()
 
-        Globals.bzg = Globals.bzc
-        Globals.bzh = Globals.bzd
-        Globals.bzi = Globals.bze
-        Globals.bzj = Globals.bzf
+        Globals.g_sSvrDataSource = Globals.g_sDataSource
+        Globals.g_sSvrInitialCatalog = Globals.g_sInitialCatalog
+        Globals.g_sSvrUsername = Globals.g_sSqlUsername
+        Globals.g_sSvrPassword = Globals.g_sSqlPassword
 
     End Sub
 
     ''' <summary>
-    ''' The server picked in ServerSelectionForm (bzb) becomes the server Connect uses.
+    ''' The server picked in ServerSelectionForm (g_sSelectedServer) becomes the server Connect uses.
     ''' </summary>
-    Friend Sub hl()
+    Friend Sub sb_UseSelectedServer()
 
-        Globals.bzc = Globals.bzb
+        Globals.g_sDataSource = Globals.g_sSelectedServer
 
     End Sub
 

@@ -10,213 +10,213 @@ Partial Module Globals
     ''' <summary>
     ''' The mirror database connection string that InitializeConnectionString builds.
     ''' </summary>
-    Public byx As String = String.Empty
+    Public g_sMirrorConnString As String = String.Empty
 
     Public Property g_sConnectionString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property ZZZconnection_string As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property sCnString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property SqlConString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property gConnectionString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property ConString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property ConnectionString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property DBConnectionString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property MirrorConnectionString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property MirrorDBConnectString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property GC_CONN_STRING As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property gsConnectionString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property g_MirroredDataDBConnStr As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property gMirroredDatabaseConnectionString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property MirroredDBConnectionString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property SQLServerConnectionString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property SqlConnectionString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property msSqlConnString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property ptConnectionString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property sConnectionString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
     Public Property sSQLConnectionString As String
         Get
-            Return byx
+            Return g_sMirrorConnString
         End Get
         Set(value As String)
-            byx = value
+            g_sMirrorConnString = value
         End Set
     End Property
 
     ' The server, catalog and SQL login that Connect chooses and InitializeConnectionString reads
-    ' (bzc, bzd, bze, bzf); the defaults come from the settings.
-    Public bzc As String = String.Empty
-    Public bzd As String = String.Empty
-    Public bze As String = String.Empty
-    Public bzf As String = String.Empty
+    ' (g_sDataSource, g_sInitialCatalog, g_sSqlUsername, g_sSqlPassword); the defaults come from the settings.
+    Public g_sDataSource As String = String.Empty
+    Public g_sInitialCatalog As String = String.Empty
+    Public g_sSqlUsername As String = String.Empty
+    Public g_sSqlPassword As String = String.Empty
     Public Property g_sDefaultDataSource As String
         Get
-            Return bzc
+            Return g_sDataSource
         End Get
         Set(value As String)
-            bzc = value
+            g_sDataSource = value
         End Set
     End Property
     Public Property g_sDefaultInitialCatalog As String
         Get
-            Return bzd
+            Return g_sInitialCatalog
         End Get
         Set(value As String)
-            bzd = value
+            g_sInitialCatalog = value
         End Set
     End Property
     Public Property g_sUsername As String
         Get
-            Return bze
+            Return g_sSqlUsername
         End Get
         Set(value As String)
-            bze = value
+            g_sSqlUsername = value
         End Set
     End Property
     Public Property g_sPassword As String
         Get
-            Return bzf
+            Return g_sSqlPassword
         End Get
         Set(value As String)
-            bzf = value
+            g_sSqlPassword = value
         End Set
     End Property
     Public ReadOnly Property g_sDfltDataSource As String
@@ -241,50 +241,50 @@ Partial Module Globals
     End Property
 
     ''' <summary>The server that answered the connection test (set by InitializeConnectionString or ServerSelectionForm).</summary>
-    Public bzb As String = String.Empty
+    Public g_sSelectedServer As String = String.Empty
     ' The separate server login of sb_InitializeConnString_4Svr: server, catalog, user, password.
-    Public bzg As String = String.Empty
-    Public bzh As String = String.Empty
-    Public bzi As String = String.Empty
-    Public bzj As String = String.Empty
+    Public g_sSvrDataSource As String = String.Empty
+    Public g_sSvrInitialCatalog As String = String.Empty
+    Public g_sSvrUsername As String = String.Empty
+    Public g_sSvrPassword As String = String.Empty
     ''' <summary>The SQL Server data folder used in the create-database scripts.</summary>
-    Public bzk As String = String.Empty
+    Public g_sSqlDataPath As String = String.Empty
     Public COM_Company_ID As String = String.Empty
     Public Property Database As String
         Get
-            Return bzd
+            Return g_sInitialCatalog
         End Get
         Set(value As String)
-            bzd = value
+            g_sInitialCatalog = value
         End Set
     End Property
 #End Region
 
 #Region "Company"
     ''' <summary>The folder of the selected company's data files.</summary>
-    Public byz As String = String.Empty
+    Public g_sCompanyFolder As String = String.Empty
     ''' <summary>The selected company's name.</summary>
-    Public byy As String = String.Empty
+    Public g_sCompanyTitle As String = String.Empty
 
     Public Property g_sCompanyPath As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
         Set(value As String)
-            byz = value
+            g_sCompanyFolder = value
         End Set
     End Property
     Public Property g_sCompanyName As String
         Get
-            Return byy
+            Return g_sCompanyTitle
         End Get
         Set(value As String)
-            byy = value
+            g_sCompanyTitle = value
         End Set
     End Property
 
     ' The importers choose between the company folder and another folder by a flag. The flags are
-    ' off, and each name for the company folder reads byz.
+    ' off, and each name for the company folder reads g_sCompanyFolder.
     Public UseAlternatePath As Boolean
     Public UseBtrSQLStraightPath As Boolean
     Public bUseWorksOnPath As Boolean
@@ -315,77 +315,77 @@ Partial Module Globals
     Public UsersFilePath As String = String.Empty
     Public ReadOnly Property CompanyPath As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property sSecondPath As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property sDataFilesPath As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property GlobalDrivePath As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property gMirrorForPtPath1 As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property LocalAppObjPath As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property ServerPTDBEnginePath As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property CopyDirectoryBase As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property DataFilesPath As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property DataPath As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property pervasiveLocation As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property gsLocalCompanyDirectory As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property m_ptPath As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property ApplicationPath As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
     Public ReadOnly Property ConnectBasemPath As String
         Get
-            Return byz
+            Return g_sCompanyFolder
         End Get
     End Property
 
@@ -446,160 +446,160 @@ Partial Module Globals
 #Region "Options (the Options and OptionalData rows)"
     ' Options row: ReadAllAuditTrailRecords, EnableFileMirror, FileMirrorPath, TimerInterval,
     ' DelayCount; OptionsForm shows them under the second set of names.
-    Public cbf As Boolean
-    Public bzo As Boolean
-    Public bzp As String = String.Empty
-    Public cbj As Integer
-    Public cbk As Integer
+    Public g_bReadAllAuditTrailRecords As Boolean
+    Public g_bEnableFileMirror As Boolean
+    Public g_sFileMirrorPath As String = String.Empty
+    Public g_iTimerInterval As Integer
+    Public g_iDelayCount As Integer
     Public Property Mirror_Update_Sprocs As Boolean
         Get
-            Return cbf
+            Return g_bReadAllAuditTrailRecords
         End Get
         Set(value As Boolean)
-            cbf = value
+            g_bReadAllAuditTrailRecords = value
         End Set
     End Property
     Public Property Show_DataToMirror_Tab As Boolean
         Get
-            Return bzo
+            Return g_bEnableFileMirror
         End Get
         Set(value As Boolean)
-            bzo = value
+            g_bEnableFileMirror = value
         End Set
     End Property
     Public Property ELVOTIA_Mirror_Folder As String
         Get
-            Return bzp
+            Return g_sFileMirrorPath
         End Get
         Set(value As String)
-            bzp = value
+            g_sFileMirrorPath = value
         End Set
     End Property
     Public Property Grid_Col_Len As Integer
         Get
-            Return cbj
+            Return g_iTimerInterval
         End Get
         Set(value As Integer)
-            cbj = value
+            g_iTimerInterval = value
         End Set
     End Property
     Public Property Grid_Alert_Minutes As Integer
         Get
-            Return cbk
+            Return g_iDelayCount
         End Get
         Set(value As Integer)
-            cbk = value
+            g_iDelayCount = value
         End Set
     End Property
     ''' <summary>True while OptionsForm fills its controls.</summary>
     Public loadingScreen As Boolean
     Public summaryNeedsUpdate As Boolean
     ''' <summary>True while the options are being loaded, so PutOptions does not write them.</summary>
-    Public cbe As Boolean
+    Public g_bLoadingOptions As Boolean
     ''' <summary>True while the optional data is being loaded, so PutOptionalData does not write it.</summary>
-    Public cbd As Boolean
+    Public g_bLoadingOptionalData As Boolean
 
     ' OptionalData row: the Include flags and the starting period; the importers read them under
     ' the second set of names.
-    Public can As Boolean
-    Public cao As Boolean
-    Public cap As Boolean
-    Public caq As Boolean
-    Public car As Boolean
-    Public cas As Boolean
-    Public cat As Boolean
-    Public cau As Boolean
-    Public cav As Boolean
-    Public caw As Boolean
-    Public cax As Boolean
-    Public cay As Boolean
-    Public caz As Boolean
-    Public cba As Boolean
-    Public cbb As Boolean
-    Public cbc As Boolean
-    Public cbg As Byte
+    Public g_bIncludeChartHistory As Boolean
+    Public g_bIncludeChartPurgeData As Boolean
+    Public g_bIncludeCustomerHistory As Boolean
+    Public g_bIncludeEmployeeDirectDepositData As Boolean
+    Public g_bIncludeEmployeeEEDetail As Boolean
+    Public g_bIncludeEmployeeERDetail As Boolean
+    Public g_bIncludeEmployeePayInfo As Boolean
+    Public g_bIncludeEmployeePayrollDetail As Boolean
+    Public g_bIncludeJrnlHdrDirectDeposit As Boolean
+    Public g_bIncludeLineItemAttributes As Boolean
+    Public g_bIncludeLineItemComponents As Boolean
+    Public g_bIncludeLineItemHistory As Boolean
+    Public g_bIncludeLineItemPriceLevels As Boolean
+    Public g_bIncludeVendorHistory As Boolean
+    Public g_bIncludeAttachments As Boolean
+    Public g_bIncludeBudgets As Boolean
+    Public g_nStartingPeriod As Byte
     Public ReadOnly Property MirrorChartHistory As Boolean
         Get
-            Return can
+            Return g_bIncludeChartHistory
         End Get
     End Property
     Public ReadOnly Property MirrorChartPurgeData As Boolean
         Get
-            Return cao
+            Return g_bIncludeChartPurgeData
         End Get
     End Property
     Public ReadOnly Property gbKeepHistory As Boolean
         Get
-            Return cap
+            Return g_bIncludeCustomerHistory
         End Get
     End Property
     Public ReadOnly Property employeeDefaultLoadDirectDeposit As Boolean
         Get
-            Return caq
+            Return g_bIncludeEmployeeDirectDepositData
         End Get
     End Property
     Public ReadOnly Property employeeDefaultLoadEmployee As Boolean
         Get
-            Return car
+            Return g_bIncludeEmployeeEEDetail
         End Get
     End Property
     Public ReadOnly Property employeeDefaultLoadSupplyCompANDEmpl As Boolean
         Get
-            Return cas
+            Return g_bIncludeEmployeeERDetail
         End Get
     End Property
     Public ReadOnly Property employeeDefaultLoadPayInfo As Boolean
         Get
-            Return cat
+            Return g_bIncludeEmployeePayInfo
         End Get
     End Property
     Public ReadOnly Property employeeDefaultLoadProcessPayroll As Boolean
         Get
-            Return cau
+            Return g_bIncludeEmployeePayrollDetail
         End Get
     End Property
     Public ReadOnly Property bJournalDocumentImages As Boolean
         Get
-            Return cav
+            Return g_bIncludeJrnlHdrDirectDeposit
         End Get
     End Property
     Public ReadOnly Property GetLineItemAttributes As Boolean
         Get
-            Return caw
+            Return g_bIncludeLineItemAttributes
         End Get
     End Property
     Public ReadOnly Property GetComponents As Boolean
         Get
-            Return cax
+            Return g_bIncludeLineItemComponents
         End Get
     End Property
     Public ReadOnly Property GetHistory As Boolean
         Get
-            Return cay
+            Return g_bIncludeLineItemHistory
         End Get
     End Property
     Public ReadOnly Property GetPriceLevels As Boolean
         Get
-            Return caz
+            Return g_bIncludeLineItemPriceLevels
         End Get
     End Property
     Public ReadOnly Property gFullMirrorHistory As Boolean
         Get
-            Return cba
+            Return g_bIncludeVendorHistory
         End Get
     End Property
     Public ReadOnly Property App_DataStart As Short
         Get
-            Return cbg
+            Return g_nStartingPeriod
         End Get
     End Property
     ''' <summary>Vendors are read in full (not only the fields of the vendor table).</summary>
     Public gFullmirror As Boolean = True
     Public BulkCopyTaxTableDetail As Boolean = True
     ''' <summary>The audit trail mirror flag of the DataToMirror table.</summary>
-    Public bzn As Boolean
+    Public g_bMirrorAuditTrail As Boolean
     ''' <summary>The audit trail copy state while files are copied (1 pending, 2 copying).</summary>
-    Public cbs As Short
+    Public g_nAuditTrailCopyState As Short
     Public gbCopyToMirror As Boolean = True
 #End Region
 
@@ -630,7 +630,7 @@ Partial Module Globals
         End Set
     End Property
     ''' <summary>Set by the status timer's first tick (WaitForEventTimerTick).</summary>
-    Public cbl As Boolean
+    Public g_bStatusTimerTicked As Boolean
     Public g_nTimeFileIdleCounter As Integer
     Public g_iStartTick As Long
     Public g_iTickFrequency As Long
@@ -720,14 +720,14 @@ Partial Module Globals
     End Class
 
     ''' <summary>Log lines waiting for MirrorControl's status timer (AddLineToLog fills it).</summary>
-    Public byv As New List(Of LogEntry)
+    Public g_alLogQueue As New List(Of LogEntry)
     Public ReadOnly Property g_alLogEntries As List(Of LogEntry)
         Get
-            Return byv
+            Return g_alLogQueue
         End Get
     End Property
     ''' <summary>Milliseconds added to each log line's time stamp.</summary>
-    Public cbq As String = "0"
+    Public g_sLogMillisecondOffset As String = "0"
 #End Region
 
 #Region "Constants"
@@ -744,7 +744,7 @@ Partial Module Globals
     Public Const PICK_LITERAL_NUMERIC_MATCH_ENTRY As String = vbNullChar
     Public Const App_Null_Character As String = vbNullChar
     ''' <summary>The action that rebuilds all vendors (VendorSync), in place of one vendor ID.</summary>
-    Public Const cUFA As String = "ALL"
+    Public Const UPDATE_ALL_VENDORS As String = "ALL"
     Public Const App_MirrorFileAccessError As String = "Error: unable to open the mirror file. Status "
     Public Const STITLE As String = "Updating the mirror database"
 #End Region

@@ -2,7 +2,7 @@ Imports System.Text
 
 Module InventoryCostSync
 
-    Private ics As New PublicDefinitions.BtrieveStatus
+    Private bts As New PublicDefinitions.BtrieveStatus
 
     ''' <summary>
     ''' Clear All InventoryCost data from SQL
@@ -64,14 +64,14 @@ Module InventoryCostSync
         End If
         CostsCode = AppFunctions.BuildFullFilename(TableFilename)
         it = btr.btOpen(CostsCode, -2)
-        If it <> ics.OK Then
+        If it <> bts.OK Then
             btr = Nothing
             AppFunctions.AddLineToLog("Error opening file " & TableFilename & ": " & it)
             Exit Sub
         End If
         ic.Initialize(btr.ThreadIndex)
-        Dim cdt As New MirroredDataDataSet.InventoryCostDataTable
-        Dim dddx As MirroredDataDataSet.InventoryCostRow = cdt.NewInventoryCostRow()
+        Dim costTable As New MirroredDataDataSet.InventoryCostDataTable
+        Dim costRow As MirroredDataDataSet.InventoryCostRow = costTable.NewInventoryCostRow()
 
         If indexToClean = -1 Then
             ' If SQL already has rows, only recent rows are deleted and reloaded; an empty table
@@ -93,7 +93,7 @@ Module InventoryCostSync
                 AppFunctions.AddLineToLog("Adding " & TotalRecordCount & " InventoryCost records.")
             End If
             it = btr.btGetFirst(0, 0)
-            If it = ics.EndOfFile Then
+            If it = bts.EndOfFile Then
                 it = btr.btClose()
                 btr = Nothing
                 ic = Nothing
@@ -126,7 +126,7 @@ Module InventoryCostSync
             it = btr.btGetGreaterThanOrEqual(0, 0)
             ' The search returns the next item's record when this item has none, hence the Index
             ' check.
-            If it <> ics.OK Or Not ic.Index = indexToClean Then  'unable to find specified item or pointer is beyond that item
+            If it <> bts.OK Or Not ic.Index = indexToClean Then  'unable to find specified item or pointer is beyond that item
                 btr.btClose()
                 btr = Nothing
                 ic = Nothing
@@ -138,13 +138,13 @@ Module InventoryCostSync
             AppFunctions.AddLineToLog("Adding Item: " & CType(indexToClean, String))
             KeepGoing = True
             Try
-                ' The item's SQL rows are deleted and all of its records are re-added. cdt is
+                ' The item's SQL rows are deleted and all of its records are re-added. costTable is
                 ' cleared so Update only inserts. If the lookup throws, nothing is deleted.
-                cdt = invCostTsVc.GetInventoryCostByIndex(indexToClean) 'Check to see if we have any records for it
-                If cdt.Rows.Count <> 0 Then
+                costTable = invCostTsVc.GetInventoryCostByIndex(indexToClean) 'Check to see if we have any records for it
+                If costTable.Rows.Count <> 0 Then
                     KeepGoing = True
                     invCostTsVc.DeleteInventoryCostByIndex(indexToClean) 'We deleted everything for this item's costs, we'll add them below
-                    cdt.Clear()
+                    costTable.Clear()
                 End If
             Catch ex2 As Exception
                 KeepGoing = True
@@ -157,35 +157,35 @@ Attrib:
 
             ' KeepGoing is always True here, so each record becomes a new row.
             If KeepGoing = True Then
-                dddx = cdt.NewInventoryCostRow()
+                costRow = costTable.NewInventoryCostRow()
             End If
             ' In incremental mode, records entered before chosenDate are skipped, and their SQL
             ' rows remain.
             If Not skipRecord AndAlso (NewIndex = False OrElse (NewIndex = True And (ic.EntryDate >= chosenDate))) Then
                 With ic
-                    dddx.BeginningBalanceFlag = .BeginningBalanceFlag
-                    dddx.Code = .Code
-                    dddx.Cost1 = .Cost1
-                    dddx.Cost2 = .Cost2
-                    dddx.EntryDate = .EntryDate
-                    dddx.GUID = .GUID
-                    dddx.HasAvailableItem = .HasAvailableItem
-                    dddx.Index = .Index
-                    dddx.InventoryAccountIndex = .InventoryAccountIndex
-                    dddx.LastUpdateCounter = .LastUpdateCounter
-                    dddx.MajorType = .MajorType
-                    dddx.Number = .Number
-                    dddx.Quantity1 = .Quantity1
-                    dddx.Quantity2 = .Quantity2
-                    dddx.QuantitySold = .QuantitySold
-                    dddx.RecordCode = .RecordCode
-                    dddx.RecordType = .RecordType
-                    dddx.SaleFlag = .SaleFlag
-                    dddx.SalesAccountIndex = .SalesAccountindex
+                    costRow.BeginningBalanceFlag = .BeginningBalanceFlag
+                    costRow.Code = .Code
+                    costRow.Cost1 = .Cost1
+                    costRow.Cost2 = .Cost2
+                    costRow.EntryDate = .EntryDate
+                    costRow.GUID = .GUID
+                    costRow.HasAvailableItem = .HasAvailableItem
+                    costRow.Index = .Index
+                    costRow.InventoryAccountIndex = .InventoryAccountIndex
+                    costRow.LastUpdateCounter = .LastUpdateCounter
+                    costRow.MajorType = .MajorType
+                    costRow.Number = .Number
+                    costRow.Quantity1 = .Quantity1
+                    costRow.Quantity2 = .Quantity2
+                    costRow.QuantitySold = .QuantitySold
+                    costRow.RecordCode = .RecordCode
+                    costRow.RecordType = .RecordType
+                    costRow.SaleFlag = .SaleFlag
+                    costRow.SalesAccountIndex = .SalesAccountindex
 
                 End With
                 If KeepGoing = True Then
-                    cdt.Rows.Add(dddx)
+                    costTable.Rows.Add(costRow)
                 End If
                 RecordCount = RecordCount + 1
             End If
@@ -206,23 +206,23 @@ Attrib:
                     End If
                     TotalRecordCount = TotalRecordCount + 1
                 End If
-                ' Rows are flushed every 1000 kept records and at end of file. cdt is cleared
+                ' Rows are flushed every 1000 kept records and at end of file. costTable is cleared
                 ' after a mid-run flush so those rows are not sent again.
-                If it = ics.EndOfFile Or TotalRecordCount >= 1000 Then
+                If it = bts.EndOfFile Or TotalRecordCount >= 1000 Then
 
                     TotalRecordCount = 0
                     Dim sourceConnection As New Data.SqlClient.SqlConnection(Globals.sqlServerConnectionString)
                     sourceConnection.Open()
                     Dim bulkCopy As New Data.SqlClient.SqlBulkCopy(sourceConnection)
                     bulkCopy.DestinationTableName = "InventoryCost"
-                    For Each cCol As Data.DataColumn In cdt.Columns
+                    For Each cCol As Data.DataColumn In costTable.Columns
                         Dim col As String = cCol.ColumnName
                         bulkCopy.ColumnMappings.Add(col, col)
                     Next
                     ' The timeout is in seconds.
                     bulkCopy.BulkCopyTimeout = 120
                     Try
-                        bulkCopy.WriteToServer(cdt)
+                        bulkCopy.WriteToServer(costTable)
                     Catch sqle As Data.SqlClient.SqlException
                         Dim sb As New StringBuilder
                         Dim i As Integer
@@ -252,8 +252,8 @@ Attrib:
                     End Try
 
                     bulkCopy.Close()
-                    If it <> ics.EndOfFile Then
-                        cdt.Clear()
+                    If it <> bts.EndOfFile Then
+                        costTable.Clear()
                     End If
 
                     sourceConnection.Close()
@@ -264,7 +264,7 @@ Attrib:
             Else
                 ' In single-item mode the loop stops once records move past this item.
                 If Not ic.Index = indexToClean Then
-                    it = ics.EndOfFile
+                    it = bts.EndOfFile
                 End If
             End If
         Catch processEx As Exception
@@ -273,10 +273,10 @@ Attrib:
         End Try
 
 HasStatus:
-        If it = ics.OK Then
+        If it = bts.OK Then
             GoTo Attrib
         Else
-            If it <> ics.EndOfFile Then
+            If it <> bts.EndOfFile Then
                 AppFunctions.AddLineToLog("Error fetching InventoryCost record: " & it.ToString)
             End If
         End If
@@ -284,10 +284,10 @@ HasStatus:
         If indexToClean = -1 Then
             StatusReporter.ClearTotalProgressBar()
             AppFunctions.AddLineToLog("Added " & RecordCount & " InventoryCost records.")
-            If it = ics.EndOfFile Then GoTo CustDone
+            If it = bts.EndOfFile Then GoTo CustDone
         End If
         Try
-            invCostTsVc.Update(cdt)
+            invCostTsVc.Update(costTable)
         Catch ex As Exception
             AppFunctions.AddLineToLog("error updating SQL InventoryCost Table: " & ex.Message)
         End Try

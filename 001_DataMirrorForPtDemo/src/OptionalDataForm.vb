@@ -7,46 +7,46 @@ Friend NotInheritable Class OptionalDataForm
 
         AppFunctions.GetOptionalData()
 
-        IncludeChartHistoryCheckBox.Checked = Globals.can
-        IncludeChartPurgeDataCheckBox.Checked = Globals.cao
-        IncludeCustomerHistoryCheckBox.Checked = Globals.cap
-        IncludeEmployeeDirectDepositDataCheckBox.Checked = Globals.caq
-        IncludeEmployeeEEDetailCheckBox.Checked = Globals.car
-        IncludeEmployeeERDetailCheckBox.Checked = Globals.cas
-        IncludeEmployeePayInfoCheckBox.Checked = Globals.cat
-        IncludeEmployeePayrollDetailCheckBox.Checked = Globals.cau
-        IncludeJrnlHdrDirectDepositCheckBox.Checked = Globals.cav
-        IncludeLineItemAttributesCheckBox.Checked = Globals.caw
-        IncludeLineItemComponentsCheckBox.Checked = Globals.cax
-        IncludeLineItemHistoryCheckBox.Checked = Globals.cay
-        IncludeLineItemPriceLevelsCheckBox.Checked = Globals.caz
-        IncludeVendorHistoryCheckBox.Checked = Globals.cba
-        IncludeAttachmentsCheckBox.Checked = Globals.cbb
-        IncludeBudgetsCheckBox.Checked = Globals.cbc
-        StartingPeriodUpDown.Value = Globals.cbg
+        IncludeChartHistoryCheckBox.Checked = Globals.g_bIncludeChartHistory
+        IncludeChartPurgeDataCheckBox.Checked = Globals.g_bIncludeChartPurgeData
+        IncludeCustomerHistoryCheckBox.Checked = Globals.g_bIncludeCustomerHistory
+        IncludeEmployeeDirectDepositDataCheckBox.Checked = Globals.g_bIncludeEmployeeDirectDepositData
+        IncludeEmployeeEEDetailCheckBox.Checked = Globals.g_bIncludeEmployeeEEDetail
+        IncludeEmployeeERDetailCheckBox.Checked = Globals.g_bIncludeEmployeeERDetail
+        IncludeEmployeePayInfoCheckBox.Checked = Globals.g_bIncludeEmployeePayInfo
+        IncludeEmployeePayrollDetailCheckBox.Checked = Globals.g_bIncludeEmployeePayrollDetail
+        IncludeJrnlHdrDirectDepositCheckBox.Checked = Globals.g_bIncludeJrnlHdrDirectDeposit
+        IncludeLineItemAttributesCheckBox.Checked = Globals.g_bIncludeLineItemAttributes
+        IncludeLineItemComponentsCheckBox.Checked = Globals.g_bIncludeLineItemComponents
+        IncludeLineItemHistoryCheckBox.Checked = Globals.g_bIncludeLineItemHistory
+        IncludeLineItemPriceLevelsCheckBox.Checked = Globals.g_bIncludeLineItemPriceLevels
+        IncludeVendorHistoryCheckBox.Checked = Globals.g_bIncludeVendorHistory
+        IncludeAttachmentsCheckBox.Checked = Globals.g_bIncludeAttachments
+        IncludeBudgetsCheckBox.Checked = Globals.g_bIncludeBudgets
+        StartingPeriodUpDown.Value = Globals.g_nStartingPeriod
         JournalStartDatePicker.Value = AppSettings.kh
 
     End Sub
 
     Private Sub SaveButton_Click(sender As Object, e As System.EventArgs) Handles SaveButton.Click
 
-        Globals.can = IncludeChartHistoryCheckBox.Checked
-        Globals.cao = IncludeChartPurgeDataCheckBox.Checked
-        Globals.cap = IncludeCustomerHistoryCheckBox.Checked
-        Globals.caq = IncludeEmployeeDirectDepositDataCheckBox.Checked
-        Globals.car = IncludeEmployeeEEDetailCheckBox.Checked
-        Globals.cas = IncludeEmployeeERDetailCheckBox.Checked
-        Globals.cat = IncludeEmployeePayInfoCheckBox.Checked
-        Globals.cau = IncludeEmployeePayrollDetailCheckBox.Checked
-        Globals.cav = IncludeJrnlHdrDirectDepositCheckBox.Checked
-        Globals.caw = IncludeLineItemAttributesCheckBox.Checked
-        Globals.cax = IncludeLineItemComponentsCheckBox.Checked
-        Globals.cay = IncludeLineItemHistoryCheckBox.Checked
-        Globals.caz = IncludeLineItemPriceLevelsCheckBox.Checked
-        Globals.cba = IncludeVendorHistoryCheckBox.Checked
-        Globals.cbb = IncludeAttachmentsCheckBox.Checked
-        Globals.cbc = IncludeBudgetsCheckBox.Checked
-        Globals.cbg = CByte(StartingPeriodUpDown.Value)
+        Globals.g_bIncludeChartHistory = IncludeChartHistoryCheckBox.Checked
+        Globals.g_bIncludeChartPurgeData = IncludeChartPurgeDataCheckBox.Checked
+        Globals.g_bIncludeCustomerHistory = IncludeCustomerHistoryCheckBox.Checked
+        Globals.g_bIncludeEmployeeDirectDepositData = IncludeEmployeeDirectDepositDataCheckBox.Checked
+        Globals.g_bIncludeEmployeeEEDetail = IncludeEmployeeEEDetailCheckBox.Checked
+        Globals.g_bIncludeEmployeeERDetail = IncludeEmployeeERDetailCheckBox.Checked
+        Globals.g_bIncludeEmployeePayInfo = IncludeEmployeePayInfoCheckBox.Checked
+        Globals.g_bIncludeEmployeePayrollDetail = IncludeEmployeePayrollDetailCheckBox.Checked
+        Globals.g_bIncludeJrnlHdrDirectDeposit = IncludeJrnlHdrDirectDepositCheckBox.Checked
+        Globals.g_bIncludeLineItemAttributes = IncludeLineItemAttributesCheckBox.Checked
+        Globals.g_bIncludeLineItemComponents = IncludeLineItemComponentsCheckBox.Checked
+        Globals.g_bIncludeLineItemHistory = IncludeLineItemHistoryCheckBox.Checked
+        Globals.g_bIncludeLineItemPriceLevels = IncludeLineItemPriceLevelsCheckBox.Checked
+        Globals.g_bIncludeVendorHistory = IncludeVendorHistoryCheckBox.Checked
+        Globals.g_bIncludeAttachments = IncludeAttachmentsCheckBox.Checked
+        Globals.g_bIncludeBudgets = IncludeBudgetsCheckBox.Checked
+        Globals.g_nStartingPeriod = CByte(StartingPeriodUpDown.Value)
         AppSettings.kh = JournalStartDatePicker.Value.Date
 
         AppFunctions.PutOptionalData()

@@ -15,7 +15,7 @@ Friend Module ScriptResources
         End Get
     End Property
 
-    Friend Function rz() As Global.System.Resources.ResourceManager
+    Friend Function GetResourceManager() As Global.System.Resources.ResourceManager
         Return ResourceManager
     End Function
 

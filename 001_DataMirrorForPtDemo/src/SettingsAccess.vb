@@ -122,7 +122,7 @@ Namespace My
 
         Public ReadOnly Property DatabaseName() As String
             Get
-                Return Global.DataMirrorForPt_Demo.Globals.bzd
+                Return Global.DataMirrorForPt_Demo.Globals.g_sInitialCatalog
             End Get
         End Property
 

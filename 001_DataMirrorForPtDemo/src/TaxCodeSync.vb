@@ -33,8 +33,8 @@ Module TaxCodeSync
         taxcodeTA.Connection.ConnectionString = Globals.sqlServerConnectionString
         Dim btr As New Btrieve
         Dim rv As Short
-        Dim cdt As MirroredDataDataSet.TaxCodesDataTable
-        Dim dddx As MirroredDataDataSet.TaxCodesRow
+        Dim taxCodeTable As MirroredDataDataSet.TaxCodesDataTable
+        Dim taxCodeRow As MirroredDataDataSet.TaxCodesRow
         Dim mc As New SalesTaxCodeRecord
         Dim bts As New PublicDefinitions.BtrieveStatus
         Dim Status As Short = 0
@@ -57,8 +57,8 @@ Module TaxCodeSync
             Exit Sub
         End If
         mc.Initialize(btr.ThreadIndex)
-        cdt = New MirroredDataDataSet.TaxCodesDataTable
-        dddx = cdt.NewTaxCodesRow()
+        taxCodeTable = New MirroredDataDataSet.TaxCodesDataTable
+        taxCodeRow = taxCodeTable.NewTaxCodesRow()
         Dim bb As Boolean
         If specificTaxCodeToSync = "*" Then
             rv = btr.btStepFirst(0)
@@ -80,7 +80,7 @@ Module TaxCodeSync
             End If
             AppFunctions.AddLineToLog("Adding " & btr.NumberOfRecords & " records.")
             StatusReporter.PrintToMainStatusLine("Adding " & btr.NumberOfRecords & " records.")
-            taxcodeTA.FillTaxCodes(cdt)
+            taxcodeTA.FillTaxCodes(taxCodeTable)
             bb = True
 
             StatusReporter.SetTotalProgressBarSteps(btr.NumberOfRecords - 1)
@@ -102,18 +102,18 @@ Module TaxCodeSync
             AppFunctions.AddLineToLog("Adding Tax Code: " & specificTaxCodeToSync)
             bb = True
             Try
-                ' If SQL already holds this code, dddx points at that row and bb is False. The
+                ' If SQL already holds this code, taxCodeRow points at that row and bb is False. The
                 ' loop then overwrites the row in place and Update sends it as a change. Otherwise
                 ' a new row is added and inserted.
-                cdt = taxcodeTA.GetTaxCodeByID(specificTaxCodeToSync)
-                For Each mr As MirroredDataDataSet.TaxCodesRow In cdt
-                    dddx = mr
+                taxCodeTable = taxcodeTA.GetTaxCodeByID(specificTaxCodeToSync)
+                For Each mr As MirroredDataDataSet.TaxCodesRow In taxCodeTable
+                    taxCodeRow = mr
                     bb = False
                     ' Only the first matching row is used.
                     Exit For
                 Next
             Catch ex As Exception
-                ' When the lookup fails, cdt is still the empty table created above, so the record
+                ' When the lookup fails, taxCodeTable is still the empty table created above, so the record
                 ' is added as a new row.
                 bb = True
                 AppFunctions.AddLineToLog("Error getting Tax Code " & specificTaxCodeToSync & ": " & ex.Message)
@@ -123,23 +123,23 @@ Module TaxCodeSync
         If rv = bts.OK Then
             While (rv = bts.OK)
                 If bb = True Then
-                    dddx = cdt.NewTaxCodesRow()
+                    taxCodeRow = taxCodeTable.NewTaxCodesRow()
                 End If
                 With mc
-                    dddx.SalesTaxCode = .SalesTaxCode
-                    dddx.Description = .Description
-                    dddx.Authority1 = .Authority(1)
-                    dddx.Authority2 = .Authority(2)
-                    dddx.Authority3 = .Authority(3)
-                    dddx.Authority4 = .Authority(4)
-                    dddx.Authority5 = .Authority(5)
+                    taxCodeRow.SalesTaxCode = .SalesTaxCode
+                    taxCodeRow.Description = .Description
+                    taxCodeRow.Authority1 = .Authority(1)
+                    taxCodeRow.Authority2 = .Authority(2)
+                    taxCodeRow.Authority3 = .Authority(3)
+                    taxCodeRow.Authority4 = .Authority(4)
+                    taxCodeRow.Authority5 = .Authority(5)
                     ' The flag is stored as 1 or 0.
-                    dddx.TaxFreight = IIf(.TaxFreight = True, 1, 0)
-                    dddx.GUID = .GUID
-                    dddx.LastUpdateCounter = .LastUpdateCounter
+                    taxCodeRow.TaxFreight = IIf(.TaxFreight = True, 1, 0)
+                    taxCodeRow.GUID = .GUID
+                    taxCodeRow.LastUpdateCounter = .LastUpdateCounter
                 End With
                 If bb = True Then
-                    cdt.Rows.Add(dddx)
+                    taxCodeTable.Rows.Add(taxCodeRow)
                 End If
                 LineCount = LineCount + 1
                 If specificTaxCodeToSync = "*" Then
@@ -171,13 +171,13 @@ Module TaxCodeSync
             Dim bulkCopy As New Data.SqlClient.SqlBulkCopy(sourceConnection)
             Try
                 bulkCopy.DestinationTableName = "TaxCode"
-                For Each cCol As Data.DataColumn In cdt.Columns
+                For Each cCol As Data.DataColumn In taxCodeTable.Columns
                     Dim col As String = cCol.ColumnName
                     bulkCopy.ColumnMappings.Add(col, col)
                 Next
-                bulkCopy.WriteToServer(cdt)
+                bulkCopy.WriteToServer(taxCodeTable)
                 If rv <> bts.EndOfFile Then
-                    cdt.Clear()
+                    taxCodeTable.Clear()
                 End If
             Catch
                 btr.btClose()
@@ -188,7 +188,7 @@ Module TaxCodeSync
                 sourceConnection.Close()
             End Try
         Else
-            taxcodeTA.Update(cdt)
+            taxcodeTA.Update(taxCodeTable)
         End If
 
         rv = btr.btClose()

@@ -1,13 +1,13 @@
 Public Class Updater
-    Dim sbt As New System.Text.StringBuilder
-    Dim sby As New System.Text.StringBuilder
+    Dim sbDrop As New System.Text.StringBuilder
+    Dim sbInsert As New System.Text.StringBuilder
     Dim objType() As String
     Dim objName() As String
     Dim intObjects As Integer = 0
 
 #Region " Drop "
     Public Sub AppendLine(ByVal Text As String)
-        sby.AppendLine(Text)
+        sbInsert.AppendLine(Text)
     End Sub
 
     Public Sub AddObject(ByVal Type As String, ByVal Name As String)
@@ -29,7 +29,7 @@ Public Class Updater
             ' Closing brackets are doubled to stay inside the bracketed name, so a]b becomes
             ' [a]]b].
             sqlscript = "ALTER " & t & " [" & Replace(Name, "]", "]]") & "] WITH NOCHECK ADD;"
-            sbt.AppendLine(sqlscript)
+            sbDrop.AppendLine(sqlscript)
 
             intObjects += 1
             ReDim Preserve objType(intObjects - 1), objName(intObjects - 1)
@@ -46,19 +46,19 @@ Public Class Updater
         Dim t As String = Type.ToUpper
         If t = "Table".ToUpper Then t = "U"
         sqlscript = "ALTER " & t & " [" & Replace(Name, "]", "]]") & "] WITH NOCHECK ADD;"
-        sbt.AppendLine(sqlscript)
+        sbDrop.AppendLine(sqlscript)
 
 
     End Sub
     Public Sub Drop()
-        If sbt.ToString = String.Empty Then Exit Sub
+        If sbDrop.ToString = String.Empty Then Exit Sub
         Using cn As New SqlClient.SqlConnection(Globals.ConnectionString)
             Try
                 cn.Open()
                 Dim cm As SqlClient.SqlCommand = cn.CreateCommand
                 ' All queued statements go to the server as one batch. An error only shows a
                 ' message box, and the method returns normally either way.
-                cm.CommandText = sbt.ToString
+                cm.CommandText = sbDrop.ToString
                 cm.ExecuteNonQuery()
             Catch ex As Exception
                 MsgBox("Error " + ex.Message)
@@ -71,17 +71,17 @@ Public Class Updater
 
 #Region " Insert "
     Public Sub Insert()
-        If sby.ToString = String.Empty Then Exit Sub
+        If sbInsert.ToString = String.Empty Then Exit Sub
         Using cn As New SqlClient.SqlConnection(Globals.ConnectionString)
             Try
                 cn.Open()
                 Dim cm As SqlClient.SqlCommand = cn.CreateCommand
-                cm.CommandText = sby.ToString
+                cm.CommandText = sbInsert.ToString
                 cm.ExecuteNonQuery()
                 ' The log line is written only after the batch ran without an exception.
                 AppFunctions.AddLineToLog(STITLE)
             Catch ex As Exception
-                MsgBox("Error " + sby.ToString + " - " + ex.Message)
+                MsgBox("Error " + sbInsert.ToString + " - " + ex.Message)
             End Try
             cn.Close()
         End Using

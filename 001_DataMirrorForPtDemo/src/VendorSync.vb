@@ -76,7 +76,7 @@ Module VendorSync
 
     End Function
     ''' <summary>
-    ''' pAction is either cUFA, which rebuilds all vendors in bulk, or a single vendor ID, which
+    ''' pAction is either UPDATE_ALL_VENDORS, which rebuilds all vendors in bulk, or a single vendor ID, which
     ''' updates that vendor through the table adapters.
     ''' </summary>
     Sub ImportVendors(pAction As String)
@@ -124,7 +124,7 @@ Module VendorSync
 
         lVendor.Initialize(lTable.ThreadIndex)
 
-        If pAction = cUFA Then
+        If pAction = UPDATE_ALL_VENDORS Then
             lStatus = lTable.btStepFirst(0)
             If lStatus <> lPubDefs.OK Then
                 If lStatus <> lPubDefs.EndOfFile Then
@@ -208,7 +208,7 @@ Module VendorSync
                     With lVendor
 
 
-                        If pAction <> cUFA Then
+                        If pAction <> UPDATE_ALL_VENDORS Then
 
                             ' For a single vendor, the existing history rows are deleted first and
                             ' then fetched again, which gives the data table its schema without
@@ -238,7 +238,7 @@ Module VendorSync
 
                 lRecordCount = lRecordCount + 1
 
-                If pAction = cUFA Then
+                If pAction = UPDATE_ALL_VENDORS Then
                     reportProgressRecord(lRecordCount - 1)
                     lStatus = lTable.btStepNext(0)
                 Else
@@ -248,7 +248,7 @@ Module VendorSync
                 End If
             Catch ex As Exception
                 AddLineToLog("Exception in Vendor prep: " & ex.Message)
-                If pAction = cUFA Then
+                If pAction = UPDATE_ALL_VENDORS Then
                     lStatus = lTable.btStepNext(0)
                 Else
                     lStatus = lPubDefs.EndOfFile
@@ -267,7 +267,7 @@ Module VendorSync
         End If
         UpdateStatus("SQL table update")
 
-        If pAction = cUFA Then
+        If pAction = UPDATE_ALL_VENDORS Then
             reportProgressRecordCount()
 
             Dim lDestinationConnection = New SqlConnection(gConnectionString)

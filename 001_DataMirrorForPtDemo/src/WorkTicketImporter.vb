@@ -10,23 +10,23 @@ Module WorkTicketImporter
         wth.Connection.ConnectionString = Globals.MirroredDBConnectionString
         Dim wtd As New MirroredDataDataSetTableAdapters.Work_Ticket_DetailTableAdapter
         wtd.Connection.ConnectionString = Globals.MirroredDBConnectionString
-        Dim ief As Integer = 0
+        Dim tries As Integer = 0
         StatusReporter.Status_Update(StringLookup.GetString(676683866))
-        ' Up to five attempts are made (ief 0 to 4). Only the fifth failure is logged, and it
+        ' Up to five attempts are made (tries 0 to 4). Only the fifth failure is logged, and it
         ' leaves bWorkTicketsCleared False.
         bWorkTicketsCleared = False
-        Do While ief <= 4
+        Do While tries <= 4
             Try
                 wth.ClearWorkTicketHeader()
                 wtd.ClearWorkTicketDetail()
                 bWorkTicketsCleared = True
                 Exit Do
             Catch ex As Exception
-                ief += 1
-                If ief > 4 Then
+                tries += 1
+                If tries > 4 Then
                     AddLineToLog("Error clearing Work Ticket data, " & ex.Message)
                 Else
-                    StatusReporter.Status_Update("Error clearing Work Ticket data attempt # " & ief)
+                    StatusReporter.Status_Update("Error clearing Work Ticket data attempt # " & tries)
                 End If
             End Try
         Loop

@@ -440,9 +440,9 @@ Public Module AppFunctions
                 If AppSettings.ka = String.Empty Then
                     'prompt for the company path
                     objFindCompany.ShowDialog()
-                    ' When Globals.cbh is set after the dialog, the function ends with the False
+                    ' When Globals.g_bUI_Canceled is set after the dialog, the function ends with the False
                     ' assigned above and nothing is saved.
-                    If Globals.cbh Then
+                    If Globals.g_bUI_Canceled Then
                         Exit Function
                     End If
                 Else
@@ -598,7 +598,7 @@ Public Module AppFunctions
 
     Function InitializeConnectionString() As Boolean
 
-        StatusReporter.afz("msgInitializeConnString")
+        StatusReporter.SetStatusText("msgInitializeConnString")
         WaitForEventTimerTick()
         Application.DoEvents()
 
@@ -621,7 +621,7 @@ Public Module AppFunctions
         'Test Connection
         'First can we open a connection to the data base.
         Try
-            StatusReporter.afz("Testing the connection")
+            StatusReporter.SetStatusText("Testing the connection")
             WaitForEventTimerTick()
             Application.DoEvents()
 
@@ -642,7 +642,7 @@ Public Module AppFunctions
             ' gave no server, and startup stops here.
             If Globals.g_sSelectedServer = String.Empty Then
                 SqlConnection.ClearAllPools()
-                StatusReporter.afz(String.Empty)
+                StatusReporter.SetStatusText(String.Empty)
                 Throw New InvalidOperationException("You must supply the server name to program.")
             End If
 
@@ -659,7 +659,7 @@ Public Module AppFunctions
 
         Dim BlDbExist As Boolean = False
 
-        StatusReporter.afz("Check to see if database exists")
+        StatusReporter.SetStatusText("Check to see if database exists")
         WaitForEventTimerTick()
         Application.DoEvents()
 
@@ -672,7 +672,7 @@ Public Module AppFunctions
         If BlDbExist = False Then
 
             'create the database
-            StatusReporter.afz("Creating Database")
+            StatusReporter.SetStatusText("Creating Database")
             WaitForEventTimerTick()
             Application.DoEvents()
 
@@ -682,7 +682,7 @@ Public Module AppFunctions
                 UpdateDatabaseSchema(MsCsb)
                 UpgradeDatabase()
             Catch ex As Exception
-                StatusReporter.afz(String.Empty)
+                StatusReporter.SetStatusText(String.Empty)
                 Throw New Exception("An error occurred trying to create the database: " & ex.Message, ex)
             End Try
         Else
@@ -705,7 +705,7 @@ Public Module AppFunctions
             End If
         End If
 
-        StatusReporter.afz("Clearing Connection Pools")
+        StatusReporter.SetStatusText("Clearing Connection Pools")
 
         SqlConnection.ClearAllPools()
 
@@ -714,7 +714,7 @@ Public Module AppFunctions
         ' exception message.
         If LogCsb.Password <> String.Empty Then LogCsb.Password = "********"
 
-        StatusReporter.afz("Test new connection using connection string:" & LogCsb.ConnectionString)
+        StatusReporter.SetStatusText("Test new connection using connection string:" & LogCsb.ConnectionString)
         WaitForEventTimerTick()
         Application.DoEvents()
 
@@ -723,13 +723,13 @@ Public Module AppFunctions
         Try
             mysqlConnection.Open()
         Catch ex As SqlException
-            StatusReporter.afz("")
+            StatusReporter.SetStatusText("")
             Throw New InvalidOperationException("Can not open database connection. Check the database configuration file:" + LogCsb.ConnectionString, ex)
         End Try
 
         mysqlConnection.Close()
 
-        StatusReporter.afz("")
+        StatusReporter.SetStatusText("")
 
         Return True 'Success
 
@@ -932,7 +932,7 @@ Public Module AppFunctions
 
         Dim bAlterDb4 As Boolean = False
 
-        StatusReporter.afz("Updating database.")
+        StatusReporter.SetStatusText("Updating database.")
 
         Dim itemsChanged As Integer = 0
 
@@ -1037,7 +1037,7 @@ Public Module AppFunctions
 
         itemsChanged = 0
 
-        StatusReporter.afz("Setting New Table Keys")
+        StatusReporter.SetStatusText("Setting New Table Keys")
         resourceEnumerator.Reset()
 
         While resourceEnumerator.MoveNext()
@@ -1095,7 +1095,7 @@ Public Module AppFunctions
 
         itemsChanged = 0
 
-        StatusReporter.afz("Adding new column(s).")
+        StatusReporter.SetStatusText("Adding new column(s).")
         resourceEnumerator.Reset()
 
         While resourceEnumerator.MoveNext()
@@ -1152,7 +1152,7 @@ Public Module AppFunctions
 
         itemsChanged = 0
 
-        StatusReporter.afz("Updating values for modifyVersion()")
+        StatusReporter.SetStatusText("Updating values for modifyVersion()")
         Dim vScripts As New StringBuilder
 
         If bAlterDb3 Then
@@ -1625,21 +1625,21 @@ Public Module AppFunctions
                             If Globals.g_nAuditTrailCopyState = 1 Then
                                 Globals.g_nAuditTrailCopyState = 2
                             End If
-                            StatusReporter.afz(StringLookup.GetString(676560904) & Filename & StringLookup.GetString(676560900))
+                            StatusReporter.SetStatusText(StringLookup.GetString(676560904) & Filename & StringLookup.GetString(676560900))
                             Dim BlFileWasCopied As Boolean
                             BlFileWasCopied = CopyFileToMirror(Filename)
                             If Filename.ToUpper = StringLookup.GetString(676560938) Then
-                                StatusReporter.afz("Copy Company.DDB files to Mirror directory")
+                                StatusReporter.SetStatusText("Copy Company.DDB files to Mirror directory")
                                 CopyFileToMirror("COMPANY.DDB")
 
-                                StatusReporter.afz("Copy Version.DDB files to Mirror directory")
+                                StatusReporter.SetStatusText("Copy Version.DDB files to Mirror directory")
                                 CopyFileToMirror(StringLookup.GetString(676561081))
 
-                                StatusReporter.afz("Copy DataSourceInformation.xml files to Mirror directory")
+                                StatusReporter.SetStatusText("Copy DataSourceInformation.xml files to Mirror directory")
                                 CopyFileToMirror("DataSourceInformation.xml")
 
                             End If
-                            If Filename = "uniConst.DDB" And Globals.byp >= 21 Then
+                            If Filename = "uniConst.DDB" And Globals.Version >= 21 Then
                                 'corrects failure to copy file to Mirror directory
                                 CopyFileToMirror("RUNSEQ.DDB")
                             End If
@@ -1651,7 +1651,7 @@ Public Module AppFunctions
 
                             End If
                             SetLastUpdateTime(DR.FileName)
-                            StatusReporter.afz("")
+                            StatusReporter.SetStatusText("")
                             Globals.g_nAuditTrailCopyState = bAuditFlag
 
                         End If

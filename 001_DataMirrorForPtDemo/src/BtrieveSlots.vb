@@ -61,11 +61,6 @@ Partial Module Globals
                 Return Version
             End Get
         End Property
-        Public ReadOnly Property cer As Double
-            Get
-                Return Version
-            End Get
-        End Property
         Public ReadOnly Property Version_Release As Double
             Get
                 Return Version
@@ -146,9 +141,6 @@ Partial Module Globals
     End Function
 
     ' The slot table under the names the record classes read it by.
-    Public Function mrs(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
     Public Function gSession(ByVal slot As Integer) As BtrieveSlot
         Return BtrieveSlots(slot)
     End Function
@@ -174,9 +166,6 @@ Partial Module Globals
         Return BtrieveSlots(slot)
     End Function
     Public Function glHandleTbl(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function cck(ByVal slot As Integer) As BtrieveSlot
         Return BtrieveSlots(slot)
     End Function
     Public Function Pt(ByVal slot As Integer) As BtrieveSlot

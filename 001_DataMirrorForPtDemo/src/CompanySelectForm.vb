@@ -8,7 +8,6 @@ Friend NotInheritable Class CompanySelectForm
     Private Sub CompanySelectForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Closing the form any other way than OK counts as a cancel.
         Globals.g_bUI_Canceled = True
-        Globals.cbh = True
         CompanyPathTextBox.Text = Globals.g_sCompanyFolder
     End Sub
 
@@ -30,7 +29,6 @@ Friend NotInheritable Class CompanySelectForm
         Globals.g_sCompanyFolder = sPath
         Globals.g_sCompanyTitle = ReadCompanyName(sPath)
         Globals.g_bUI_Canceled = False
-        Globals.cbh = False
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub

@@ -8,7 +8,7 @@
 Public Class Employees
 
     ''' <summary>
-    ''' Slot in Globals.mrs whose buffer this object reads and writes. Only Initialize sets it.
+    ''' Slot in Globals.BtrieveSlots whose buffer this object reads and writes. Only Initialize sets it.
     ''' </summary>
     Dim mbNumber As Short
     ''' <summary>
@@ -248,7 +248,7 @@ Public Class Employees
         Else
             ' The version has to be read before EstablishOffsets, because every offset choice in
             ' that routine branches on it.
-            mdVersion = Globals.mrs(mbNumber).dVersion
+            mdVersion = Globals.BtrieveSlots(mbNumber).dVersion
             Call EstablishOffsets()
 
             Initialize = True

@@ -425,11 +425,6 @@ Partial Module Globals
             Return Version
         End Get
     End Property
-    Public ReadOnly Property byp As Double
-        Get
-            Return Version
-        End Get
-    End Property
 
     ''' <summary>
     ''' The cache index of a company table file: the file's position in the company's list of
@@ -619,16 +614,8 @@ Partial Module Globals
     Public g_bPT17040518DBConversionNeeded As Boolean
     Public g_bUpdateLog As Boolean
     Public g_bFileChanged As Boolean
-    ''' <summary>Set when a dialog was cancelled (CompanySelectForm); cbh is the same value.</summary>
+    ''' <summary>Set when a dialog was cancelled (CompanySelectForm).</summary>
     Public g_bUI_Canceled As Boolean
-    Public Property cbh As Boolean
-        Get
-            Return g_bUI_Canceled
-        End Get
-        Set(value As Boolean)
-            g_bUI_Canceled = value
-        End Set
-    End Property
     ''' <summary>Set by the status timer's first tick (WaitForEventTimerTick).</summary>
     Public g_bStatusTimerTicked As Boolean
     Public g_nTimeFileIdleCounter As Integer

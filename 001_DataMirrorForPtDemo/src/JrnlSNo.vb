@@ -40,7 +40,7 @@ Public Class JrnlSNo
 			Exit Function
 		End If
 		' The version must be read before SetFieldOffsets, which picks the layout from it.
-		dataVersion = cck(bufferNumber).cer
+		dataVersion = BtrieveSlots(bufferNumber).Version
 		SetFieldOffsets()
 		
 		Initialize = True
@@ -48,8 +48,8 @@ Public Class JrnlSNo
 	End Function
 	
 	Public Function ClearRecord() As Short
-        Globals.ccl(bufferNumber)
-        Globals.cdj(bufferNumber, transactionCostField, 0)
+        Globals.ClearFields(bufferNumber)
+        Globals.SetFieldDouble(bufferNumber, transactionCostField, 0)
 		
 		' This always returns 0.
 		ClearRecord = 0
@@ -58,100 +58,100 @@ Public Class JrnlSNo
 	
     Public Property GUID() As String
         Get
-            GUID = ccv(bufferNumber, guidField)
+            GUID = FieldGuid(bufferNumber, guidField)
         End Get
         Set(value As String)
-            cds(bufferNumber, guidField, value)
+            SetFieldGuid(bufferNumber, guidField, value)
         End Set
     End Property
 	
     Public Property ItemRecordNumber() As Integer
         Get
-            ItemRecordNumber = Globals.ccz(bufferNumber, itemRecordNumberField)
+            ItemRecordNumber = Globals.FieldInt32(bufferNumber, itemRecordNumberField)
         End Get
         Set(value As Integer)
-            cdw(bufferNumber, itemRecordNumberField, value)
+            SetFieldInt32(bufferNumber, itemRecordNumberField, value)
         End Set
     End Property
 
     Public Property JrnlPostOrder() As Integer
         Get
-            JrnlPostOrder = Globals.ccz(bufferNumber, jrnlPostOrderField)
+            JrnlPostOrder = Globals.FieldInt32(bufferNumber, jrnlPostOrderField)
         End Get
         Set(value As Integer)
-            cdw(bufferNumber, jrnlPostOrderField, value)
+            SetFieldInt32(bufferNumber, jrnlPostOrderField, value)
         End Set
     End Property
 
     Public Property JrnlRowIndex() As Integer
         Get
-            JrnlRowIndex = Globals.ccz(bufferNumber, jrnlRowIndexField)
+            JrnlRowIndex = Globals.FieldInt32(bufferNumber, jrnlRowIndexField)
         End Get
         Set(value As Integer)
-            cdw(bufferNumber, jrnlRowIndexField, value)
+            SetFieldInt32(bufferNumber, jrnlRowIndexField, value)
         End Set
     End Property
 
     Public Property LastUpdateCounter() As Integer
         Get
-            LastUpdateCounter = Globals.ccz(bufferNumber, lastUpdateCounterField)
+            LastUpdateCounter = Globals.FieldInt32(bufferNumber, lastUpdateCounterField)
         End Get
         Set(value As Integer)
-            cdw(bufferNumber, lastUpdateCounterField, value)
+            SetFieldInt32(bufferNumber, lastUpdateCounterField, value)
         End Set
     End Property
 
     Public Property SerialNumber() As String
         Get
-            SerialNumber = Globals.cdf(bufferNumber, serialNumberField, 31)
+            SerialNumber = Globals.FieldText(bufferNumber, serialNumberField, 31)
         End Get
         Set(value As String)
-            cea(bufferNumber, serialNumberField, value, 31)
+            SetFieldText(bufferNumber, serialNumberField, value, 31)
         End Set
     End Property
 
     Public Property SerialRecordNumber() As Integer
         Get
-            SerialRecordNumber = Globals.ccz(bufferNumber, serialRecordNumberField)
+            SerialRecordNumber = Globals.FieldInt32(bufferNumber, serialRecordNumberField)
         End Get
         Set(value As Integer)
-            cdw(bufferNumber, serialRecordNumberField, value)
+            SetFieldInt32(bufferNumber, serialRecordNumberField, value)
         End Set
     End Property
 
     Public Property TransactionClass() As Integer
         Get
-            TransactionClass = Globals.ccz(bufferNumber, transactionClassField)
+            TransactionClass = Globals.FieldInt32(bufferNumber, transactionClassField)
         End Get
         Set(value As Integer)
-            cdw(bufferNumber, transactionClassField, value)
+            SetFieldInt32(bufferNumber, transactionClassField, value)
         End Set
     End Property
 
     Public Property TransactionCost() As Double
         Get
-            TransactionCost = Globals.ccm(bufferNumber, transactionCostField)
+            TransactionCost = Globals.FieldDouble(bufferNumber, transactionCostField)
         End Get
         Set(value As Double)
-            cdj(bufferNumber, transactionCostField, value)
+            SetFieldDouble(bufferNumber, transactionCostField, value)
         End Set
     End Property
 
     Public Property TransactionDate() As System.DateTime
         Get
-            TransactionDate = Globals.ccn(bufferNumber, transactionDateField)
+            TransactionDate = Globals.FieldDate(bufferNumber, transactionDateField)
         End Get
         Set(value As System.DateTime)
-            cdm(bufferNumber, transactionDateField, value)
+            SetFieldDate(bufferNumber, transactionDateField, value)
         End Set
     End Property
 
     Public Property WorkTktReferenceNumber() As Integer
         Get
-            WorkTktReferenceNumber = Globals.ccz(bufferNumber, workTktReferenceNumberField)
+            WorkTktReferenceNumber = Globals.FieldInt32(bufferNumber, workTktReferenceNumberField)
         End Get
         Set(value As Integer)
-            cdw(bufferNumber, workTktReferenceNumberField, value)
+            SetFieldInt32(bufferNumber, workTktReferenceNumberField, value)
         End Set
     End Property
 	

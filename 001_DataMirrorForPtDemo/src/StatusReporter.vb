@@ -114,9 +114,6 @@ Module StatusReporter
     Public Sub WriteProgressText(ByVal Text As String)
         SetStatusText(Text)
     End Sub
-    Public Sub afz(ByVal Text As String)
-        SetStatusText(Text)
-    End Sub
     Public Sub sbSetInfo(ByVal Text As String)
         SetStatusText(Text)
     End Sub

@@ -437,7 +437,7 @@ Public Module AppFunctions
                 'company file dosen't exist so we'll write data to the database
                 fn_GetCompanyData = False
 
-                If AppSettings.ka = String.Empty Then
+                If AppSettings.SelectedCompanyPath = String.Empty Then
                     'prompt for the company path
                     objFindCompany.ShowDialog()
                     ' When Globals.g_bUI_Canceled is set after the dialog, the function ends with the False
@@ -446,8 +446,8 @@ Public Module AppFunctions
                         Exit Function
                     End If
                 Else
-                    Globals.g_sCompanyTitle = AppSettings.kb
-                    Globals.g_sCompanyFolder = AppSettings.ka
+                    Globals.g_sCompanyTitle = AppSettings.SelectedCompanyName
+                    Globals.g_sCompanyFolder = AppSettings.SelectedCompanyPath
                     strFilename = Globals.g_sCompanyFolder & "\COMPANY.DDB"
                     If Not File.Exists(strFilename) Then
                         MessageBox.Show(StringLookup.GetString(676565116) & strFilename, StringLookup.GetString(676565208), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -1606,9 +1606,9 @@ Public Module AppFunctions
 
                     If Filename.ToUpper = StringLookup.GetString(676564915) Then
 
-                        If AppSettings.ke Then AddLineToLog("Last file write time: " & LastModifiedTime.ToString)
+                        If AppSettings.mwLogDiagnostics Then AddLineToLog("Last file write time: " & LastModifiedTime.ToString)
 
-                        If AppSettings.ke Then AddLineToLog("File last written to: " & FileLastWriteTime.ToString)
+                        If AppSettings.mwLogDiagnostics Then AddLineToLog("File last written to: " & FileLastWriteTime.ToString)
 
                     End If
                     '  ' Version 1.0 to later version conversion will set last data written value for file
@@ -1778,7 +1778,7 @@ Public Module AppFunctions
             Globals.g_iTimerInterval = OptionsDataRow.TimerInterval
             Globals.g_iDelayCount = OptionsDataRow.DelayCount
             AppSettings.kf = OptionsDataRow.FullTrxLogging
-            AppSettings.ke = OptionsDataRow.LogDiagnostics
+            AppSettings.mwLogDiagnostics = OptionsDataRow.LogDiagnostics
             AppSettings.kg = OptionsDataRow.DisableApplyChanges
             Exit For
 
@@ -1842,7 +1842,7 @@ Public Module AppFunctions
             OptionsDataRow.TimerInterval = Globals.g_iTimerInterval
             OptionsDataRow.DelayCount = Globals.g_iDelayCount
             OptionsDataRow.FullTrxLogging = AppSettings.kf
-            OptionsDataRow.LogDiagnostics = AppSettings.ke
+            OptionsDataRow.LogDiagnostics = AppSettings.mwLogDiagnostics
             OptionsDataRow.DisableApplyChanges = AppSettings.kg
             Exit For
 

@@ -24,24 +24,6 @@ Namespace My
     ''' </summary>
     Partial Friend NotInheritable Class MySettings
 
-        'Preset company folder and name (fn_GetCompanyData)
-        Public Property ka() As String
-            Get
-                Return SelectedCompanyPath
-            End Get
-            Set(ByVal value As String)
-                SelectedCompanyPath = value
-            End Set
-        End Property
-        Public Property kb() As String
-            Get
-                Return SelectedCompanyName
-            End Get
-            Set(ByVal value As String)
-                SelectedCompanyName = value
-            End Set
-        End Property
-
         'Program version, as text (jx) and as number (jy); SetAppVersion fills both
         Public ReadOnly Property ProgramVersion() As String
             Get
@@ -54,15 +36,7 @@ Namespace My
             End Get
         End Property
 
-        'Options row: LogDiagnostics (ke) and DisableApplyChanges (kg)
-        Public Property ke() As Boolean
-            Get
-                Return mwLogDiagnostics
-            End Get
-            Set(ByVal value As Boolean)
-                mwLogDiagnostics = value
-            End Set
-        End Property
+        'Options row: LogDiagnostics (mwLogDiagnostics) and DisableApplyChanges (kg)
         Public ReadOnly Property DebugLog() As Boolean
             Get
                 Return mwLogDiagnostics

@@ -7,18 +7,16 @@ Partial Public Class MirroredDataDataSet
     Partial Public Class PhaseRow
         Inherits Global.System.Data.DataRow
         
-        Private ftp As PhaseDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsUseCostCodesNull() As Boolean
-            Return Me.IsNull(Me.ftp.UseCostCodesColumn)
+            Return Me.IsNull(Me.tablePhase.UseCostCodesColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetUseCostCodesNull()
-            Me(Me.ftp.UseCostCodesColumn) = Global.System.Convert.DBNull
+            Me(Me.tablePhase.UseCostCodesColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -25,7 +25,7 @@ Public Class AuditTrail
     Public Function Initialize(ByVal pbNumber As Short) As Boolean
         Me.pbNumber = pbNumber
         If Me.pbNumber < 0 Then Return False
-        version = Globals.PBOpenFiles(Me.pbNumber).PBCurrentVersion
+        version = BtrieveSlots(Me.pbNumber).Version
         SetFieldOffsets()
         Return True
     End Function

@@ -13,7 +13,7 @@ Partial Module Globals
 
     ''' <summary>
     ''' One open file: its position block, key buffer and data buffer, and the format version that
-    ''' btOpen stored for it. The record classes read that version under the names they use.
+    ''' btOpen stored for it. The record classes read that version.
     ''' </summary>
     Public Class BtrieveSlot
         Friend ReadOnly PositionBlock(127) As Byte
@@ -26,76 +26,6 @@ Partial Module Globals
         ''' </summary>
         Public Property Version As Double
 
-        Public ReadOnly Property dVersion As Double
-            Get
-                Return Version
-            End Get
-        End Property
-        Public ReadOnly Property PBCurrentVersion As Double
-            Get
-                Return Version
-            End Get
-        End Property
-        Public ReadOnly Property FileVersion As Double
-            Get
-                Return Version
-            End Get
-        End Property
-        Public ReadOnly Property nVersion As Double
-            Get
-                Return Version
-            End Get
-        End Property
-        Public ReadOnly Property dPCType As Double
-            Get
-                Return Version
-            End Get
-        End Property
-        Public ReadOnly Property blActiveVersion As Double
-            Get
-                Return Version
-            End Get
-        End Property
-        Public ReadOnly Property Specifier As Double
-            Get
-                Return Version
-            End Get
-        End Property
-        Public ReadOnly Property Version_Release As Double
-            Get
-                Return Version
-            End Get
-        End Property
-        Public ReadOnly Property General As Double
-            Get
-                Return Version
-            End Get
-        End Property
-        Public ReadOnly Property VerNum As Double
-            Get
-                Return Version
-            End Get
-        End Property
-        Public ReadOnly Property RelNum As Double
-            Get
-                Return Version
-            End Get
-        End Property
-        Public ReadOnly Property dbVersion As Double
-            Get
-                Return Version
-            End Get
-        End Property
-        Public ReadOnly Property mfVersion As Double
-            Get
-                Return Version
-            End Get
-        End Property
-        Public ReadOnly Property DataVersion As Double
-            Get
-                Return Version
-            End Get
-        End Property
     End Class
 
     Private ReadOnly BtrieveSlotTable As New List(Of BtrieveSlot)
@@ -140,63 +70,5 @@ Partial Module Globals
         Return BtrieveSlots(slot).DataBuffer
     End Function
 
-    ' The slot table under the names the record classes read it by.
-    Public Function gSession(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function PBOpenFiles(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function GV(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function glPayrollInterfaces(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function gblPB(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function goData(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function arCo(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function tbArray(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function glHandleTbl(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function Pt(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function rbCFPackets(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function CDVersions(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function gFileInfo(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function gEmpList(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function Pervasive_Tables(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function MasterMiscRecs(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function goPvt(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function gMVBase(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
-    Public Function gtmsettings(ByVal slot As Integer) As BtrieveSlot
-        Return BtrieveSlots(slot)
-    End Function
 
 End Module

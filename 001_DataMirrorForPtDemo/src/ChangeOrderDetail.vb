@@ -35,7 +35,7 @@ Public Class ChangeOrderDetail
             Initialize = False
             Exit Function
         End If
-        CurrentVersion = Globals.PBOpenFiles(ChangeOrderDetailPBNumber).PBCurrentVersion
+        CurrentVersion = BtrieveSlots(ChangeOrderDetailPBNumber).Version
         SetVersionData()
         Initialize = True
     End Function

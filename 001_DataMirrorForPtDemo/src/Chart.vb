@@ -50,7 +50,7 @@ Public Class Chart
             Initialize = False
             Exit Function
         End If
-        CurrentVersion = Globals.PBOpenFiles(ChartPBNumber).PBCurrentVersion
+        CurrentVersion = BtrieveSlots(ChartPBNumber).Version
         '==========================================================================================
         ' Now that PBCurrentVersion is set, call the Setver Version Data so that we can retrieve
         ' fields for the version of the work file we care about.

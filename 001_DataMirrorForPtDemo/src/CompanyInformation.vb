@@ -84,7 +84,7 @@ Public Class CompanyInformation
 	Private iFld_Zipcode As Short										'Zipcode
 
 	''' <summary>
-	''' Binds this object to one entry of gblPB and caches that entry's version. Returns False only
+	''' Binds this object to one entry of the slot table and caches that entry's version. Returns False only
 	''' for a negative pbNumber. In that case the number is still stored, but dVersion and the field
 	''' positions are left untouched.
 	''' </summary>
@@ -95,14 +95,14 @@ Public Class CompanyInformation
 
 		iPBNumber = pbNumber
 		bRetValue = True
-		' This test comes before gblPB is indexed, so a negative number never reaches the array.
+		' This test comes before the slot table is indexed, so a negative number never reaches the array.
 		If (iPBNumber < 0) Then
 			Initialize = False
 			Exit Function
 		End If
 
 		' Save version number
-		dVersion = gblPB(iPBNumber).Version
+		dVersion = BtrieveSlots(iPBNumber).Version
 
 		' Setup Additional Fields and Version data
 		SetVersionData()

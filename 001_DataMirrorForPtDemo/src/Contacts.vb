@@ -39,7 +39,7 @@ Public Class Contacts
         End If
         ' The version has to be read before SetFieldNumbersAndLengths, which chooses positions
         ' from it.
-        fileVersion = GV(fileNumber).FileVersion
+        fileVersion = BtrieveSlots(fileNumber).Version
         SetFieldNumbersAndLengths()
         Return True
     End Function

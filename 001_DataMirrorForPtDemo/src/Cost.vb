@@ -22,7 +22,7 @@ Public Class Cost
         If fileNumber < 0 Then
             Return False
         End If
-        fileVersion = GV(fileNumber).FileVersion
+        fileVersion = BtrieveSlots(fileNumber).Version
         SetFieldNumbersAndLengths()
         Return True
     End Function

@@ -103,7 +103,7 @@ Option Explicit On
         End If
 
         ' Get the version of the company file
-        iCompanyVersion = (Globals.gtmsettings(pb_number)).Version
+        iCompanyVersion = BtrieveSlots(pb_number).Version
 
         ' Set the field positions for this version
         SetCstVarsForThisCstFile()

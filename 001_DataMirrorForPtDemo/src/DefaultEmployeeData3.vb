@@ -85,7 +85,7 @@ Option Explicit On
 		End If
 		' FileVersion is a Double and every layout test uses >=, so a fractional version such as
 		' 16.5 gets the version 16 layout.
-		mFileVersion = Globals.gFileInfo(mbNumber).FileVersion
+		mFileVersion = BtrieveSlots(mbNumber).Version
 		
 		BuildDefaultEmployeeData()
 		

@@ -70,7 +70,7 @@ Public Class DefaultEmployeeData5
 
 		' The version is read only here. If the record's version changes afterwards, Initialize
 		' must be called again or the offsets will point into the old layout.
-		mVersion = gEmpList(mRecordNumber).VerNum
+		mVersion = BtrieveSlots(mRecordNumber).Version
 
 		'establish offset values for fields based on version number
 		SetFieldOffsets()

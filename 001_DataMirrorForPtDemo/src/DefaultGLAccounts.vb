@@ -39,7 +39,7 @@ Public Class DefaultGLAccounts
             Return False
         End If
         '
-        mdblRelease = Globals.Pervasive_Tables(mintPbNo).RelNum
+        mdblRelease = BtrieveSlots(mintPbNo).Version
         '
         Call VerifySetup()
         '

@@ -43,7 +43,7 @@ Public Class DefaultInventoryData
             Return False
         End If
         '
-        mdblRelease = Globals.Pervasive_Tables(mintPbNo).RelNum
+        mdblRelease = BtrieveSlots(mintPbNo).Version
         '
         Call VerifySetup()
         '

@@ -40,7 +40,7 @@ Option Explicit On
             Exit Function
         End If
         ' The version has to be read before SetPositions, which picks the layout from it.
-        version = MasterMiscRecs(IndexNumber).dbVersion
+        version = BtrieveSlots(IndexNumber).Version
         SetPositions()
         Initialize = True
     End Function

@@ -40,7 +40,7 @@ Option Explicit On
             Exit Function
         End If
         ' The version is read here, but SetPositions gives the same layout for any value.
-        version = MasterMiscRecs(IndexNumber).dbVersion
+        version = BtrieveSlots(IndexNumber).Version
         SetPositions()
         Initialize = True
     End Function

@@ -41,7 +41,7 @@ Public Class DefaultPriceLevels
 
 
 		'/****** VERSION CHECK ******/
-		mDEFAULTPriceLevelsCR = goPvt(mlDEFAULTPriceLevelsCd).mfVersion
+		mDEFAULTPriceLevelsCR = BtrieveSlots(mlDEFAULTPriceLevelsCd).Version
 		' Read the version first, because SetupArrays picks every offset from it.
 		Call SetupArrays()
 

@@ -26,7 +26,7 @@ Public Class DefaultShipMethod
 
 
 		'/****** VERSION CHECK ******/
-		mDEFAULTShipMethodsCR = goPvt(mlDEFAULTShipMethodsCd).mfVersion
+		mDEFAULTShipMethodsCR = BtrieveSlots(mlDEFAULTShipMethodsCd).Version
 		Call SetupArrays()
 
 		Initialize = True

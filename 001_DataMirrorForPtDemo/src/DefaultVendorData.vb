@@ -58,7 +58,7 @@ Public Class DefaultVendorData
             Exit Function
         End If
         ' The version is read before AssignIndexes, which picks the layout from it.
-        VADRec = gMVBase(VAIndex).DataVersion
+        VADRec = BtrieveSlots(VAIndex).Version
         AssignIndexes()
         Initialize = True
     End Function

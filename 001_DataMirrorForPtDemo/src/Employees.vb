@@ -248,7 +248,7 @@ Public Class Employees
         Else
             ' The version has to be read before EstablishOffsets, because every offset choice in
             ' that routine branches on it.
-            mdVersion = Globals.BtrieveSlots(mbNumber).dVersion
+            mdVersion = Globals.BtrieveSlots(mbNumber).Version
             Call EstablishOffsets()
 
             Initialize = True

@@ -51,7 +51,7 @@ Public Class EventLog
         If Me.pbNumber < 0 Then
             Return False
         End If
-        T4X_Version = rbCFPackets(Me.pbNumber).Version_Release
+        T4X_Version = BtrieveSlots(Me.pbNumber).Version
 
         ' Set field offsets
         SetOffsets()

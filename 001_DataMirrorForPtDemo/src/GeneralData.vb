@@ -73,7 +73,7 @@ Public Class GeneralData
         End If
 
         ' The version has to be known before ResetConstants, since every offset is chosen from it.
-        pdVersion = CDVersions(pbRecordNum).General
+        pdVersion = BtrieveSlots(pbRecordNum).Version
 
         ' Must follow the version lookup. Calling it first would lay out offsets for a stale or
         ' zero version.

@@ -22,11 +22,11 @@ Public Class JobEstimate
     Public Function Initialize(ByVal pbNumber As Int16) As Boolean
 
         cPb = pbNumber
-        ' A negative number is rejected before Pt is indexed, so cVer and the offsets are left
+        ' A negative number is rejected before the slot table is indexed, so cVer and the offsets are left
         ' unset.
         If cPb < 0 Then Return False
         'Set version number of remote database
-        cVer = Pt(cPb).Version
+        cVer = BtrieveSlots(cPb).Version
         'Set Field Locations
         OffsetFieldsByVersion()
         'Return success

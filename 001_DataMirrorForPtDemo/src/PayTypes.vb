@@ -48,7 +48,7 @@ Public Class PayTypes
 		End If
 
 		'Get the schema version (size of specific record)
-		m_dCurrentSchemaVersion = glPayrollInterfaces(m_ipPayrollInterface).dPCType
+		m_dCurrentSchemaVersion = BtrieveSlots(m_ipPayrollInterface).Version
 
 		'Set the offsets for this schema version
 		SetOffsets()

@@ -24,7 +24,7 @@ Partial Public Class SalesTaxCodeRecord
         'Verify a table is open
         If m_pbNumber < 0 Then Return False
 
-        m_Version = glHandleTbl(m_pbNumber).nVersion
+        m_Version = BtrieveSlots(m_pbNumber).Version
 
         fsSetPositions()
 

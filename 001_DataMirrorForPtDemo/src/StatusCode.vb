@@ -36,7 +36,7 @@ Implements _StatusCode
 
         ' The version is read only once. The positions set below hold for this instance until
         ' Initialize runs again.
-        m_Version = glHandleTbl(m_pbNumber).nVersion
+        m_Version = BtrieveSlots(m_pbNumber).Version
 
         fsSetPositions()
 

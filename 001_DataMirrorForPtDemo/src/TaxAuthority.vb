@@ -39,7 +39,7 @@ Implements _TaxAuthority
 
         ' The version is read only once, here. If the table is reopened with another version,
         ' Initialize must run again so the positions match.
-        m_Version = glHandleTbl(m_pbNumber).nVersion
+        m_Version = BtrieveSlots(m_pbNumber).Version
 
         fsSetPositions()
 

@@ -62,7 +62,7 @@ Option Explicit On
     	End If
 
     	' Read only once, so the offsets follow the specifier as it stood when Initialize ran.
-    	mSpecifier = tbArray(mTableNumber).Specifier
+    	mSpecifier = BtrieveSlots(mTableNumber).Version
 
     	'set up data report offsets, lengths & parameters based on table specifier
         Call SetDataLocations()

@@ -66,7 +66,7 @@ Public Class Ticket
         If Me.pbNumber < 0 Then Return False
         ' The version is read only here, so if the entry's version changes, Initialize must run
         ' again to refresh the offsets.
-        pbVersion = Globals.goData(Me.pbNumber).Version
+        pbVersion = BtrieveSlots(Me.pbNumber).Version
         SetFieldNumbers()
         Return True
     End Function

@@ -478,7 +478,7 @@ Public Class Vendors
     Public Function Initialize(pbNumber As Short) As Boolean
         miNamespaceObject = pbNumber
 
-        ' A negative index returns False before gSession is touched, and every offset stays 0.
+        ' A negative index returns False before the slot table is touched, and every offset stays 0.
         ' Until Initialize returns True, all properties use offset 0 and the period width is 0, so
         ' every Payments and Purchases slot maps to the same address.
         If miNamespaceObject < 0 Then
@@ -487,7 +487,7 @@ Public Class Vendors
 
         ' The version is read once, here. Offsets are not recomputed if the session's version
         ' changes later; another Initialize call is needed to pick up a different layout.
-        mdVersion = gSession(miNamespaceObject).version
+        mdVersion = BtrieveSlots(miNamespaceObject).Version
 
         ' GetFieldLocations branches on mdVersion, so the version must be stored first.
         GetFieldLocations()

@@ -26,10 +26,10 @@ Public Class WorkTicket
     End Sub
 
     ''' <summary>
-    ''' pbNumber is passed to every field helper; bv holds the file version read from arCo.
+    ''' pbNumber is passed to every field helper; fileVersion holds the file version read from the slot table.
     ''' </summary>
     Private pbNumber As Short
-    Private bv As Double
+    Private fileVersion As Double
 
 #Region "Init function and common variables"
     ''' <summary>
@@ -40,8 +40,8 @@ Public Class WorkTicket
     Public Function Initialize(pbNumber As Short) As Boolean
         Me.pbNumber = pbNumber
         If Me.pbNumber < 0 Then Initialize = False : Exit Function
-        bv = arCo(Me.pbNumber).blActiveVersion
-        ' This must follow the assignment of bv, because every offset is chosen from it.
+        fileVersion = BtrieveSlots(Me.pbNumber).Version
+        ' This must follow the assignment of fileVersion, because every offset is chosen from it.
         fgGetFieldPositions()
         Initialize = True
     End Function
@@ -81,7 +81,7 @@ Public Class WorkTicket
     Private Sub fgGetFieldPositions()
 
         'Get positions of the simple variables
-        If bv >= 19 Then
+        If fileVersion >= 19 Then
             bv_ItemIndex = 0
             bv_Assembly = 4
             bv_Internal1 = 8
@@ -110,7 +110,7 @@ Public Class WorkTicket
         Else
             ' Versions 14 to 18 add a 16-byte GUID at 333, which moves the later fields up by 16.
             ' The counter is at 365 + 300 * 30 = 9365.
-            If bv >= 14 Then
+            If fileVersion >= 14 Then
                 bv_ItemIndex = 0
                 bv_Assembly = 4
                 bv_Internal1 = 8
@@ -132,7 +132,7 @@ Public Class WorkTicket
                 bv_Internal3 = 361
                 bv_COMPONENT = 365
                 bv_LastUpdateCounter = 9365
-            ElseIf bv >= 13 Then
+            ElseIf fileVersion >= 13 Then
                 bv_ItemIndex = 0
                 bv_Assembly = 4
                 bv_Internal1 = 8
@@ -181,7 +181,7 @@ Public Class WorkTicket
         End If
 
         'Get Positions of the variables inside iComponent
-        If bv >= 19 Then
+        If fileVersion >= 19 Then
             bv_ComponentIndex = 0
             bv_ComponentQuantityRequired = 4
             bv_ComponentActualHours = 24
@@ -189,14 +189,14 @@ Public Class WorkTicket
             bv_ComponentPOCreated = 45
             bv_iCOMSize = 46
         Else
-            If bv >= 13 Then
+            If fileVersion >= 13 Then
                 bv_ComponentIndex = 0
                 bv_ComponentQuantityRequired = 4
                 bv_ComponentActualHours = 16
                 bv_ComponentFinished = 28
                 bv_ComponentPOCreated = 29
                 bv_iCOMSize = 30
-            ElseIf bv >= 12 Then
+            ElseIf fileVersion >= 12 Then
                 bv_ComponentIndex = 0
                 bv_ComponentQuantityRequired = 4
                 bv_ComponentActualHours = 12

@@ -86,7 +86,7 @@ Friend Class ChangeOrderDetailImporter
                     stat = .btGetGreaterThanOrEqual(2, 0)
                     Select Case stat
                         Case bt.OK
-                            If coDtadr.CORecordNumber <> coIndex Then Exit Try
+                            If coDtadr.CORecordNumber <> coIndex Then stat = bt.EndOfFile
                             rcdNbr = btrCODtl.NumberOfRecords
                         Case bt.EndOfFile
 

@@ -83,6 +83,7 @@ Module CompanyExporter
         CompanySetupFlagsTableAdapter.FillCompanySetupFlags(dtCompanySetupFlags)
         If dtCompanyInformation.Rows.Count > 0 OrElse dtCompanySetupFlags.Rows.Count > 0 Then
             AddLineToLog("Company tables were not cleared. Export of " & sFilename & " skipped.")
+            StatusReporter.SetStatusBarText("")
             Exit Sub
         End If
 
@@ -91,6 +92,7 @@ Module CompanyExporter
         iStatusCode = BtrieveFile.btStepFirst(0)
         If iStatusCode <> objbts.OK Then
             AddLineToLog("Failed to read " & sFilename & ". Returned error code " & iStatusCode)
+            StatusReporter.SetStatusBarText("")
             Exit Sub
         End If
 

@@ -241,6 +241,9 @@ Public Module Routines_for_Customers
 
                     Try
 
+                        ' A record that fails to load is logged and skipped; the step and the
+                        ' batch write below still run.
+                        Try
                         If bAddRecord Then rCustomers = tCustomers.NewCustomersRow
 
                         LoadCustomerRow(rCustomers, oCustomers)
@@ -274,6 +277,9 @@ Public Module Routines_for_Customers
                                 Next
                             End With
                         End If
+                        Catch exRow As Exception
+                            Call AddLineToLog("Error Reading Customer Records: " & exRow.Message)
+                        End Try
 
                         iCtr2 += 1
 

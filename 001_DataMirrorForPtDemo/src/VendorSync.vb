@@ -9,7 +9,8 @@ Module VendorSync
         lVendorTableAdapter.Connection().ConnectionString = gConnectionString
         UpdateStatus("Clear Vendor")
         ' Each clear has its own Try, so a failed vendor clear still lets the history clear run.
-        ' Failures are logged and leave lVendorTablesCleared False.
+        ' Failures are logged and leave lVendorTablesCleared False (the history clear only when
+        ' history is written).
         lVendorTablesCleared = True
         Try
             lVendorTableAdapter.ClearVendors()
@@ -26,7 +27,7 @@ Module VendorSync
             lVendorHistTableAdapter.ClearVendorHistory()
         Catch ex As Exception
             AddLineToLog("Exception in Vendor History table clear: " & ex.Message)
-            lVendorTablesCleared = False
+            If gFullMirrorHistory Then lVendorTablesCleared = False
         End Try
         lVendorHistTableAdapter.Connection.Close()
         lVendorHistTableAdapter = Nothing

@@ -190,8 +190,8 @@ Retry:
 
                     Try
                         ' This Try sits inside the "All" branch. A failure in the clear, the
-                        ' status calls or the fill is logged, and the import ends before it reads
-                        ' or bulk copies.
+                        ' status calls or the fill is logged; a failed clear ends the import
+                        ' before it reads or bulk copies, any other failure lets it go on.
                         ClearTicketRegister()
 
                         If Not blnTicketRegisterCleared Then
@@ -210,12 +210,6 @@ Retry:
 
                     Catch ex As Exception
                         AddLineToLog("      Error clearing and filling the TicketRegister Table: " & ex.Message)
-                        pvData.btClose()
-                        pvData = Nothing
-                        ptTicket = Nothing
-                        daTicketRegister.Connection.Close()
-                        StatusReporter.SetStatus(String.Empty)
-                        Exit Sub
                     End Try
 
                     ' Steps to the first record again after the clear and fill, so ptTicket holds

@@ -248,9 +248,9 @@ Module AuditTrailSync
                     status = btrStatus.EndOfFile
                 End If
 
-                ' Rows are flushed in batches of 1000 and once more at end of file, so no more
+                ' Rows are flushed in batches of 1000 and once more when reading stops, so no more
                 ' than one batch is held in memory.
-                If status = btrStatus.EndOfFile Or batchCount >= 1000 Then
+                If status <> btrStatus.OK Or batchCount >= 1000 Then
                     batchCount = 0
                     Dim connection As SqlConnection = Nothing
                     Dim bulkCopy As SqlBulkCopy = Nothing
@@ -290,6 +290,10 @@ Module AuditTrailSync
                 End If
 
             Loop
+            If status <> btrStatus.EndOfFile AndAlso Not writeFailed Then
+                AppFunctions.AddLineToLog("Error reading audit trail record: " & status.ToString)
+                writeFailed = True
+            End If
 
             StatusReporter.FinishCurrentOperation()
 

@@ -170,6 +170,7 @@ Module EmployeeMirror
     Dim btrFullFilename As String = String.Empty
     Dim thisEmployee As New Employees
     Dim bulkError As Exception = Nothing
+    Dim readFailed As Boolean = False
 
     Dim betrieve_table_id As String = StringLookup.GetString(676593334)
     ' Returning here skips SetLastUpdateTime, as do the other early returns below.
@@ -357,14 +358,14 @@ Module EmployeeMirror
           DirectDepositDataLoadGrossWeeks(employeeDirectDepositDataTable, thisEmployee)
         End If
 
-        ' The next record is fetched before the flush test so that EndOfFile triggers the last,
-        ' partial batch. With 2,500 employees the tables are written after records 1,000 and
+        ' The next record is fetched before the flush test so that the end of reading triggers the
+        ' last, partial batch. With 2,500 employees the tables are written after records 1,000 and
         ' 2,000, and again at the end with the remaining 500.
         btrStatus = btr.btStepNext(0)
 
         '032610 Bulk copy every thousand employees, then close out connection.
 
-        If btrStatus = sql.EndOfFile Or batchCount >= 1000 Then
+        If btrStatus <> sql.OK Or batchCount >= 1000 Then
           StatusReporter.SetStatusBarText(StringLookup.GetString(676681119))
 
           batchCount = 0
@@ -453,6 +454,10 @@ Module EmployeeMirror
         End If
 
       Loop
+      If btrStatus <> sql.EndOfFile AndAlso bulkError Is Nothing Then
+        AddLineToLog("Error reading employee record: " & CStr(btrStatus))
+        readFailed = True
+      End If
 
       StatusReporter.HideProgressBar()
 
@@ -575,8 +580,8 @@ Module EmployeeMirror
 
     If bulkError IsNot Nothing Then Throw bulkError
     ' Reached after both paths, including a single-employee update whose errors were caught and
-    ' logged.
-    SetLastUpdateTime(betrieve_table_id)
+    ' logged; a read that stopped before end of file is not recorded.
+    If Not readFailed Then SetLastUpdateTime(betrieve_table_id)
   End Sub
 
   ''' <summary>

@@ -59,6 +59,7 @@ Module InventoryCostSync
         Dim CostsCode As String = String.Empty
         Dim readIssued As Boolean = False
         Dim skipRecord As Boolean = False
+        Dim readFailed As Boolean = False
         If AppFunctions.UpdateMirroredFile(TableFilename) = False Then
             Exit Sub
         End If
@@ -278,6 +279,7 @@ HasStatus:
         Else
             If it <> bts.EndOfFile Then
                 AppFunctions.AddLineToLog("Error fetching InventoryCost record: " & it.ToString)
+                readFailed = True
             End If
         End If
         ' At end of file the rows were already sent by bulk copy, so Update is skipped.
@@ -298,7 +300,8 @@ CustDone:
         invCostTsVc.Connection.Close()
         StatusReporter.PrintToMainStatusLine(String.Empty)
 
-        AppFunctions.SetLastUpdateTime(TableFilename)
+        ' A read that stopped before end of file leaves the last update time unchanged.
+        If Not readFailed Then AppFunctions.SetLastUpdateTime(TableFilename)
 nuthin:
     End Sub
 

@@ -1129,7 +1129,11 @@ Public Class MirrorControl
         Routines_for_Customers.ClearCustomers()
         EmployeeMirror.ClearEmployeeTables()
         EventLogImporter.ClearEventLog()
-        MirrorSync.ClearDefaultTables()
+        Try
+            MirrorSync.ClearDefaultTables()
+        Catch
+            ' ClearDefaultTables has logged the failure; the other tables are still cleared.
+        End Try
         InventoryCostSync.ClearInventoryCosts()
         JobDataSync.ClearJobData()
         Routines_for_JrnlHdr.ClearJrnlHdr()

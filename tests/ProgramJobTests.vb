@@ -258,6 +258,13 @@ Public Class ProgramJobTests
             company.DirDepRoutingNumber = "123456789"
             company.DirDepAccountNumber = "1234"
             Assert.Equal("123456789", company.DirDepRoutingNumber)
+
+            Dim evLog As New DataMirrorForPt_Demo.EventLog
+            evLog.Initialize(slotOf(14))
+            evLog.CompletionDate = #3/5/2015#
+            evLog.Completed = True
+            evLog.EventRecurFreq = 2
+            Assert.Equal(#3/5/2015#, evLog.CompletionDate)
         Finally
             For Each n In slots
                 Invoke(globals, "ReleaseBtrieveSlot", CInt(n))

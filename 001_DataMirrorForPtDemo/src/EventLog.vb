@@ -558,7 +558,7 @@ Public Class EventLog
             i_EventRecurFreq = 308
             i_EventDaysType = 301
             i_Completed = 303
-            i_CompletionDate = -1
+            i_CompletionDate = 304
             i_Days = 299
             i_Display = 298
             i_EventCategory = 30

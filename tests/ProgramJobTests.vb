@@ -265,6 +265,18 @@ Public Class ProgramJobTests
             evLog.Completed = True
             evLog.EventRecurFreq = 2
             Assert.Equal(#3/5/2015#, evLog.CompletionDate)
+
+            ' The version 14 W-2 fields are the version 13 ones, 20 bytes further on.
+            Dim w2v13 As New DefaultEmployeeData5, w2v14 As New DefaultEmployeeData5
+            Dim n13 = slotOf(13), n14 = slotOf(14)
+            w2v13.Initialize(n13)
+            w2v14.Initialize(n14)
+            w2v13.W2Field4 = 4
+            w2v13.W2Field7 = 7
+            Array.Copy(CType(Invoke(globals, "RecordBuffer", CInt(n13)), Byte()), 4645,
+                       CType(Invoke(globals, "RecordBuffer", CInt(n14)), Byte()), 4665, 40)
+            Assert.Equal(4S, w2v14.W2Field4)
+            Assert.Equal(7S, w2v14.W2Field7)
         Finally
             For Each n In slots
                 Invoke(globals, "ReleaseBtrieveSlot", CInt(n))

@@ -1076,8 +1076,8 @@ Public Class DefaultEmployeeData5
 			mW2Field8Offset = 4665
 			mW2Field9Offset = 4667
 			mW2Field2Offset = 4669
-			mW2Field4Offset = 4671
-			mW2Field7Offset = 4673
+			mW2Field4Offset = 4673
+			mW2Field7Offset = 4677
 			mW2Field6Offset = 4681
 			mW2Field11Offset = 4683
 			mW2Field13F1Offset = 4685

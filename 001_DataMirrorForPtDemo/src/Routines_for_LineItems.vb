@@ -845,7 +845,10 @@ Module Routines_for_LineItems
                             dAssemblyUnits(z) = 0
                         Next
 
-                        oBtrv.SetKeyBTDate(#1/1/1900#, 0)
+                        oBtrv.SetKeyInt32(.Index, 0)
+                        oBtrv.SetKeyBTDate(#1/1/1900#, 4)
+                        oBtrv.SetKeyByte(0, 8)
+                        oBtrv.SetKeyInt32(0, 9)
 
                         nRet = oBtrv.btGetGreaterThanOrEqual(0, 0)
 

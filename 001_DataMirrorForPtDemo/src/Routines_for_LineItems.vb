@@ -845,6 +845,23 @@ Module Routines_for_LineItems
                             dAssemblyUnits(z) = 0
                         Next
 
+                        ' The period dates and the number of periods come from the general record, key
+                        ' 4, as ImportGeneralData reads it. Unread, every entry counts in period 41.
+                        Dim oGenBtrv As New Btrieve
+                        Dim oGeneral As New GeneralData
+                        If oGenBtrv.btOpen(Globals.GlobalDrivePath & StringLookup.GetString(676564225) & New PublicDefinitions.PeachtreeTableNames().General, -2) = bts.OK Then
+                            oGeneral.Initialize(oGenBtrv.ThreadIndex)
+                            oGenBtrv.SetKeyInt32(4, 0)
+                            If oGenBtrv.btGetEqual(0, 0) = bts.OK Then
+                                nUnitYears = oGeneral.NumberOfPeriods
+                                For z As Short = 0 To 41
+                                    dtMonth(z) = oGeneral.PeriodStartDate(z)
+                                    dtNextMonth(z) = oGeneral.PeriodEndDate(z)
+                                Next
+                            End If
+                            oGenBtrv.btClose()
+                        End If
+
                         oBtrv.SetKeyInt32(.Index, 0)
                         oBtrv.SetKeyBTDate(#1/1/1900#, 4)
                         oBtrv.SetKeyByte(0, 8)
@@ -885,7 +902,7 @@ Module Routines_for_LineItems
 
                                     nYear = 1
 
-                                    Do While Not (nYear < nUnitYears Or (nYear >= 15 And nYear <= 14 + nUnitYears) Or (nYear >= 29 And nYear <= 28 + nUnitYears)) OrElse Not (dtEntryDate >= dtMonth(nYear) And dtEntryDate <= dtNextMonth(nYear))
+                                    Do While Not (nYear <= nUnitYears Or (nYear >= 15 And nYear <= 14 + nUnitYears) Or (nYear >= 29 And nYear <= 28 + nUnitYears)) OrElse Not (dtEntryDate >= dtMonth(nYear) And dtEntryDate <= dtNextMonth(nYear))
                                         nYear = CType(nYear + 1, Short)
                                         If nYear > 41 Then Exit Do
                                     Loop

@@ -35,7 +35,7 @@ Module JobDataSync
     End Sub
 
 
-    Public Sub SyncJobData(s As String)
+    Public Sub SyncJobData(s As String, Optional retry As Integer = 0)
         ' iStart records the last step reached. On an unexpected error it shows in the message box
         ' title as five digits, so 1430 shows as "01430".
         Dim iStart As Integer = 10
@@ -417,11 +417,11 @@ Module JobDataSync
                 b.btClose()
                 b = Nothing
             End If
-            ' This message causes a retry after one second with the same key. The retry has no
-            ' count limit.
-            If ex.Message = "Failed to connect to a Windows NT 4.0 server. NT 4.0 servers not supported by SQL Server 7.0 and later." Then
+            ' This message causes a retry after one second with the same key, at most four times
+            ' (five tries in all, as in ClearJobData); after that the message box shows the error.
+            If ex.Message = "Failed to connect to a Windows NT 4.0 server. NT 4.0 servers not supported by SQL Server 7.0 and later." AndAlso retry < 4 Then
                 System.Threading.Thread.Sleep(1000)
-                SyncJobData(s)     ' just try again
+                SyncJobData(s, retry + 1)     ' just try again
             Else
                 MessageBox.Show(ex.Message, "Error Writing Data. " & iStart.ToString("00000"))
             End If

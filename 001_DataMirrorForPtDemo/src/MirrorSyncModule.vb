@@ -41,8 +41,8 @@ Friend Module MirrorSyncModule
 						Case StringLookup.GetString(676470056)
 							' Each file has its own handler, so a failure is logged and the loop
 							' goes on to the next file. On an exception the remaining steps are
-							' skipped: busy flags already set are not cleared and the last update
-							' time is not recorded.
+							' skipped: the handler clears the busy flags the file sets, and the last
+							' update time is not recorded.
 							Try
 
 								Dim strSBMsg As String
@@ -63,6 +63,7 @@ Friend Module MirrorSyncModule
 
 							Catch ex As Exception
 
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676567966))
 								AddLineToLog(StringLookup.GetString(676684894) & ex.Message)
 
 							End Try
@@ -186,6 +187,8 @@ Friend Module MirrorSyncModule
 
 							Catch ex As Exception
 
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676568185))
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676463007))
 								AddLineToLog(StringLookup.GetString(676685298) & ex.Message)
 
 							End Try
@@ -236,6 +239,7 @@ Friend Module MirrorSyncModule
 
 								SetLastUpdateTime(StringLookup.GetString(676593358))
 							Catch ex As Exception
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676568695))
 								AddLineToLog(StringLookup.GetString(676685316) & ex.Message)
 
 							End Try
@@ -263,6 +267,7 @@ Friend Module MirrorSyncModule
 								g_blnUpdateEventLog = False
 								SetLastUpdateTime(StringLookup.GetString(676670682))
 							Catch ex As Exception
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676568430))
 								AddLineToLog(StringLookup.GetString(676685550) & ex.Message)
 							End Try
 
@@ -291,6 +296,7 @@ Friend Module MirrorSyncModule
 
 								SetLastUpdateTime(StringLookup.GetString(676670612))
 							Catch ex As Exception
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676418589))
 								AddLineToLog(StringLookup.GetString(676685655) & ex.Message)
 							End Try
 
@@ -315,6 +321,8 @@ Friend Module MirrorSyncModule
 
 								SetLastUpdateTime(StringLookup.GetString(676588197))
 							Catch ex As Exception
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676568795))
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676569059))
 								AddLineToLog(StringLookup.GetString(676685594) & ex.Message)
 							End Try
 
@@ -332,6 +340,7 @@ Friend Module MirrorSyncModule
 
 								SetLastUpdateTime(StringLookup.GetString(676670598))
 							Catch ex As Exception
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676568274))
 								AddLineToLog(StringLookup.GetString(676685622) & ex.Message)
 							End Try
 
@@ -378,6 +387,11 @@ Friend Module MirrorSyncModule
 
 								SetLastUpdateTime(StringLookup.GetString(676589864))
 							Catch ex As Exception
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676568066))
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676427963))
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676428306))
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676428643))
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676429209))
 								AddLineToLog(StringLookup.GetString(676685726) & ex.Message)
 							End Try
 
@@ -469,6 +483,7 @@ Friend Module MirrorSyncModule
 
 								SetLastUpdateTime(StringLookup.GetString(676593434))
 							Catch ex As Exception
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676568621))
 								AddLineToLog(StringLookup.GetString(676632912) & ex.Message)
 							End Try
 
@@ -493,6 +508,8 @@ Friend Module MirrorSyncModule
 								g_blnUpdateWorkTickets = False
 								SetLastUpdateTime(StringLookup.GetString(676591300))
 							Catch ex As Exception
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676684525))
+								SqlTableHelper.SetStatusFlag(False, StringLookup.GetString(676684424))
 								AddLineToLog(StringLookup.GetString(676632939) & ex.Message)
 							End Try
 

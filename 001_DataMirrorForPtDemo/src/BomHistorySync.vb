@@ -138,9 +138,10 @@ Module BomHistorySync
                     End If
                 End With
                 ' The loop stops on any status other than OK, and the rows read so far are still
-                ' bulk written.
+                ' bulk written; a status other than end of file is logged.
                 lStatus = lTable.btStepNext(0)
             Loop
+            If lStatus <> lPubDefs.EndOfFile Then AddLineToLog("Status <> zero - Stopped by status: " & lStatus.ToString)
         Else
             AddLineToLog("Status <> zero - Stopped by status: " & lStatus.ToString)
         End If

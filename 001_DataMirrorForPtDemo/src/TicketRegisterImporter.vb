@@ -446,7 +446,7 @@ Retry:
                     ' The destination is named here, separately from strDataFile and from the adapter.
                     ' Every column of TicketRegisterDataTable must exist under the same name in that
                     ' table.
-                    theBulkCopy.DestinationTableName = "TasksOnPassport"
+                    theBulkCopy.DestinationTableName = "TicketRegister"
 
                     For Each Column In TicketRegisterDataTable.Columns
 

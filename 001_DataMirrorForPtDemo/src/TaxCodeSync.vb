@@ -170,7 +170,7 @@ Module TaxCodeSync
             sourceConnection.Open()
             Dim bulkCopy As New Data.SqlClient.SqlBulkCopy(sourceConnection)
             Try
-                bulkCopy.DestinationTableName = "TaxCode"
+                bulkCopy.DestinationTableName = "tarSalesTax"
                 For Each cCol As Data.DataColumn In taxCodeTable.Columns
                     Dim col As String = cCol.ColumnName
                     bulkCopy.ColumnMappings.Add(col, col)

@@ -292,7 +292,7 @@ Module WorkTicketImporter
             myConnection.Open()
             ' This SqlBulkCopy runs on myConnection, which is already open.
             myBulkCopy = New SqlBulkCopy(myConnection)
-            myBulkCopy.DestinationTableName = "Work_Ticket_Header"
+            myBulkCopy.DestinationTableName = "Work_Ticket"
 
             ' Columns are mapped by name, so every DataTable column must exist under the same name
             ' in the destination table.

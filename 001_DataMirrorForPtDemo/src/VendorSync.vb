@@ -277,7 +277,7 @@ Module VendorSync
             lDestinationConnection.Open()
 
             lBulkCopy = New SqlBulkCopy(lDestinationConnection)
-            lBulkCopy.DestinationTableName = "dbo.pt_Vendors"
+            lBulkCopy.DestinationTableName = "dbo.Vendors"
             Dim lColumn As DataColumn
             ' Mappings are matched by name, so each data table column needs a destination column
             ' of the same name.
@@ -299,7 +299,7 @@ Module VendorSync
                 ' columns.
                 lBulkCopy.ColumnMappings.Clear()
 
-                lBulkCopy.DestinationTableName = "dbo.pt_VendorHistory"
+                lBulkCopy.DestinationTableName = "dbo.VendorHistory"
                 For Each lCol In lVendorHistoryDT.Columns
                     Dim column As String = lCol.ColumnName
                     lBulkCopy.ColumnMappings.Add(column, column)

@@ -151,7 +151,7 @@ Module BomHistorySync
         Try
             lConnection.Open()
             lBulkCopy = New SqlBulkCopy(lConnection)
-            lBulkCopy.DestinationTableName = "dbo.pt_BOMHIST"
+            lBulkCopy.DestinationTableName = "dbo.BOM_History"
 
             ' Mappings are matched by name, so every data table column needs a destination column
             ' of the same name.
@@ -166,7 +166,7 @@ Module BomHistorySync
             ' The assembly mappings must be dropped before the same bulk copy is reused for the
             ' components table.
             lBulkCopy.ColumnMappings.Clear()
-            lBulkCopy.DestinationTableName = "dbo.pt_BOMHistComp"
+            lBulkCopy.DestinationTableName = "dbo.BOM_History_Components"
 
             For Each lColumn As DataColumn In lComponentDT.Columns
                 Dim column As String = lColumn.ColumnName

@@ -480,7 +480,7 @@ Public Module Routines_for_JrnlHdr
                                     If sJrnl = 0 Then
 
                                         bulkCopy.ColumnMappings.Clear()
-                                        bulkCopy.DestinationTableName = "dbo.JrnlHdrDirectDepositData"
+                                        bulkCopy.DestinationTableName = "dbo.JrnlHdrDirectDeposit"
                                         For Each dc As System.Data.DataColumn In dtDD.Columns
                                             sIndexName = dc.ColumnName
                                             bulkCopy.ColumnMappings.Add(sIndexName, sIndexName)

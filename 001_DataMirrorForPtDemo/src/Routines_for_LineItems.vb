@@ -849,7 +849,7 @@ Module Routines_for_LineItems
                         ' 4, as ImportGeneralData reads it. Unread, every entry counts in period 41.
                         Dim oGenBtrv As New Btrieve
                         Dim oGeneral As New GeneralData
-                        If oGenBtrv.btOpen(Globals.GlobalDrivePath & StringLookup.GetString(676564225) & New PublicDefinitions.PeachtreeTableNames().General, -2) = bts.OK Then
+                        If oGenBtrv.btOpen(BuildFullFilename(New PublicDefinitions.PeachtreeTableNames().General), -2) = bts.OK Then
                             oGeneral.Initialize(oGenBtrv.ThreadIndex)
                             oGenBtrv.SetKeyInt32(4, 0)
                             If oGenBtrv.btGetEqual(0, 0) = bts.OK Then
